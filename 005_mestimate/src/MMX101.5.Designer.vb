@@ -1,0 +1,65 @@
+Partial Class MMX101
+    Inherits CommonForm.MasterForm
+
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_EditMsg As System.Windows.Forms.Label
+    Friend WithEvents ExLabel11 As CommonControl.ExLabel
+    Friend WithEvents txt_Insatsu_Id As CommonControl.ExText
+    Friend WithEvents btnImgListSearch As System.Windows.Forms.ImageList
+    Friend WithEvents GcShortcut1 As GrapeCity.Win.Editors.GcShortcut
+    Friend WithEvents ImageList2 As System.Windows.Forms.ImageList
+    Friend WithEvents btnCopy As CommonControl.ExCustomButton
+    Friend WithEvents btnImgList As System.Windows.Forms.ImageList
+    Friend WithEvents ExLabel2 As CommonControl.ExLabel
+    Friend WithEvents dte_MitsumoriYmd As CommonControl.ExDate
+    Friend WithEvents dsp_InputName As CommonControl.ExLabel
+    Friend WithEvents txt_InputCode As CommonControl.ExText
+    Friend WithEvents ExLabel15 As CommonControl.ExLabel
+    Friend WithEvents hide_KanriNo1 As CommonControl.ExLabel
+    Friend WithEvents btnSearch_Syain As CommonControl.ExSearchButton
+    Friend WithEvents txt_Mitsumori_Id As CommonControl.ExText
+    Friend WithEvents ExLabel1 As CommonControl.ExLabel
+    Friend WithEvents ExLabel5 As CommonControl.ExLabel
+    Friend WithEvents num_Sunpou1 As CommonControl.ExNumber
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents num_Sunpou2 As CommonControl.ExNumber
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents ExLabel7 As CommonControl.ExLabel
+    Friend WithEvents txt_TkName As CommonControl.ExText
+    Friend WithEvents ExLabel8 As CommonControl.ExLabel
+    Friend WithEvents txt_ShName As CommonControl.ExText
+    Friend WithEvents ExLabel9 As CommonControl.ExLabel
+    Friend WithEvents num_Suryo1 As CommonControl.ExNumber
+    Friend WithEvents spdList As CommonControl.ExSpread
+    Friend WithEvents spdSheet As FarPoint.Win.Spread.SheetView
+    Friend WithEvents ExLabel3 As CommonControl.ExLabel
+    Friend WithEvents dsp_IriTotal As CommonControl.ExLabel
+    Friend WithEvents dsp_UriTotal As CommonControl.ExLabel
+    Friend WithEvents ExLabel12 As CommonControl.ExLabel
+    Friend WithEvents dsp_Ararigaku As CommonControl.ExLabel
+    Friend WithEvents dsp_Arariritsu As CommonControl.ExLabel
+    Friend WithEvents ExLabel4 As CommonControl.ExLabel
+    Friend WithEvents txt_TkCode As CommonControl.ExText
+    Friend WithEvents ExLabel16 As CommonControl.ExLabel
+    Friend WithEvents txt_ShCode As CommonControl.ExText
+    Friend WithEvents btnSearch_MitsumoriID As CommonControl.ExSearchButton
+    Friend WithEvents ExLabel6 As CommonControl.ExLabel
+    Friend WithEvents dsp_HonsyaCnt As CommonControl.ExLabel
+    Friend WithEvents dsp_MitsumoriNo As CommonControl.ExLabel
+    Friend WithEvents ExLabel13 As CommonControl.ExLabel
+    Friend WithEvents pdc_PrintDocument As System.Drawing.Printing.PrintDocument
+    Friend WithEvents lblEditMode As System.Windows.Forms.Label
+    Friend WithEvents ExLabel14 As CommonControl.ExLabel
+    Friend WithEvents txt_AiteTanto As CommonControl.ExText
+    Friend WithEvents txt_ShCode2 As CommonControl.ExText
+    Friend WithEvents txt_ShCode3 As CommonControl.ExText
+    Friend WithEvents txt_ShCode6 As CommonControl.ExText
+    Friend WithEvents txt_ShCode5 As CommonControl.ExText
+    Friend WithEvents txt_ShCode4 As CommonControl.ExText
+    Friend WithEvents btnSearch_Tokuisaki As CommonControl.ExSearchButton
+    Friend WithEvents ToolTipText As System.Windows.Forms.ToolTip
+    Friend WithEvents num_Suryo2 As CommonControl.ExNumber
+    Friend WithEvents num_Suryo3 As CommonControl.ExNumber
+    Friend WithEvents num_Suryo4 As CommonControl.ExNumber
+End Class

@@ -1,0 +1,52 @@
+Partial Class MMX104
+    Inherits CommonForm.MasterForm
+
+    Friend WithEvents cmb_TANI As CommonControl.ExComboBox
+    Friend WithEvents btn_M_SHCODE1 As CommonControl.ExSearchButton
+    Friend WithEvents ExLabel16 As CommonControl.ExLabel
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents num_KESSOKU_SU2 As CommonControl.ExNumber
+    Friend WithEvents num_KESSOKU_SU1 As CommonControl.ExNumber
+    Friend WithEvents lbl_M_SHNAME1 As CommonControl.ExLabel
+    Friend WithEvents txt_CS_INFO4 As CommonControl.ExText
+    Friend WithEvents txt_M_SHCODE1 As CommonControl.ExText
+    Friend WithEvents ExLabel50 As CommonControl.ExLabel
+    Friend WithEvents ExLabel52 As CommonControl.ExLabel
+    Friend WithEvents ExLabel55 As CommonControl.ExLabel
+    Friend WithEvents ExLabel56 As CommonControl.ExLabel
+    Friend WithEvents pnl_PALET As CommonControl.ExPanel
+    Friend WithEvents ExRadioButton22 As CommonControl.ExRadioButton
+    Friend WithEvents ExRadioButton24 As CommonControl.ExRadioButton
+    Friend WithEvents ExRadioButton23 As CommonControl.ExRadioButton
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents ExLabel67 As CommonControl.ExLabel
+    Friend WithEvents gbxKotei As CommonControl.ExGroupBox
+    Friend WithEvents dte_KOTEI1_BI As CommonControl.ExDate
+    Friend WithEvents btn_KOTEI1_CODE As CommonControl.ExSearchButton
+    Friend WithEvents txt_KOTEI1_COM As CommonControl.ExText
+    Friend WithEvents txt_KOTEI1_NAME As CommonControl.ExText
+    Friend WithEvents txt_KOTEI1_CODE As CommonControl.ExText
+    Friend WithEvents ExLabel77 As CommonControl.ExLabel
+    Friend WithEvents ExLabel78 As CommonControl.ExLabel
+    Friend WithEvents btn_NOHIN_BASYO As CommonControl.ExSearchButton
+    Friend WithEvents txt_NOHIN_BASYO_NAME As CommonControl.ExText
+    Friend WithEvents txt_NOHIN_BASYO As CommonControl.ExText
+    Friend WithEvents dte_NOHIN_BI As CommonControl.ExDate
+    Friend WithEvents txt_NOHIN_COM As CommonControl.ExText
+    Friend WithEvents dte_KOTEI6_BI As CommonControl.ExDate
+    Friend WithEvents btn_KOTEI6_CODE As CommonControl.ExSearchButton
+    Friend WithEvents txt_KOTEI6_COM As CommonControl.ExText
+    Friend WithEvents txt_KOTEI6_NAME As CommonControl.ExText
+    Friend WithEvents txt_KOTEI6_CODE As CommonControl.ExText
+    Friend WithEvents dte_KOTEI5_BI As CommonControl.ExDate
+    Friend WithEvents btn_KOTEI5_CODE As CommonControl.ExSearchButton
+    Friend WithEvents txt_KOTEI5_COM As CommonControl.ExText
+    Friend WithEvents txt_KOTEI5_NAME As CommonControl.ExText
+    Friend WithEvents txt_KOTEI5_CODE As CommonControl.ExText
+    Friend WithEvents dte_KOTEI4_BI As CommonControl.ExDate
+    Friend WithEvents btn_KOTEI4_CODE As CommonControl.ExSearchButton
+    Friend WithEvents txt_KOTEI4_COM As CommonControl.ExText
+    Friend WithEvents txt_KOTEI4_NAME As CommonControl.ExText
+    Friend WithEvents txt_KOTEI4_CODE As CommonControl.ExText
+End Class

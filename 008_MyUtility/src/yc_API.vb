@@ -1,0 +1,118 @@
+Imports System.Runtime.InteropServices
+
+Module yc_API
+
+#Region "程式定義 : unmanaged code"
+
+    '##########################################################
+    '## 禁止表單可被關閉 (只有"結束"按鈕可被使用)
+    '##########################################################
+
+    ' --- 定義可用的 unmanaged code ---
+    Public Declare Function GetSystemMenu Lib "user32.DLL" (ByVal hwnd As IntPtr, _
+            ByVal bRevert As Boolean) As IntPtr
+
+    ''' <summary>
+    ''' RemoveMenu detaches the item without destroying any submenu. GetSystemMenu with bRevert
+    ''' False returns the window's menu copy to edit; True restores the default menu.
+    ''' </summary>
+    Public Declare Function RemoveMenu Lib "user32.DLL" (ByVal hMenu As IntPtr, _
+            ByVal nPosition As UInteger, _
+            ByVal wFlags As UInteger) As Long
+
+    Public Declare Function AppendMenu Lib "user32.DLL" (ByVal hMenu As IntPtr, _
+            ByVal nPosition As UInteger, _
+            ByVal wFlags As UInteger) As Long
+
+    ''' <summary>
+    ''' Call after changing a window's menu so the change is redrawn.
+    ''' </summary>
+    Public Declare Function DrawMenuBar Lib "user32.DLL" (ByVal hWnd As IntPtr) As Boolean
+
+    Public Declare Function GetMenuItemCount Lib "user32.DLL" (ByVal hMenu As IntPtr) As Integer
+
+    Public Declare Function GetSubMenu Lib "user32.DLL" (ByVal hMenu As Integer, _
+                ByVal nPos As Integer)
+
+    Public Declare Function DeleteMenu Lib "user32.DLL" (ByVal hMenu As Long, _
+        ByVal nPosition As Long, _
+        ByVal wFlags As Long) As Long
+
+    Public Declare Function InsertMenu Lib "user32.DLL" (ByVal hMenu As Long, _
+                                            ByVal nPosition As Long, _
+                                            ByVal wFlags As Long, _
+                                            ByVal wIDNewItem As Long, _
+                                            ByVal lpNewItem As String) As Long
+
+    Public Declare Function GetKeyboardState Lib "user32.DLL" Alias "InsertMenu" (ByVal pbKeyState As Byte) As Long
+
+    ''' <summary>
+    ''' With MF_BYCOMMAND (zero) nPosition is a command id; with MF_BYPOSITION it is a zero-based
+    ''' index.
+    ''' </summary>
+    Public Const MF_BYCOMMAND As UInteger = &H0
+    Public Const MF_BYPOSITION As Integer = &H400
+    ''' <summary>
+    ''' SC_CLOSE is the system-menu Close command; removing it by command id greys out the title-bar
+    ''' close button.
+    ''' </summary>
+    Public Const SC_CLOSE As UInteger = &HF060
+    Public Const MF_REMOVE As Integer = &H1000
+
+
+    '##########################################################
+    '## Windows 檔案 INI 讀寫
+    '##########################################################
+
+    <DllImport("KERNEL32.DLL", EntryPoint:="GetPrivateProfileString", CharSet:=CharSet.Auto)> _
+    Public Function GetPrivateProfileString(ByVal lpAppName As String, _
+    ByVal lpKeyName As String, _
+    ByVal lpDefault As String, _
+    ByVal lpReturnedString As String, _
+    ByVal nSize As Integer, _
+    ByVal iniFilename As String) As Integer
+    End Function
+
+    ''' <summary>
+    ''' A Nothing key deletes the whole section; a Nothing value deletes the key.
+    ''' </summary>
+    <DllImport("KERNEL32.DLL", EntryPoint:="WritePrivateProfileString", CharSet:=CharSet.Auto)> _
+    Public Function WritePrivateProfileString(ByVal lpApplicationName As String, _
+     ByVal lpKeyName As String, _
+     ByVal lpString As String, _
+     ByVal lpFileName As String) As Int32
+    End Function
+
+    ''' <summary>
+    ''' Returns nDefault when the key is absent.
+    ''' </summary>
+    <DllImport("KERNEL32.DLL", EntryPoint:="GetPrivateProfileInt", CharSet:=CharSet.Auto)> _
+    Public Function GetPrivateProfileInt(ByVal lpApplicationName As String, _
+     ByVal lpKeyName As String, _
+     ByVal nDefault As Int32, _
+     ByVal lpFileName As String) As Int32
+    End Function
+
+    '##########################################################
+    '## 輸入法設為半形英數
+    '##########################################################
+
+    Public Const WM_IME_COMPOSITION = &H10F
+    Public Const GCS_RESULTREADSTR = &H200
+    Public Const GCS_RESULTSTR = &H800
+
+    Public Const WM_KEYUP = &H101
+    Public Const WM_CHAR = &H102
+    ''' <summary>
+    ''' Window-procedure index for GetWindowLong and SetWindowLong when subclassing a window.
+    ''' </summary>
+    Public Const GWL_WNDPROC = -4
+    Public Const g_cnsConvMode As Long = 24
+
+    Public g_lngSubHwnd As Long
+    Public g_lngPrevWndFunc As Integer
+    Public g_blnPoneticSW As Boolean
+    Public g_blnDupSW As Boolean
+#End Region
+
+End Module

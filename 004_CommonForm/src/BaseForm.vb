@@ -102,13 +102,13 @@ Public Class BaseForm
         End Set
     End Property
 
-    Private _colorInfo As ColorInfo
+    Private _colorInfo As MyInfo.ColorInfo
     <Browsable(False)> _
-    Public Property ColorInfo() As ColorInfo
+    Public Property ColorInfo() As MyInfo.ColorInfo
         Get
             Return _colorInfo
         End Get
-        Set(ByVal value As ColorInfo)
+        Set(ByVal value As MyInfo.ColorInfo)
             _colorInfo = value
         End Set
     End Property

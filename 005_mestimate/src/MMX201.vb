@@ -254,7 +254,7 @@ Public Class MMX201
             If Not IsDeletable() Then
                 Return False
             End If
-            If Not MessageManager.ComfirmeMsg(MessageManager.MsgType.DeleteComplete) = Windows.Forms.DialogResult.Yes Then
+            If Not MessageManager.ComfirmeMsg(MessageManager.MsgType.Delete) = Windows.Forms.DialogResult.Yes Then
                 Return False
             End If
             Return ProcessDelete()
@@ -304,7 +304,7 @@ Public Class MMX201
     Protected Overrides Function CancelClick() As Boolean
         Try
             ' Button2 makes No the default, so pressing Enter does not clear the list.
-            If MessageManager.ComfirmeMsg(MessageManager.MsgType.CancelComplete, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+            If MessageManager.ComfirmeMsg(MessageManager.MsgType.Cancel, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Return ProcessCancel()
             End If
             ' Focusを移動する
@@ -330,7 +330,7 @@ Public Class MMX201
     '-------------------------------------------------------------------------------
     Protected Overrides Function CloseClick() As Boolean
         Try
-            If Not MessageManager.ComfirmeMsg(MessageManager.MsgType.CloseWindow) = Windows.Forms.DialogResult.Yes Then
+            If Not MessageManager.ComfirmeMsg(MessageManager.MsgType.Close) = Windows.Forms.DialogResult.Yes Then
                 Return False
             End If
             Return ProcessClose()

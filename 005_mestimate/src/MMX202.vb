@@ -1086,7 +1086,7 @@ Public Class MMX202
         Next
 
         '' コマンド実行
-        If cmd.Execute = MySqlDB.SqlDB.SqlStatus.RecordLock Then
+        If cmd.Execute = MySqlDB.SqlDB.SqlStatus.Lock Then
             Call MessageManager.LockMsg()
             Return False
         End If

@@ -211,7 +211,7 @@ Partial Public Class MMX203
                 Return False
             End If
 
-            If MessageManager.ComfirmeMsg(MessageManager.MsgType.SaveCheck) = Windows.Forms.DialogResult.Yes Then
+            If MessageManager.ComfirmeMsg(MessageManager.MsgType.Save) = Windows.Forms.DialogResult.Yes Then
 
                 Return Me.ProcessSave()
             Else
@@ -296,7 +296,7 @@ Partial Public Class MMX203
 #Region "Closeクリック"
     Protected Overrides Function CloseClick() As Boolean
         Try
-            If MessageManager.ComfirmeMsg(MessageManager.MsgType.Exit) = Windows.Forms.DialogResult.Yes Then
+            If MessageManager.ComfirmeMsg(MessageManager.MsgType.Close) = Windows.Forms.DialogResult.Yes Then
                 Return Me.ProcessClose()
             Else
                 Return False
@@ -684,7 +684,7 @@ Partial Public Class MMX203
             End If
         Next
 
-        If tran.Execute = SqlDB.SqlStatus.ExclusionCtrlErr Then
+        If tran.Execute = SqlDB.SqlStatus.Lock Then
             MessageManager.LockMsg()
             Return False
         End If

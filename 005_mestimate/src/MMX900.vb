@@ -267,7 +267,7 @@ Public Class MMX900
                 Return False
             End If
 
-            If MessageManager.ComfirmeMsg(MessageManager.MsgType.Entry) = MsgBoxResult.Yes Then
+            If MessageManager.ComfirmeMsg(MessageManager.MsgType.Save) = MsgBoxResult.Yes Then
                 ' The form closes after saving whatever ProcessSave returns, so the lock-timeout
                 ' result does not keep it open.
                 ProcessSave()
@@ -623,7 +623,7 @@ Public Class MMX900
         Next
 
         ''更新クエリー発行
-        If cmd.Execute() = SqlDB.SqlStatus.DB_LOCK Then
+        If cmd.Execute() = SqlDB.SqlStatus.Lock Then
             'ロックタイムアウト
             MessageManager.LockMsg()
             Return False

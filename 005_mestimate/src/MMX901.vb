@@ -193,7 +193,7 @@ Public Class MMX901
     ''' </summary>
     Protected Overrides Function CloseClick() As Boolean
         Try
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.CloseForm) = Windows.Forms.DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Close) = Windows.Forms.DialogResult.Yes Then
                 Return ProcessClose()
             Else
                 Return False
@@ -476,7 +476,7 @@ Public Class MMX901
 
         ' On a lock the method returns False without the success message. SaveClick still calls
         ' ProcessCancel afterwards, so the grid is reloaded either way.
-        If cmd.Execute = SqlDB.SqlStatus.LOCK Then
+        If cmd.Execute = SqlDB.SqlStatus.Lock Then
             MyMessage.MessageManager.LockMsg()
             Return False
         End If

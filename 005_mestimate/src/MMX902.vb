@@ -317,7 +317,7 @@ Public Class MMX902
         Try
             If Not IsSavable() Then Return False
 
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.SaveData) = System.Windows.Forms.DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Save) = System.Windows.Forms.DialogResult.Yes Then
                 Me.Cursor = Cursors.WaitCursor
                 ProcessSave()
                 If Not String.IsNullOrEmpty(Me.CODE) Then  '加工登録画面から呼び出された場合
@@ -357,7 +357,7 @@ Public Class MMX902
         Try
             If Not IsDeletable() Then Return False
 
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.DeleteData) = System.Windows.Forms.DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Delete) = System.Windows.Forms.DialogResult.Yes Then
                 Return ProcessDelete()
             Else
                 Return False
@@ -438,7 +438,7 @@ Public Class MMX902
     Protected Overrides Function CancelClick() As Boolean
         Try
 
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.CancelProcess, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Cancel, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes Then
                 Return ProcessCancel()
             Else
                 txt_NAME.Focus()
@@ -466,7 +466,7 @@ Public Class MMX902
     ''' <remarks></remarks>
     Protected Overrides Function CloseClick() As Boolean
         Try
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.CloseForm) = System.Windows.Forms.DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Close) = System.Windows.Forms.DialogResult.Yes Then
                 _bIsChanged = False
                 Return ProcessClose()
             Else
@@ -815,7 +815,7 @@ Public Class MMX902
             End If
         Next
 
-        If cmd.Execute = SqlDB.SqlStatus.LockError Then
+        If cmd.Execute = SqlDB.SqlStatus.Lock Then
             MyMessage.MessageManager.LockMsg()
             Return False
         End If
@@ -875,7 +875,7 @@ Public Class MMX902
             cmd.AddQuery(sql.ToString)
         End If
 
-        If cmd.Execute = SqlDB.SqlStatus.LockError Then
+        If cmd.Execute = SqlDB.SqlStatus.Lock Then
             MyMessage.MessageManager.LockMsg()
             Return False
         End If

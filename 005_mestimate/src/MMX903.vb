@@ -347,7 +347,7 @@ Public Class MMX903
     Protected Overrides Function CancelClick() As Boolean
         Try
             ' The default button is No, so pressing Enter does not discard edits.
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.CancelConfirmation, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Cancel, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Return ProcessCancel()
             Else
                 Return False
@@ -369,7 +369,7 @@ Public Class MMX903
     ''' <remarks></remarks>
     Protected Overrides Function CloseClick() As Boolean
         Try
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.CloseConfirmation) = Windows.Forms.DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Close) = Windows.Forms.DialogResult.Yes Then
                 Return ProcessClose()
             Else
                 Return False
@@ -663,7 +663,7 @@ Public Class MMX903
 
         ' On a lock error the message is shown and False is returned, skipping the completion
         ' message.
-        If sqlCmn.Execute = MySQLDB.SqlDB.SqlStatus.LOCK_ERROR Then
+        If sqlCmn.Execute = MySQLDB.SqlDB.SqlStatus.Lock Then
             MyMessage.MessageManager.LockMsg()
             Return False
         End If

@@ -194,7 +194,7 @@ Public Class MMX990
                 Return False
             End If
 
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.SaveTargetDate) = Windows.Forms.DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Save) = Windows.Forms.DialogResult.Yes Then
                 'Save処理
                 Return ProcessSave()
             Else
@@ -222,7 +222,7 @@ Public Class MMX990
                 Return False
             End If
 
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.DeleteTargetDate) = Windows.Forms.DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Delete) = Windows.Forms.DialogResult.Yes Then
                 'Delete処理
                 Return ProcessDelete()
             Else
@@ -284,7 +284,7 @@ Public Class MMX990
         Try
 
             ' Button2 makes No the default, so pressing Enter does not discard the shown list.
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.CancelTable, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Cancel, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 'Cancel処理
                 Return ProcessCancel()
 
@@ -309,7 +309,7 @@ Public Class MMX990
 
         Try
 
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.CloseFolm) = Windows.Forms.DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Close) = Windows.Forms.DialogResult.Yes Then
                 'Close処理
                 Return ProcessClose()
             Else

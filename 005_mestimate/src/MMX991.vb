@@ -246,7 +246,7 @@ Public Class MMX991
             '更新可能チェック
             If Me.IsSavable = False Then Return False
             '更新確認
-            If MessageManager.ComfirmeMsg(MessageManager.MsgType.保存) = Windows.Forms.DialogResult.Yes Then
+            If MessageManager.ComfirmeMsg(MessageManager.MsgType.Save) = Windows.Forms.DialogResult.Yes Then
                 '保存処理
                 Me.ProcessSave()
                 '検索画面に戻る
@@ -277,7 +277,7 @@ Public Class MMX991
             '削除可能チェック
             If Me.IsDeletable = False Then Return False
             '削除確認
-            If MessageManager.ComfirmeMsg(MessageManager.MsgType.削除) = Windows.Forms.DialogResult.Yes Then
+            If MessageManager.ComfirmeMsg(MessageManager.MsgType.Delete) = Windows.Forms.DialogResult.Yes Then
                 '削除処理
                 Return Me.ProcessDelete()
 
@@ -327,7 +327,7 @@ Public Class MMX991
 
         Try
             '取消確認
-            If MessageManager.ComfirmeMsg(MessageManager.MsgType.キャンセル, Windows.Forms.MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+            If MessageManager.ComfirmeMsg(MessageManager.MsgType.Cancel, Windows.Forms.MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 '取消処理
                 Return Me.ProcessCancel()
 
@@ -353,7 +353,7 @@ Public Class MMX991
 
         Try
             '閉じるの確認
-            If MessageManager.ComfirmeMsg(MessageManager.MsgType.中止) = Windows.Forms.DialogResult.Yes Then
+            If MessageManager.ComfirmeMsg(MessageManager.MsgType.Close) = Windows.Forms.DialogResult.Yes Then
                 '閉じる処理
                 Return Me.ProcessClose()
 
@@ -618,9 +618,9 @@ Public Class MMX991
 
         Dim st As SqlDB.SqlStatus = sender.Execute
 
-        ' Only a Locked status is treated as failure. Any other status shows the success message
+        ' Only a Lock status is treated as failure. Any other status shows the success message
         ' and returns True.
-        If st = SqlDB.SqlStatus.Locked Then
+        If st = SqlDB.SqlStatus.Lock Then
             '排他処理
             MessageManager.LockMsg()
 

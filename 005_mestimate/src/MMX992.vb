@@ -287,7 +287,7 @@ Public Class MMX992
             If Not IsSavable() Then
                 Return False
             End If
-            If MessageManager.ComfirmeMsg(MessageManager.MsgType.RegistData) = Windows.Forms.DialogResult.Yes Then
+            If MessageManager.ComfirmeMsg(MessageManager.MsgType.Save) = Windows.Forms.DialogResult.Yes Then
                 Return Me.ProcessSave()
             Else
                 Return False
@@ -307,7 +307,7 @@ Public Class MMX992
             If Not IsDeletable() Then
                 Return False
             End If
-            If MessageManager.ComfirmeMsg(MessageManager.MsgType.DeleteData) = Windows.Forms.DialogResult.Yes Then
+            If MessageManager.ComfirmeMsg(MessageManager.MsgType.Delete) = Windows.Forms.DialogResult.Yes Then
                 Return Me.ProcessDelete()
             Else
                 Return False
@@ -348,7 +348,7 @@ Public Class MMX992
     ''' <remarks></remarks>
     Protected Overrides Function CancelClick() As Boolean
         Try
-            If MessageManager.ComfirmeMsg(MessageManager.MsgType.CancelProcess, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+            If MessageManager.ComfirmeMsg(MessageManager.MsgType.Cancel, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Return Me.ProcessCancel()
             Else
                 If Me.cmb_KubunID.Enabled = True Then
@@ -370,7 +370,7 @@ Public Class MMX992
     ''' <remarks></remarks>
     Protected Overrides Function CloseClick() As Boolean
         Try
-            If MessageManager.ComfirmeMsg(MessageManager.MsgType.CloseForm) = Windows.Forms.DialogResult.Yes Then
+            If MessageManager.ComfirmeMsg(MessageManager.MsgType.Close) = Windows.Forms.DialogResult.Yes Then
                 Return Me.ProcessClose()
             Else
                 Return False

@@ -297,7 +297,7 @@ Public Partial Class MMX993
                 Return False
             End If
             ' Confirm save.
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.SAVE) = DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Save) = DialogResult.Yes Then
                 ' Save
                 Call Me.ProcessSave()
             Else
@@ -327,7 +327,7 @@ Public Partial Class MMX993
                 Return False
             End If
             ' Confirm delete.
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.DELETE) = DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Delete) = DialogResult.Yes Then
                 Return Me.ProcessDelete()
             Else
                 Return False
@@ -364,7 +364,7 @@ Public Partial Class MMX993
         Try
 
             ' Confirm cancel.
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.CANCEL, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Cancel, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 'キャンセル
                 Return ProcessCancel()
             Else
@@ -392,7 +392,7 @@ Public Partial Class MMX993
         Try
 
             ' Confirm close.
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.CLOSE) = DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Close) = DialogResult.Yes Then
                 ' Close
                 Return ProcessClose()
             Else
@@ -717,7 +717,7 @@ Public Partial Class MMX993
         End With
         ' A lock error shows the lock message and returns False, and the saved message is not
         ' shown.
-        If sqlDB.Execute() = MySqlDB.SqlDB.SqlStatus.LOCK_ERROR Then
+        If sqlDB.Execute() = MySqlDB.SqlDB.SqlStatus.Lock Then
             MyMessage.MessageManager.LockMsg()
             Return False
         End If

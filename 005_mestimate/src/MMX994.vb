@@ -371,7 +371,7 @@ Partial Public Class MMX994
                 Return False
             End If
 
-            If ComfirmeMsg(MsgType.SaveData) = DialogResult.Yes Then
+            If ComfirmeMsg(MsgType.Save) = DialogResult.Yes Then
                 Call ProcessSave()
 
             Else
@@ -397,7 +397,7 @@ Partial Public Class MMX994
                 Return False
             End If
 
-            If ComfirmeMsg(MsgType.DeleteData) = Windows.Forms.DialogResult.Yes Then
+            If ComfirmeMsg(MsgType.Delete) = Windows.Forms.DialogResult.Yes Then
                 Return ProcessDelete()
 
             Else
@@ -433,7 +433,7 @@ Partial Public Class MMX994
     Protected Overrides Function CancelClick() As Boolean
         Try
 
-            If ComfirmeMsg(MsgType.CancelWindow, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+            If ComfirmeMsg(MsgType.Cancel, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Return ProcessCancel()
 
             Else
@@ -455,7 +455,7 @@ Partial Public Class MMX994
     Protected Overrides Function CloseClick() As Boolean
         Try
 
-            If ComfirmeMsg(MsgType.CloseForm) = Windows.Forms.DialogResult.Yes Then
+            If ComfirmeMsg(MsgType.Close) = Windows.Forms.DialogResult.Yes Then
                 Return ProcessClose()
 
             Else

@@ -267,7 +267,7 @@ Public Class frmSearchHistoryReportMitsumoriID
     Protected Overrides Function CloseClick() As Boolean
         Try
             '終了処理を呼ぶ前に終了確認メッセージを出力して判断する場合
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.End) = System.Windows.Forms.DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Close) = System.Windows.Forms.DialogResult.Yes Then
                 Return Me.ProcessClose()
             Else
                 Return False

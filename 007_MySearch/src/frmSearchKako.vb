@@ -255,7 +255,7 @@ Public Class frmSearchKako
         Try
             Dim ret As DialogResult
             ' Any answer but Yes keeps the form open.
-            ret = MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.F12終了)
+            ret = MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Close)
             If ret = Windows.Forms.DialogResult.Yes Then
                 If Not ProcessClose() Then
                     Return False

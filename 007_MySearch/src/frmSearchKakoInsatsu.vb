@@ -234,7 +234,7 @@ Public Class frmSearchKakoInsatsu
     Protected Overrides Function CloseClick() As Boolean
         Try
             '終了しますか？
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.EndQ) = Windows.Forms.DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Close) = Windows.Forms.DialogResult.Yes Then
                 If Not ProcessClose() Then
                     Exit Function
                 End If

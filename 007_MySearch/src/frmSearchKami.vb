@@ -180,7 +180,7 @@ Public Class frmSearchKami
         Try
 
             ''終了処理
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.CancelOK) = System.Windows.Forms.DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Close) = System.Windows.Forms.DialogResult.Yes Then
                 If Me.ProcessClose() = True Then
                     Return True
                 Else

@@ -183,7 +183,7 @@ Public Class frmSearchMeisyo
         Try
 
             ' Closing needs a Yes answer. No returns False and the dialog stays open.
-            If ComfirmeMsg(msgBtn_YesNo) = DialogResult.Yes Then
+            If ComfirmeMsg(MsgType.Close) = DialogResult.Yes Then
 
                 Return ProcessClose()
 

@@ -273,7 +273,7 @@ Public Class frmSearchMitsumoriID
     Protected Overrides Function CloseClick() As Boolean
         Try
             ' Answering No keeps the form open.
-            If ComfirmeMsg(MsgType.EXIT) = Windows.Forms.DialogResult.Yes Then
+            If ComfirmeMsg(MsgType.Close) = Windows.Forms.DialogResult.Yes Then
                 Return ProcessClose
             Else
                 Return False

@@ -235,7 +235,7 @@ Public Class frmSearchMitsumoriKanriNo
     ''' <remarks></remarks>
     Protected Overrides Function CloseClick() As Boolean
         Try
-            If MessageManager.ComfirmeMsg(MessageManager.MsgType.Closeします) = Windows.Forms.DialogResult.Yes Then
+            If MessageManager.ComfirmeMsg(MessageManager.MsgType.Close) = Windows.Forms.DialogResult.Yes Then
                 Return ProcessClose()
             Else
                 Return False

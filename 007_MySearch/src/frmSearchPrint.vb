@@ -310,7 +310,7 @@ Public Class frmSearchPrint
         Try
 
             ' 確認メッセージを表示する
-            If MessageManager.ComfirmeMsg(MessageManager.MsgType.CloseClick) = DialogResult.Yes Then
+            If MessageManager.ComfirmeMsg(MessageManager.MsgType.Close) = DialogResult.Yes Then
 
                 Return ProcessClose()
 

@@ -220,7 +220,7 @@ Public Class frmSearchSyain
     Protected Overrides Function CloseClick() As Boolean
         '終了確認ダイアログ
         Try
-            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Comfirme) = Windows.Forms.DialogResult.Yes Then
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Close) = Windows.Forms.DialogResult.Yes Then
                 Return ProcessClose()
             End If
 

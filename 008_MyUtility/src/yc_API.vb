@@ -64,23 +64,73 @@ Module yc_API
     '## Windows 檔案 INI 讀寫
     '##########################################################
 
-    <DllImport("KERNEL32.DLL", EntryPoint:="GetPrivateProfileString", CharSet:=CharSet.Auto)> _
+    ' The Windows profile API (KERNEL32) can't be had under Mono: these two read and write the
+    ' ini file themselves, in Shift_JIS like the Windows API, with the same arguments.
     Public Function GetPrivateProfileString(ByVal lpAppName As String, _
     ByVal lpKeyName As String, _
     ByVal lpDefault As String, _
-    ByVal lpReturnedString As String, _
+    ByRef lpReturnedString As String, _
     ByVal nSize As Integer, _
     ByVal iniFilename As String) As Integer
+        Dim lines As List(Of String) = ReadProfile(iniFilename)
+        Dim index As Integer = FindProfileKey(lines, lpAppName, lpKeyName)
+        Dim value As String = lpDefault
+        If index >= 0 Then value = lines(index).Substring(lines(index).IndexOf("="c) + 1).Trim
+        If value.Length > nSize - 1 Then value = value.Substring(0, nSize - 1)
+        lpReturnedString = value & vbNullChar
+        Return value.Length
     End Function
 
     ''' <summary>
     ''' A Nothing key deletes the whole section; a Nothing value deletes the key.
     ''' </summary>
-    <DllImport("KERNEL32.DLL", EntryPoint:="WritePrivateProfileString", CharSet:=CharSet.Auto)> _
     Public Function WritePrivateProfileString(ByVal lpApplicationName As String, _
      ByVal lpKeyName As String, _
      ByVal lpString As String, _
      ByVal lpFileName As String) As Int32
+        Dim lines As List(Of String) = ReadProfile(lpFileName)
+        Dim section As Integer = lines.FindIndex(Function(l) String.Equals(l.Trim, "[" & lpApplicationName & "]", StringComparison.OrdinalIgnoreCase))
+        Dim index As Integer = FindProfileKey(lines, lpApplicationName, lpKeyName)
+        If section < 0 Then
+            If lpKeyName Is Nothing OrElse lpString Is Nothing Then Return 1
+            lines.Add("[" & lpApplicationName & "]")
+            section = lines.Count - 1
+        End If
+        Dim sectionEnd As Integer = lines.FindIndex(section + 1, Function(l) l.Trim.StartsWith("["))
+        If sectionEnd < 0 Then sectionEnd = lines.Count
+        If lpKeyName Is Nothing Then
+            lines.RemoveRange(section, sectionEnd - section)
+        ElseIf lpString Is Nothing Then
+            If index >= 0 Then lines.RemoveAt(index)
+        ElseIf index >= 0 Then
+            lines(index) = lpKeyName & "=" & lpString
+        Else
+            lines.Insert(sectionEnd, lpKeyName & "=" & lpString)
+        End If
+        IO.File.WriteAllLines(lpFileName, lines, Text.Encoding.GetEncoding(932))
+        Return 1
+    End Function
+
+    Private Function ReadProfile(ByVal fileName As String) As List(Of String)
+        If Not IO.File.Exists(fileName) Then Return New List(Of String)
+        Return New List(Of String)(IO.File.ReadAllLines(fileName, Text.Encoding.GetEncoding(932)))
+    End Function
+
+    ''' <summary>
+    ''' The line index of the key in the section, or -1.
+    ''' </summary>
+    Private Function FindProfileKey(ByVal lines As List(Of String), ByVal section As String, ByVal key As String) As Integer
+        Dim inSection As Boolean = False
+        For i As Integer = 0 To lines.Count - 1
+            Dim line As String = lines(i).Trim
+            If line.StartsWith("[") Then
+                inSection = String.Equals(line, "[" & section & "]", StringComparison.OrdinalIgnoreCase)
+            ElseIf inSection AndAlso key IsNot Nothing AndAlso line.Contains("=") AndAlso _
+                String.Equals(line.Substring(0, line.IndexOf("="c)).Trim, key, StringComparison.OrdinalIgnoreCase) Then
+                Return i
+            End If
+        Next
+        Return -1
     End Function
 
     ''' <summary>

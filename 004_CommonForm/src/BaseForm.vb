@@ -206,6 +206,33 @@ Public Class BaseForm
     End Sub
 
     ''' <summary>
+    ''' SetFocus で記録したコントロールにフォーカスを移す
+    ''' </summary>
+    Protected Sub ExcuteFocus()
+        If _focusControl Is Nothing OrElse Not _focusControl.Enabled Then Return
+        ' Before the form is shown Focus does nothing: the active control takes the focus then.
+        Me.ActiveControl = _focusControl
+        _focusControl.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' 共通色 (ColorInfo) を使う IExColor のコントロールに通常色とフォーカス色を設定する。
+    ''' ラベルはラベル色、その他は入力色。子コントロールもたどる。
+    ''' </summary>
+    Private Sub SetControlColor(ByVal controls As Control.ControlCollection)
+        If _colorInfo Is Nothing Then Return
+        For Each control As Control In controls
+            If TypeOf (control) Is IExColor AndAlso CType(control, IExColor).AutoColor Then
+                With CType(control, IExColor)
+                    .DefaultColor = If(TypeOf (control) Is ExLabel, _colorInfo.LabelDefaultColor, _colorInfo.InputDefaultColor)
+                    .FocusColor = _colorInfo.InputFocusColor
+                End With
+            End If
+            SetControlColor(control.Controls)
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Unlike SetFocus, this focuses at once. It turns the field pink only when it implements
     ''' IExColor with AutoColor on.
     ''' </summary>

@@ -24,7 +24,7 @@ Partial Public Class MMX104
 
         ' Only a new job gets a key row. In edit mode the row is assumed to exist already, and the
         ' UPDATE below changes nothing if it does not.
-        If EditMode = BaseForm.EditModeType.ADD Then
+        If EditMode = BaseForm.EditModeType.NewDataAppend Then
 
             ' The builder is reused for every statement, so each block resets Length to 0 before
             ' appending.

@@ -76,8 +76,8 @@ Public Class MMX104Nohinsaki
             MyMessage.MessageManager.ExceptionMsg(ex)
         End Try
 
-        CommonControl.Format.SetTextFormat(txt_NOHIN_BASYO_NAME, 80, CommonControl.Format.TextType.Text, False)
-        CommonControl.Format.SetTextFormat(txt_NOHIN_BASYO_ADR, 80, CommonControl.Format.TextType.Text, False)
+        CommonControl.Format.SetTextFormat(txt_NOHIN_BASYO_NAME, 80, CommonControl.Format.TextType.HanZenAll, False)
+        CommonControl.Format.SetTextFormat(txt_NOHIN_BASYO_ADR, 80, CommonControl.Format.TextType.HanZenAll, False)
         ' The designer leaves the name box multiline, so it is forced to a single line here.
         txt_NOHIN_BASYO_NAME.Multiline = False
         txt_NOHIN_BASYO_ADR.Multiline = False

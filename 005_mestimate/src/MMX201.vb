@@ -136,11 +136,11 @@ Public Class MMX201
     Protected Overrides Sub ChangeFuncKeyEnabled()
         ' In the search-condition state, only output, cancel and close are enabled; otherwise only
         ' search, cancel and close are.
-        If Me.FormDisplayStatus = DisplayStatus.SearchCondition Then
+        If Me.FormDisplayStatus = DisplayStatus.Display Then
             Me.FuncBackEnabled = False
             Me.FuncNextEnabled = False
             Me.FuncSaveEnabled = True
-            If Me.EditMode = EditModeType.Append Then
+            If Me.EditMode = EditModeType.NewDataAppend Then
                 Me.FuncDeleteEnabled = False
             Else
                 Me.FuncDeleteEnabled = False
@@ -196,7 +196,7 @@ Public Class MMX201
     '-------------------------------------------------------------------------------
     Protected Overrides Function BackPageClick() As Boolean
         Try
-            Return ProcessMovePage(PageMoveType.Back)
+            Return ProcessMovePage(PageMoveType.BackPage)
         Catch ex As Exception
             MessageManager.ExceptionMsg(ex)
         Finally
@@ -499,7 +499,7 @@ Public Class MMX201
             Return False
         End If
 
-        EditMode = EditModeType.Edit
+        EditMode = EditModeType.DataEdit
 
         ' Dropping the row count to zero first discards the previous result's cells, including the
         ' pink back colours set below, before the new rows are added.

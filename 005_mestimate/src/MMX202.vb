@@ -174,14 +174,14 @@ Public Class MMX202
     ''' <remarks></remarks>
     Protected Overrides Sub ChangeFuncKeyEnabled()
 
-        ' In the Ready state only Save, Cancel and Close work. Otherwise View is on and Save is
+        ' In the Display state only Save, Cancel and Close work. Otherwise View is on and Save is
         ' off. Delete is off in both branches whatever EditMode is.
-        If Me.FormDisplayStatus = DisplayStatus.Ready Then
+        If Me.FormDisplayStatus = DisplayStatus.Display Then
 
             Me.FuncBackEnabled = False
             Me.FuncNextEnabled = False
             Me.FuncSaveEnabled = True
-            If Me.EditMode = EditModeType.Add Then
+            If Me.EditMode = EditModeType.NewDataAppend Then
                 Me.FuncDeleteEnabled = False
             Else
                 Me.FuncDeleteEnabled = False
@@ -238,7 +238,7 @@ Public Class MMX202
 
         Try
 
-            Return Me.ProcessMovePage(Me.PageMove_Back)
+            Return Me.ProcessMovePage(PageMoveType.BackPage)
 
         Catch ex As Exception
             Call MessageManager.ExceptionMsg(ex)
@@ -260,7 +260,7 @@ Public Class MMX202
 
         Try
 
-            Return Me.ProcessMovePage(Me.PageMove_Next)
+            Return Me.ProcessMovePage(PageMoveType.NextPage)
 
         Catch ex As Exception
             Call MessageManager.ExceptionMsg(ex)
@@ -649,7 +649,7 @@ Public Class MMX202
 
         ' After a file is shown the screen is in update mode. View is disabled and Save enabled,
         ' so the listed rows are either saved or cleared before another file is shown.
-        Me.EditMode = EditModeType.Update
+        Me.EditMode = EditModeType.DataEdit
 
         FuncViewEnabled = False
         FuncSaveEnabled = True

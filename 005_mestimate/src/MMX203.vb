@@ -133,12 +133,12 @@ Partial Public Class MMX203
     ''' </summary>
     ''' <remarks></remarks>
     Protected Overrides Sub ChangeFuncKeyEnabled()
-        If Me.FormDisplayStatus = DisplayStatus.Initial Then
+        If Me.FormDisplayStatus = DisplayStatus.Display Then
             '初期状態の時はボタン初期値
             Me.FuncBackEnabled = False
             Me.FuncNextEnabled = False
             Me.FuncSaveEnabled = False
-            If MyBase.EditMode = EditModeType.New Then
+            If MyBase.EditMode = EditModeType.NewDataAppend Then
                 Me.FuncDeleteEnabled = True
             Else
                 Me.FuncDeleteEnabled = True
@@ -183,7 +183,7 @@ Partial Public Class MMX203
 #Region "「戻る」ボタンをクリックした時の処理(前のレコードへ移動)"
     Protected Overrides Function BackPageClick() As Boolean
         Try
-            Return Me.ProcessMovePage(PageMoveType.Back)
+            Return Me.ProcessMovePage(PageMoveType.BackPage)
         Catch ex As Exception
             MyMessage.MessageManager.ExceptionMsg(ex)
         Finally
@@ -195,7 +195,7 @@ Partial Public Class MMX203
 #Region "「進む」ボタンをクリックした時の処理(次のレコードへ移動)"
     Protected Overrides Function NextPageClick() As Boolean
         Try
-            Return Me.ProcessMovePage(PageMoveType.Next)
+            Return Me.ProcessMovePage(PageMoveType.NextPage)
         Catch ex As Exception
             MyMessage.MessageManager.ExceptionMsg(ex)
         Finally
@@ -484,7 +484,7 @@ Partial Public Class MMX203
         End If
 
 
-        Me.EditMode = EditModeType.Update
+        Me.EditMode = EditModeType.DataEdit
         ' Dropping to zero rows first discards the previous list's cells before the new rows are
         ' added.
         Me.spdSheet.RowCount = 0

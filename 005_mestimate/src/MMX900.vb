@@ -94,33 +94,33 @@ Public Class MMX900
         Dim col As Integer = 1
 
         ''会社名称
-        CommonControl.Format.SetTextFormat(txt_KAISYA_NAME, 40, CommonControl.Format.TextType.DEFAULT, False)
+        CommonControl.Format.SetTextFormat(txt_KAISYA_NAME, 40, CommonControl.Format.TextType.HanZenAll, False)
         ''会社名（カナ）
-        CommonControl.Format.SetTextFormat(txt_KAISYA_KANA, 40, CommonControl.Format.TextType.KANA, False)
+        CommonControl.Format.SetTextFormat(txt_KAISYA_KANA, 40, CommonControl.Format.TextType.HankakuKana, False)
         ''会社名（略）
-        CommonControl.Format.SetTextFormat(txt_KAISYA_RYAKU, 20, CommonControl.Format.TextType.DEFAULT, False)
+        CommonControl.Format.SetTextFormat(txt_KAISYA_RYAKU, 20, CommonControl.Format.TextType.HanZenAll, False)
         '郵便番号
         CommonControl.Format.SetTextFormat(txt_POST, 10, CommonControl.Format.TextType.POST, False)
         '住所①
-        CommonControl.Format.SetTextFormat(txt_ADR1, 40, CommonControl.Format.TextType.DEFAULT, False)
+        CommonControl.Format.SetTextFormat(txt_ADR1, 40, CommonControl.Format.TextType.HanZenAll, False)
         '住所②
-        CommonControl.Format.SetTextFormat(txt_ADR2, 40, CommonControl.Format.TextType.DEFAULT, False)
+        CommonControl.Format.SetTextFormat(txt_ADR2, 40, CommonControl.Format.TextType.HanZenAll, False)
         ''電話番号
         CommonControl.Format.SetTextFormat(txt_TEL, 15, CommonControl.Format.TextType.TEL, False)
         ''ＦＡＸ番号
         CommonControl.Format.SetTextFormat(txt_FAX, 15, CommonControl.Format.TextType.TEL, False)
         ''代表者名
-        CommonControl.Format.SetTextFormat(txt_DAIHYOSYA, 20, CommonControl.Format.TextType.DEFAULT, False)
+        CommonControl.Format.SetTextFormat(txt_DAIHYOSYA, 20, CommonControl.Format.TextType.HanZenAll, False)
         ''設立日
         CommonControl.Format.SetDateFormat(dte_SETSURITSU_BI, MySystem.Daykbn, False)
         ''年度開始月日
-        CommonControl.Format.SetTextFormat(txt_KISHU_BI, 4, CommonControl.Format.TextType.NUMBER_NO_ZERO, True)
+        CommonControl.Format.SetTextFormat(txt_KISHU_BI, 4, CommonControl.Format.TextType.HankakuSuchi, True)
         ''自社月締日
-        CommonControl.Format.SetTextFormat(txt_TUKI_SHIME, 2, CommonControl.Format.TextType.NUMBER_NO_ZERO, True)
+        CommonControl.Format.SetTextFormat(txt_TUKI_SHIME, 2, CommonControl.Format.TextType.HankakuSuchi, True)
         ''検索喚起件数
         CommonControl.Format.SetNumberFormat(num_FindCount, 99999, 0, 0)
         'PDF出力フォルダ
-        CommonControl.Format.SetTextFormat(txt_PdfDir, 100, CommonControl.Format.TextType.DEFAULT, False)
+        CommonControl.Format.SetTextFormat(txt_PdfDir, 100, CommonControl.Format.TextType.HanZenAll, False)
     End Sub
 
     ''' <summary>
@@ -156,11 +156,11 @@ Public Class MMX900
     Protected Overrides Sub ChangeFuncKeyEnabled()
         ' Both branches give the same result: only Save and Close are enabled, and Delete, Print
         ' and Cancel stay disabled even though SetFuncKeyProperty makes them visible.
-        If FormDisplayStatus = DisplayStatus.Selecting Then
+        If FormDisplayStatus = DisplayStatus.Display Then
             FuncBackEnabled = False
             FuncNextEnabled = False
             FuncSaveEnabled = True
-            If EditMode = EditModeType.Insert Then
+            If EditMode = EditModeType.NewDataAppend Then
                 FuncDeleteEnabled = False
             Else
                 FuncDeleteEnabled = False

@@ -100,7 +100,7 @@ Public Class MMX901
     ''' </summary>
     Protected Overrides Function BackPageClick() As Boolean
         Try
-            Return ProcessMovePage(PageMoveType.Back)
+            Return ProcessMovePage(PageMoveType.BackPage)
         Catch ex As Exception
             MyMessage.MessageManager.ExceptionMsg(ex)
         End Try
@@ -111,7 +111,7 @@ Public Class MMX901
     ''' </summary>
     Protected Overrides Function NextPageClick() As Boolean
         Try
-            Return ProcessMovePage(PageMoveType.Forward)
+            Return ProcessMovePage(PageMoveType.NextPage)
         Catch ex As Exception
             MyMessage.MessageManager.ExceptionMsg(ex)
         End Try
@@ -263,7 +263,7 @@ Public Class MMX901
     ''' </summary>
     Protected Overrides Sub ChangeFuncKeyEnabled()
         ' Only save, cancel and close are enabled, whatever the display status.
-        If Me.FormDisplayStatus = DisplayStatus.Empty Then
+        If Me.FormDisplayStatus = DisplayStatus.NotDisplay Then
             FuncBackEnabled = False
             FuncNextEnabled = False
             FuncSaveEnabled = True

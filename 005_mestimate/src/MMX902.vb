@@ -115,9 +115,9 @@ Public Class MMX902
 #Region "SetControlFormat コントロールの書式設定"
 
     Protected Overrides Sub SetControlFormat()
-        CommonControl.Format.SetTextFormat(txt_CODE, 5, CommonControl.Format.TextType.Numeric, True)
+        CommonControl.Format.SetTextFormat(txt_CODE, 5, CommonControl.Format.TextType.HankakuSuchi, True)
         txt_CODE.ContentAlignment = ContentAlignment.TopRight
-        CommonControl.Format.SetTextFormat(txt_NAME, 50, CommonControl.Format.TextType.All, False)
+        CommonControl.Format.SetTextFormat(txt_NAME, 50, CommonControl.Format.TextType.HanZenAll, False)
     End Sub
 #End Region ' SetControlFormat コントロールの書式設定
 
@@ -146,7 +146,7 @@ Public Class MMX902
             Me.FuncBackEnabled = True
             Me.FuncNextEnabled = True
             Me.FuncSaveEnabled = True
-            If EditMode = EditModeType.NEW Then
+            If EditMode = EditModeType.NewDataAppend Then
                 Me.FuncDeleteEnabled = False
             Else
                 Me.FuncDeleteEnabled = True
@@ -223,7 +223,7 @@ Public Class MMX902
 #Region "加工印刷コード検索ボタンクリック"
 
     Private Sub btnSearch_Kako_Click(sender As System.Object, e As System.EventArgs) Handles btnSearch_Kako.Click
-        Dim searchForm As New MySearch.SearchManager(MySearch.SearchManager.eSearchType.粗後_Kako)
+        Dim searchForm As New MySearch.SearchManager(MySearch.SearchManager.eSearchType.SearchKakoInsatsu)
         searchForm.ParamCategory = String.Empty
         searchForm.ParamIsMultiple = False
         searchForm.ParamCondition = String.Empty
@@ -270,7 +270,7 @@ Public Class MMX902
     Protected Overrides Function BackPageClick() As Boolean
         Try
 
-            Return ProcessMovePage(PageMoveType.BACK)
+            Return ProcessMovePage(PageMoveType.BackPage)
         Catch ex As Exception
             MyMessage.MessageManager.ExceptionMsg(ex)
 
@@ -292,7 +292,7 @@ Public Class MMX902
     ''' <remarks></remarks>
     Protected Overrides Function NextPageClick() As Boolean
         Try
-            Return ProcessMovePage(PageMoveType.NEXT)
+            Return ProcessMovePage(PageMoveType.NextPage)
         Catch ex As Exception
             MyMessage.MessageManager.ExceptionMsg(ex)
 
@@ -681,7 +681,7 @@ Public Class MMX902
         If _targetData.Rows.Count = 0 Then
             Me.lbl_EditMsg.Text = "新しい情報を登録します．．．"
             pnl_KAKOKBN.InValue = "0"
-            EditMode = EditModeType.NEW
+            EditMode = EditModeType.NewDataAppend
             Return True
         End If
 
@@ -692,7 +692,7 @@ Public Class MMX902
         Else
             SetControlValue(_targetData)
             Me.lbl_EditMsg.Text = "データを編集します．．．"
-            EditMode = EditModeType.EDIT
+            EditMode = EditModeType.DataEdit
         End If
 
         Return True
@@ -713,7 +713,7 @@ Public Class MMX902
         targetData = GetSHMFILEPageMove(move)
 
         If targetData.Rows.Count = 0 Then
-            If move = PageMoveType.BACK Then
+            If move = PageMoveType.BackPage Then
                 MyMessage.MessageManager.NoBackData()
             Else
                 MyMessage.MessageManager.NoNextData()
@@ -732,7 +732,7 @@ Public Class MMX902
             _targetData = targetData
             SetControlValue(_targetData)
             Me.lbl_EditMsg.Text = "データを編集します．．．"
-            Me.EditMode = EditModeType.EDIT
+            Me.EditMode = EditModeType.DataEdit
             SetFocus(txt_NAME)
             Return True
         End If
@@ -749,7 +749,7 @@ Public Class MMX902
         Dim cmd As SqlserCommand = SqlDB.GetCommand
         Dim sql As New StringBuilder
 
-        If EditMode = EditModeType.NEW Then
+        If EditMode = EditModeType.NewDataAppend Then
             sql.Length = 0
             sql.Append(" INSERT INTO M_KAKO (加工印刷コード)")
             sql.Append(" VALUES ('" + txt_CODE.OutValue + "')")
@@ -1027,18 +1027,18 @@ Public Class MMX902
             sql.Append("   削除区分 = " & 0)
         Else
             sql.Append(" SELECT")
-            If move = PageMoveType.BACK Then
+            If move = PageMoveType.BackPage Then
                 sql.Append("  MAX(加工印刷コード) As コード")
-            ElseIf move = PageMoveType.NEXT Then
+            ElseIf move = PageMoveType.NextPage Then
                 sql.Append("  MIN(加工印刷コード) As コード")
             End If
             sql.Append(" FROM")
             sql.Append("   M_KAKO")
             sql.Append(" WHERE")
             sql.Append("   削除区分 = " & 0)
-            If move = PageMoveType.BACK Then
+            If move = PageMoveType.BackPage Then
                 sql.Append(" AND 加工印刷コード < " + keyCODE.ToString)
-            ElseIf move = PageMoveType.NEXT Then
+            ElseIf move = PageMoveType.NextPage Then
                 sql.Append(" AND 加工印刷コード > " + keyCODE.ToString)
             End If
         End If

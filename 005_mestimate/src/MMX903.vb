@@ -105,7 +105,7 @@ Public Class MMX903
 
         ' Save, cancel and close are enabled in every display status. The other keys stay
         ' disabled.
-        If Me.FormDisplayStatus = BaseForm.DisplayStatus.Insert Then
+        If Me.FormDisplayStatus = BaseForm.DisplayStatus.Display Then
 
             Me.FuncBackEnabled = False
             Me.FuncNextEnabled = False
@@ -152,7 +152,7 @@ Public Class MMX903
         Dim intCol As Integer = e.Column
         Select Case intCol
             Case SpdCol.SAGYOKBNBTN
-                mysh = New MySearch.SearchManager(MySearch.SearchManager.eSearchType.M_MEISYO)
+                mysh = New MySearch.SearchManager(MySearch.SearchManager.eSearchType.SearchMeisyo)
                 ' Category 501 matches the prefix ProcessSave and LeaveCell put in front of the
                 ' work category code.
                 mysh.ParamCategory = 501L.ToString

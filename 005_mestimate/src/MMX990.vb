@@ -124,7 +124,7 @@ Public Class MMX990
 
         ' Both statuses leave only the close key enabled. Printer choices are saved from the row
         ' button, not the save key.
-        If Me.FormDisplayStatus = DisplayStatus.NORMAL Then        ' 通常時のFuncキー制御
+        If Me.FormDisplayStatus = DisplayStatus.NotDisplay Then        ' 通常時のFuncキー制御
             FuncBackEnabled = False              '前ﾍﾟｰｼﾞKey
             FuncNextEnabled = False              '次ﾍﾟｰｼﾞKey
             FuncSaveEnabled = False              '登録Key

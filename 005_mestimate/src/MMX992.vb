@@ -132,11 +132,11 @@ Public Class MMX992
     ''' <remarks></remarks>
     Protected Overrides Sub ChangeFuncKeyEnabled()
 
-        If Me.FormDisplayStatus = DisplayStatus.Input Then
+        If Me.FormDisplayStatus = DisplayStatus.Display Then
             Me.FuncBackEnabled = False                '項目戻し
             Me.FuncNextEnabled = False                '項目進み
             Me.FuncSaveEnabled = True                '登録
-            If Me.EditMode = EditModeType.Insert Then
+            If Me.EditMode = EditModeType.NewDataAppend Then
                 '追加モードの時
                 Me.FuncDeleteEnabled = False                '削除
             Else
@@ -257,7 +257,7 @@ Public Class MMX992
     ''' <remarks></remarks>
     Protected Overrides Function BackPageClick() As Boolean
         Try
-            Return Me.ProcessMovePage(PageMoveType.Back)
+            Return Me.ProcessMovePage(PageMoveType.BackPage)
         Catch ex As Exception
             MessageManager.ExceptionMsg(ex)
         End Try
@@ -270,7 +270,7 @@ Public Class MMX992
     ''' <remarks></remarks>
     Protected Overrides Function NextPageClick() As Boolean
         Try
-            Return Me.ProcessMovePage(PageMoveType.Forward)
+            Return Me.ProcessMovePage(PageMoveType.NextPage)
         Catch ex As Exception
             MessageManager.ExceptionMsg(ex)
         End Try
@@ -494,7 +494,7 @@ Public Class MMX992
     ''' <remarks></remarks>
     Protected Overrides Function ProcessDisplay() As Boolean
         'モードを設定
-        Me.EditMode = EditModeType.Update
+        Me.EditMode = EditModeType.DataEdit
 
         '名称マスタデータの取得
         Dim Param As New List(Of String)

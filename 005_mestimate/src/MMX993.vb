@@ -142,7 +142,7 @@ Public Partial Class MMX993
     Protected Overrides Sub ChangeFuncKeyEnabled()
 
         ' Both display states enable the same keys: only save, cancel and close.
-        If (FormDisplayStatus = DisplayStatus.DisplayStatusEdit) Then
+        If (FormDisplayStatus = DisplayStatus.Display) Then
 
             Me.FuncBackEnabled = False
             Me.FuncNextEnabled = False
@@ -249,7 +249,7 @@ Public Partial Class MMX993
 
         Try
             ' Back page
-            Return Me.ProcessMovePage(PageMoveType.BACK_PAGE)
+            Return Me.ProcessMovePage(PageMoveType.BackPage)
         Catch exp As Exception
             ' Exception
             Call MyMessage.MessageManager.ExceptionMsg(exp)
@@ -270,7 +270,7 @@ Public Partial Class MMX993
 
         Try
             ' Next page
-            Return Me.ProcessMovePage(PageMoveType.NEXT_PAGE)
+            Return Me.ProcessMovePage(PageMoveType.NextPage)
         Catch exp As Exception
             ' Exception
             Call MyMessage.MessageManager.ExceptionMsg(exp)

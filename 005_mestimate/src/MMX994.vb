@@ -175,7 +175,7 @@ Partial Public Class MMX994
     ''' ファンクションキーの制御
     ''' </summary>
     Protected Overrides Sub ChangeFuncKeyEnabled()
-        If FormDisplayStatus = DisplayStatus.Create Then
+        If FormDisplayStatus = DisplayStatus.Display Then
             FuncBackEnabled = False
             FuncNextEnabled = False
             FuncSaveEnabled = True
@@ -275,7 +275,7 @@ Partial Public Class MMX994
 
             Case SpdCol.MENU_BTN
 
-                frm = New SearchManager(eSearchType.Code)
+                frm = New SearchManager(eSearchType.SearchMeisyo)
                 frm.ParamCategory = 404.ToString
                 frm.ParamIsMultiple = False
                 frm.ParamCondition = String.Empty
@@ -333,7 +333,7 @@ Partial Public Class MMX994
     Protected Overrides Function BackPageClick() As Boolean
         Try
 
-            Return ProcessMovePage(PageMoveType.Back)
+            Return ProcessMovePage(PageMoveType.BackPage)
 
         Catch ex As Exception
             ExceptionMsg(ex)
@@ -350,7 +350,7 @@ Partial Public Class MMX994
 
         Try
 
-            Return ProcessMovePage(PageMoveType.Next)
+            Return ProcessMovePage(PageMoveType.NextPage)
 
         Catch ex As Exception
             ExceptionMsg(ex)

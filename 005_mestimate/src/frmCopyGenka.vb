@@ -102,12 +102,12 @@ Public Class frmCopyGenka
         Call Clear()
 
 
-        Format.SetTextFormat(txt_InputCode, 4, Format.TextType.Numeric, True)
+        Format.SetTextFormat(txt_InputCode, 4, Format.TextType.HankakuSuchi, True)
         txt_InputCode.ContentAlignment = ContentAlignment.MiddleRight
 
         Format.SetDateFormat(dte_MitsumoriYmd, Me.MySystem.Daykbn, False)
 
-        Format.SetTextFormat(txt_Mitsumori_Id, 40, Format.TextType.AlphaNumeric, False)
+        Format.SetTextFormat(txt_Mitsumori_Id, 40, Format.TextType.HankakuEiSu, False)
         Format.SetNumberFormat(num_IdEda, 9, 0, 0)
 
         dsp_InputName.InValue = String.Empty
@@ -207,7 +207,7 @@ Public Class frmCopyGenka
     End Sub
 
     Private Sub btnSearch_Syain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch_Syain.Click
-        Dim mng As New MySearch.SearchManager(SearchManager.eSearchType.Syain)
+        Dim mng As New MySearch.SearchManager(SearchManager.eSearchType.SearchSyain)
         mng.ParamCategory = String.Empty
         mng.ParamIsMultiple = False
         mng.ParamCondition = String.Empty
@@ -224,7 +224,7 @@ Public Class frmCopyGenka
 
     '見積ＩＤ検索ボタンをクリックした時にMySearchを表示し列をクリックした時
     Private Sub btnSearch_MitsumoriID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch_MitsumoriID.Click
-        Dim mng As New MySearch.SearchManager(SearchManager.eSearchType.MitsumoriID)
+        Dim mng As New MySearch.SearchManager(SearchManager.eSearchType.SearchMitsumoriID)
         mng.ParamCategory = String.Empty
         mng.ParamIsMultiple = False
         mng.ParamCondition = String.Empty

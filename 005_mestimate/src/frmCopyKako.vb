@@ -55,7 +55,7 @@ Public Class frmCopyKako
         '初期化
         Me.Clear()
 
-        CommonControl.Format.SetTextFormat(Me.txt_CODE, 5, CommonControl.Format.TextType.NumberString, True)
+        CommonControl.Format.SetTextFormat(Me.txt_CODE, 5, CommonControl.Format.TextType.HankakuSuchi, True)
         Me.txt_CODE.ContentAlignment = ContentAlignment.MiddleRight
     End Sub
 #End Region
@@ -137,7 +137,7 @@ Public Class frmCopyKako
     ''' <remarks></remarks>
     Private Sub btnSearch_Shohin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch_Shohin.Click
         '加工印刷検索
-        Dim Search As New MySearch.SearchManager(MySearch.SearchManager.eSearchType.加工印刷)
+        Dim Search As New MySearch.SearchManager(MySearch.SearchManager.eSearchType.SearchKakoInsatsu)
         Search.ParamCategory = String.Empty '情報フォームのタイトルバーに表示
         Search.ParamIsMultiple = False
         Search.ParamCondition = String.Empty

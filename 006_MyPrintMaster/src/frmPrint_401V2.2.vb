@@ -170,8 +170,8 @@ Partial Public Class frmPrint_401V2
 
         ' The customer code is numeric with up to 5 digits, and the product code is numeric with
         ' up to 6 digits.
-        CommonControl.Format.SetTextFormat(txt_TKCODE, 5, CommonControl.Format.TextType.Number, True)
-        CommonControl.Format.SetTextFormat(txt_SHCODE, 6, CommonControl.Format.TextType.Number, True)
+        CommonControl.Format.SetTextFormat(txt_TKCODE, 5, CommonControl.Format.TextType.HankakuSuchi, True)
+        CommonControl.Format.SetTextFormat(txt_SHCODE, 6, CommonControl.Format.TextType.HankakuSuchi, True)
 
         txt_TKCODE.ContentAlignment = ContentAlignment.MiddleRight
         txt_SHCODE.ContentAlignment = ContentAlignment.MiddleRight
@@ -194,7 +194,7 @@ Partial Public Class frmPrint_401V2
     ''' <remarks></remarks>
     Protected Overrides Sub ChangeFuncKeyEnabled()
         ' Both branches enable every key, so DisplayStatus does not change the outcome.
-        If MyBase.FormDisplayStatus = CommonForm.BaseForm.DisplayStatus.Condition Then
+        If MyBase.FormDisplayStatus = CommonForm.BaseForm.DisplayStatus.NotDisplay Then
             MyBase.FuncPrviewEnabled = True 'プレビュー可能
             MyBase.FuncPrintEnabled = True '印刷可能
             MyBase.FuncCancelEnabled = True 'クリア可能

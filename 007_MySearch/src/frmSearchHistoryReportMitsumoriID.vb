@@ -126,14 +126,14 @@ Public Class frmSearchHistoryReportMitsumoriID
         Me.dte_ToYmd.InValue = String.Empty
 
         '見積ID
-        CommonControl.Format.SetTextFormat(Me.txt_Value, 40, CommonControl.Format.TextType.Hankaku, False)
+        CommonControl.Format.SetTextFormat(Me.txt_Value, 40, CommonControl.Format.TextType.HankakuAll, False)
         Me.txt_Value.ContentAlignment = ContentAlignment.MiddleLeft
 
-        CommonControl.Format.SetTextFormat(Me.txt_Value, 50, CommonControl.Format.TextType.Hankaku, False)
+        CommonControl.Format.SetTextFormat(Me.txt_Value, 50, CommonControl.Format.TextType.HankakuAll, False)
         Me.txt_Value.ContentAlignment = ContentAlignment.MiddleLeft
 
         '受注品名
-        CommonControl.Format.SetTextFormat(Me.txt_Value, 50, CommonControl.Format.TextType.Hankaku, False)
+        CommonControl.Format.SetTextFormat(Me.txt_Value, 50, CommonControl.Format.TextType.HankakuAll, False)
         Me.txt_Value.ContentAlignment = ContentAlignment.MiddleLeft
 
         '画面クリア後フォーカス設定
@@ -170,8 +170,8 @@ Public Class frmSearchHistoryReportMitsumoriID
     ''' </summary>
     ''' <remarks></remarks>
     Protected Overrides Sub ChangeFuncKeyEnabled()
-        ' FirstStatus is the state before any search.
-        If FormDisplayStatus = DisplayStatus.FirstStatus Then
+        ' Display is the state after a search that found rows: only then can a row be selected.
+        If FormDisplayStatus = DisplayStatus.Display Then
             '検索前
             FuncSelectEnabled = True    '「Enter：選択	戻り値を連携元フォームに戻し、フォームを閉じる」
             FuncFindEnabled = True      'F5  実行
@@ -340,7 +340,7 @@ Public Class frmSearchHistoryReportMitsumoriID
 
         '親フォームへの返却処理はここまで
 
-        FixedStatus = CommonForm.BaseForm.FixedType.OK
+        FixedStatus = CommonForm.BaseForm.FixedType.Fixed
 
         Return True
 

@@ -92,13 +92,13 @@ Public Class frmSearchHistoryReportMitsumoriKanriNo
         dte_FromYmd.InValue = String.Empty
         dte_ToYmd.InValue = String.Empty
 
-        CommonControl.Format.SetTextFormat(txt_Value, 40, CommonControl.Format.TextType.FullHalf, False)
+        CommonControl.Format.SetTextFormat(txt_Value, 40, CommonControl.Format.TextType.HanZenAll, False)
         txt_Value.ContentAlignment = ContentAlignment.MiddleLeft
 
-        CommonControl.Format.SetTextFormat(txt_TkName, 50, CommonControl.Format.TextType.FullHalf, False)
+        CommonControl.Format.SetTextFormat(txt_TkName, 50, CommonControl.Format.TextType.HanZenAll, False)
         txt_TkName.ContentAlignment = ContentAlignment.MiddleLeft
 
-        CommonControl.Format.SetTextFormat(txt_ShName, 50, CommonControl.Format.TextType.FullHalf, False)
+        CommonControl.Format.SetTextFormat(txt_ShName, 50, CommonControl.Format.TextType.HanZenAll, False)
         txt_ShName.ContentAlignment = ContentAlignment.MiddleLeft
 
         ' スプレッドシート作成
@@ -117,12 +117,12 @@ Public Class frmSearchHistoryReportMitsumoriKanriNo
     End Sub
 
     ''' <summary>
-    ''' The select button is enabled only when the display status is First. Find and close stay
+    ''' The select button is enabled only when the display status is Display. Find and close stay
     ''' enabled in both cases.
     ''' </summary>
     Protected Overrides Sub ChangeFuncKeyEnabled()
         'リンク元になる　見積フォーム用
-        If FormDisplayStatus = CommonForm.BaseForm.DisplayStatus.First Then
+        If FormDisplayStatus = CommonForm.BaseForm.DisplayStatus.Display Then
             FuncSelectEnabled = True
             FuncFindEnabled = True
             FuncCloseEnabled = True
@@ -252,7 +252,7 @@ Public Class frmSearchHistoryReportMitsumoriKanriNo
         SearchValue = outValue
         SearchValue2 = outKey
         SearchName = outName
-        Me.FixedStatus = CommonForm.BaseForm.FixedType.None
+        Me.FixedStatus = CommonForm.BaseForm.FixedType.UnFixed
 
 
         Return True

@@ -141,8 +141,8 @@ Public Class frmSearchKako
     ''' <remarks></remarks>
     Protected Overrides Sub ChangeFuncKeyEnabled()
 
-        ' Select is enabled only in Find status; Find and Close stay enabled in every status.
-        If FormDisplayStatus = DisplayStatus.Find Then
+        ' Select is enabled only in Display status; Find and Close stay enabled in every status.
+        If FormDisplayStatus = DisplayStatus.Display Then
             Me.FuncSelectEnabled = True   '選択   有効
             Me.FuncFindEnabled = True     '再表示 有効
             Me.FuncCloseEnabled = True    '終了   有効
@@ -318,7 +318,7 @@ Public Class frmSearchKako
         IsSelect = True
         SearchValue = alCode
         SearchName = alName
-        FixedStatus = FixedType.None
+        FixedStatus = FixedType.UnFixed
 
         Return True
 

@@ -140,8 +140,8 @@ Public Class frmSearchKakoInsatsu
     '--- ファンクションキーのEnabled設定
     '-----------------------------------------------------------------------
     Protected Overrides Sub ChangeFuncKeyEnabled()
-        ' Select is available only in the ListAppend status. Find and Close are always available.
-        If Me.FormDisplayStatus = DisplayStatus.ListAppend Then
+        ' Select is available only in the Display status. Find and Close are always available.
+        If Me.FormDisplayStatus = DisplayStatus.Display Then
             Me.FuncSelectEnabled = True 　'選択
             Me.FuncFindEnabled = True     '検索
             Me.FuncCloseEnabled = True    '閉じる
@@ -285,7 +285,7 @@ Public Class frmSearchKakoInsatsu
         Me.IsSelect = True
         Me.SearchValue = lSelectTag
         Me.SearchName = lSelectName
-        Me.FixedStatus = FixedType.FirstFixed
+        Me.FixedStatus = FixedType.Fixed
 
         Return True
     End Function

@@ -258,7 +258,7 @@ Public Class frmSearchKami
         Me.SelectCount = checkValues.Count
 
         ''確定扱いとする
-        Me.FixedStatus = CommonForm.BaseForm.FixedType.Fix
+        Me.FixedStatus = CommonForm.BaseForm.FixedType.Fixed
 
         Return True
     End Function

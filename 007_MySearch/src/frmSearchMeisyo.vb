@@ -256,7 +256,7 @@ Public Class frmSearchMeisyo
         SearchName = MkName                 ' 戻り値:検索値名
         SelectCount = MkCodes.Count         ' 戻り値:選択数
 
-        FixedStatus = None                  ' 処理状況:初期状態
+        FixedStatus = FixedType.UnFixed                  ' 処理状況:初期状態
 
         Return True
 

@@ -137,13 +137,13 @@ Public Class frmSearchMitsumoriID
         dte_ToYmd.InValue = String.Empty
 
         '見積ID
-        SetTextFormat(txt_Value, 40, TextType.ALL, False)
+        SetTextFormat(txt_Value, 40, TextType.HanZenAll, False)
         txt_Value.ContentAlignment = ContentAlignment.MiddleLeft
 
-        SetTextFormat(txt_Value, 50, TextType.ALL, False)
+        SetTextFormat(txt_Value, 50, TextType.HanZenAll, False)
         txt_Value.ContentAlignment = ContentAlignment.MiddleLeft
 
-        SetTextFormat(txt_Value, 50, TextType.ALL, False)
+        SetTextFormat(txt_Value, 50, TextType.HanZenAll, False)
         txt_Value.ContentAlignment = ContentAlignment.MiddleLeft
 
         'スプレッドシート初期化
@@ -179,9 +179,9 @@ Public Class frmSearchMitsumoriID
     '/// </summary>
     '/// <remarks></remarks>
     Protected Overrides Sub ChangeFuncKeyEnabled()
-        ' Select is enabled only in EDIT status. Set_ControlEnabled(True) after a search
+        ' Select is enabled only in Display status. Set_ControlEnabled(True) after a search
         ' re-enables it regardless of status.
-        If Me.FormDisplayStatus = DisplayStatus.EDIT Then
+        If Me.FormDisplayStatus = DisplayStatus.Display Then
             FuncSelectEnabled = True '選択ボタン
             FuncFindEnabled = True '検索ボタン
             FuncCloseEnabled = True '閉じるボタン
@@ -353,7 +353,7 @@ Public Class frmSearchMitsumoriID
         SearchName = SearchValName
 
         'ステータス変更
-        FixedStatus = FixedType.OFF
+        FixedStatus = FixedType.UnFixed
         Return True
 
     End Function

@@ -110,11 +110,11 @@ Public Class frmSearchMitsumoriKanriNo
         ' Clearing the designer's initial values makes the date range start open.
         dte_FromYmd.InValue = String.Empty
         dte_ToYmd.InValue = String.Empty
-        CommonControl.Format.SetTextFormat(txt_Value, 40, CommonControl.Format.TextType.All, False)
+        CommonControl.Format.SetTextFormat(txt_Value, 40, CommonControl.Format.TextType.HanZenAll, False)
         txt_Value.ContentAlignment = ContentAlignment.MiddleLeft
-        CommonControl.Format.SetTextFormat(txt_Value, 50, CommonControl.Format.TextType.All, False)
+        CommonControl.Format.SetTextFormat(txt_Value, 50, CommonControl.Format.TextType.HanZenAll, False)
         txt_Value.ContentAlignment = ContentAlignment.MiddleLeft
-        CommonControl.Format.SetTextFormat(txt_Value, 50, CommonControl.Format.TextType.All, False)
+        CommonControl.Format.SetTextFormat(txt_Value, 50, CommonControl.Format.TextType.HanZenAll, False)
         txt_Value.ContentAlignment = ContentAlignment.MiddleLeft
 
         ' Drops the designer's ten sample rows so the grid starts empty.
@@ -144,8 +144,8 @@ Public Class frmSearchMitsumoriKanriNo
     ''' </summary>
     ''' <remarks></remarks>
     Protected Overrides Sub ChangeFuncKeyEnabled()
-        ' Select is enabled only in View status; Find and Close stay enabled in every status.
-        If Me.FormDisplayStatus = CommonForm.BaseForm.DisplayStatus.View Then
+        ' Select is enabled only in Display status; Find and Close stay enabled in every status.
+        If Me.FormDisplayStatus = CommonForm.BaseForm.DisplayStatus.Display Then
             FuncSelectEnabled = True
             FuncFindEnabled = True
             FuncCloseEnabled = True

@@ -122,15 +122,15 @@ Public Class frmSearchPrint
         dte_ToYmd.InValue = String.Empty
 
         '見積ID
-        Call SetTextFormat(txt_Value, 40, Format.TextType.K_ZENKAKU_KANASUJI, False)
+        Call SetTextFormat(txt_Value, 40, Format.TextType.HanZenAll, False)
         txt_Value.ContentAlignment = ContentAlignment.MiddleLeft
 
         '得意先名
-        Call SetTextFormat(txt_Value, 50, Format.TextType.K_ZENKAKU_KANASUJI, False)
+        Call SetTextFormat(txt_Value, 50, Format.TextType.HanZenAll, False)
         txt_Value.ContentAlignment = ContentAlignment.MiddleLeft
 
         '受注名称
-        Call SetTextFormat(txt_Value, 50, Format.TextType.K_ZENKAKU_KANASUJI, False)
+        Call SetTextFormat(txt_Value, 50, Format.TextType.HanZenAll, False)
         txt_Value.ContentAlignment = ContentAlignment.MiddleLeft
 
         '
@@ -174,7 +174,7 @@ Public Class frmSearchPrint
     '==============================================================
     Protected Overrides Sub ChangeFuncKeyEnabled()
 
-        If FormDisplayStatus = DisplayStatus.Findmode Then
+        If FormDisplayStatus = DisplayStatus.Display Then
 
             FuncSelectEnabled = True
             FuncFindEnabled = True
@@ -403,7 +403,7 @@ Public Class frmSearchPrint
         SearchName = list_Name
 
         'PG自動検索
-        Me.FixedStatus = FixedType.FindLimit
+        Me.FixedStatus = FixedType.Fixed
 
         Return True
 

@@ -277,7 +277,7 @@ Public Class frmSearchSyain
         MyBase.SearchName = returnOther                     '選択データ
         ' This counts the codes added above, which may be zero only if no range held rows.
         MyBase.SelectCount = returnValue.Count              '選択数
-        MyBase.FixedStatus = CommonForm.BaseForm.FixedType.None        '選択時にモードを変更する場合に設定（新規／更新）
+        MyBase.FixedStatus = CommonForm.BaseForm.FixedType.UnFixed        '選択時にモードを変更する場合に設定（新規／更新）
 
         Return True
     End Function

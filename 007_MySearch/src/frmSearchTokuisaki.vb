@@ -244,7 +244,7 @@ Public Class frmSearchTokuisaki
     Me.SearchValue = changeList
     Me.SearchName = changeName
     Me.SelectCount = changeList.Count
-    Me.FixedStatus = CommonForm.BaseForm.FixedType.None
+    Me.FixedStatus = CommonForm.BaseForm.FixedType.UnFixed
 
     Return True
 

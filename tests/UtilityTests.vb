@@ -1,6 +1,9 @@
 Imports System.IO
 Imports Xunit
 
+' The program has one database connection and one UI thread: the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class UtilityTests
 
     <Fact>

@@ -1,17 +1,10 @@
-Imports System.Reflection
 Imports CommonControl
 Imports Xunit
 
 ''' <summary>
-''' Drives the Ex* edit boxes on a shown form. Keys go in as window messages through the box's own
-''' key handling (PreProcessMessage, then WndProc), since SendKeys finds no active window under
-''' Xvfb without a window manager.
+''' The Ex* edit boxes on a shown form, typed into as a user does.
 ''' </summary>
 Public Class CommonControlTests
-
-    Private Const WM_KEYDOWN As Integer = &H100
-    Private Const WM_CHAR As Integer = &H102
-    Private Shared ReadOnly WndProc As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
 
     ''' <summary>
     ''' Shows the box on a form, with a second box after it, and gives it the focus.
@@ -25,24 +18,6 @@ Public Class CommonControlTests
         Application.DoEvents()
         Return frm
     End Function
-
-    Private Shared Sub Send(ByVal box As Control, ByVal msg As Integer, ByVal wParam As Integer)
-        Dim m As Message = Message.Create(box.Handle, msg, New IntPtr(wParam), IntPtr.Zero)
-        If msg = WM_CHAR OrElse Not box.PreProcessMessage(m) Then
-            WndProc.Invoke(box, New Object() {m})
-        End If
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Sub Type(ByVal box As Control, ByVal text As String)
-        For Each c As Char In text
-            Send(box, WM_CHAR, AscW(c))
-        Next
-    End Sub
-
-    Private Shared Sub Press(ByVal box As Control, ByVal key As Keys)
-        Send(box, WM_KEYDOWN, key)
-    End Sub
 
     <Fact>
     Public Sub ExDateGivesYmdForATypedDateAndEmptyForAnEmptyBox()

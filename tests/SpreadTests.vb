@@ -54,12 +54,6 @@ Public Class SpreadTests
         End Sub
     End Class
 
-    Private Shared Sub Pump()
-        For i As Integer = 1 To 5
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Next
-    End Sub
 
     <Fact>
     Public Sub EachCellShowsItsValueAsItsCellTypeFormatsIt()

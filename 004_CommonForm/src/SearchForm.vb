@@ -276,6 +276,24 @@ Public Class SearchForm
         Return True
     End Function
 
+    ''' <summary>進捗バーの動き方</summary>
+    Protected Enum eAnimatorType
+        ''' <summary>件数に合わせて区切りを順に進める</summary>
+        Sequence = ProgressBarStyle.Blocks
+    End Enum
+
+    ''' <summary>
+    ''' 検索中の進捗バーの動き方を設定（取得）します。
+    ''' </summary>
+    Protected Property AnimatorType() As eAnimatorType
+        Get
+            Return CType(Me.prb_PgsBar.Style, eAnimatorType)
+        End Get
+        Set(ByVal value As eAnimatorType)
+            Me.prb_PgsBar.Style = CType(value, ProgressBarStyle)
+        End Set
+    End Property
+
     '**************************************************************************
     '* 名称    : Show_ProgressBar
     '* 機能    : progress barの設定とmax値の設定を行う

@@ -508,30 +508,30 @@ Public Class frmSearchHistoryReportMitsumoriID
                         .Rows.Get(i).Height = 45.0!
 
                         wValue = String.Empty
-                        wValue = wValue & MyUtility.clsUtil.nz(dt(i).Item("入力者名称"), "").ToString()
-                        wValue = wValue & Environment.NewLine & MyUtility.MyDateTime.Format(CInt(MyUtility.clsUtil.nz(dt(i).Item("計算日"), 0)), MySystem.Daykbn, True, "YMD", True, False)
+                        wValue = wValue & MyUtility.clsUtil.nz(dt.Rows(i).Item("入力者名称"), "").ToString()
+                        wValue = wValue & Environment.NewLine & MyUtility.MyDateTime.Format(CInt(MyUtility.clsUtil.nz(dt.Rows(i).Item("計算日"), 0)), MySystem.Daykbn, True, "YMD", True, False)
                         .Cells(i, SpdCol.Ymd).Value = wValue
 
                         wValue = String.Empty
-                        wValue = wValue & MyUtility.clsUtil.nz(dt(i).Item("見積ＩＤ"), "").ToString()
+                        wValue = wValue & MyUtility.clsUtil.nz(dt.Rows(i).Item("見積ＩＤ"), "").ToString()
                         If Me.lblEda.Visible Then
                             '非表示
                         Else
-                            wValue = wValue & Environment.NewLine & MyUtility.clsUtil.nz(dt(i).Item("見積ＩＤ枝番"), 0).ToString()
+                            wValue = wValue & Environment.NewLine & MyUtility.clsUtil.nz(dt.Rows(i).Item("見積ＩＤ枝番"), 0).ToString()
                         End If
                         .Cells(i, SpdCol.Id).Value = wValue
 
                         wValue = String.Empty
-                        wValue = wValue & MyUtility.clsUtil.nz(dt(i).Item("受注先名称"), "").ToString()
-                        wValue = wValue & Environment.NewLine & MyUtility.clsUtil.nz(dt(i).Item("受注品名"), "").ToString()
+                        wValue = wValue & MyUtility.clsUtil.nz(dt.Rows(i).Item("受注先名称"), "").ToString()
+                        wValue = wValue & Environment.NewLine & MyUtility.clsUtil.nz(dt.Rows(i).Item("受注品名"), "").ToString()
                         .Cells(i, SpdCol.Aite).Value = wValue
 
                         wValue = String.Empty
                         ' "#,#" prints 0 as an empty string and rounds to whole units, e.g. 1234.5
                         ' becomes "1,235".
-                        wValue = wValue & CDec(MyUtility.clsUtil.nz(dt(i).Item("受注数量"), 0)).ToString("#,#")
+                        wValue = wValue & CDec(MyUtility.clsUtil.nz(dt.Rows(i).Item("受注数量"), 0)).ToString("#,#")
                         If Me.lblEda.Visible Then
-                            If CLng(MyUtility.clsUtil.nz(dt(i).Item("件数"), 0)) > 1 Then
+                            If CLng(MyUtility.clsUtil.nz(dt.Rows(i).Item("件数"), 0)) > 1 Then
                                 wValue = wValue & Environment.NewLine & "(他)"
 
                             End If
@@ -539,15 +539,15 @@ Public Class frmSearchHistoryReportMitsumoriID
                         .Cells(i, SpdCol.Suryo).Value = wValue
 
                         '非表示
-                        .Cells(i, SpdCol.HideKanriNo).Value = CLng(MyUtility.clsUtil.nz(dt(i).Item("管理番号"), 0)).ToString()
-                        .Cells(i, SpdCol.HideInput).Value = CInt(MyUtility.clsUtil.nz(dt(i).Item("入力者"), 0)).ToString()
-                        .Cells(i, SpdCol.HideYmd).Value = CInt(MyUtility.clsUtil.nz(dt(i).Item("計算日"), 0)).ToString()
-                        .Cells(i, SpdCol.HideId).Value = MyUtility.clsUtil.nz(dt(i).Item("見積ＩＤ"), "").ToString()
+                        .Cells(i, SpdCol.HideKanriNo).Value = CLng(MyUtility.clsUtil.nz(dt.Rows(i).Item("管理番号"), 0)).ToString()
+                        .Cells(i, SpdCol.HideInput).Value = CInt(MyUtility.clsUtil.nz(dt.Rows(i).Item("入力者"), 0)).ToString()
+                        .Cells(i, SpdCol.HideYmd).Value = CInt(MyUtility.clsUtil.nz(dt.Rows(i).Item("計算日"), 0)).ToString()
+                        .Cells(i, SpdCol.HideId).Value = MyUtility.clsUtil.nz(dt.Rows(i).Item("見積ＩＤ"), "").ToString()
                         ' Grouped rows have no branch number, so HideIdEda stays empty in that
                         ' mode.
                         If Me.lblEda.Visible Then
                         Else
-                            .Cells(i, SpdCol.HideIdEda).Value = MyUtility.clsUtil.nz(dt(i).Item("見積ＩＤ枝番"), 0).ToString()
+                            .Cells(i, SpdCol.HideIdEda).Value = MyUtility.clsUtil.nz(dt.Rows(i).Item("見積ＩＤ枝番"), 0).ToString()
                         End If
 
                         '進捗バーを１つ進める

@@ -385,57 +385,57 @@ Public Class frmSearchHistoryReportMitsumoriKanriNo
 
                         sbDargari = String.Empty
                         '見積日/計算日
-                        sbDargari = sbDargari + MyDateTime.Format(CInt(MyUtility.clsUtil.nz(dtResult(iRow).Item("見積日"), 0)), MySystem.Daykbn, True, "YMD", True, False)
+                        sbDargari = sbDargari + MyDateTime.Format(CInt(MyUtility.clsUtil.nz(dtResult.Rows(iRow).Item("見積日"), 0)), MySystem.Daykbn, True, "YMD", True, False)
                         sbDargari = sbDargari + Environment.NewLine
 
-                        sbDargari = sbDargari + MyDateTime.Format(CInt(MyUtility.clsUtil.nz(dtResult(iRow).Item("計算日"), 0)), MySystem.Daykbn, True, "YMD", True, False)
+                        sbDargari = sbDargari + MyDateTime.Format(CInt(MyUtility.clsUtil.nz(dtResult.Rows(iRow).Item("計算日"), 0)), MySystem.Daykbn, True, "YMD", True, False)
                         .Cells(iRow, SpdCol.Ymd).Value = sbDargari
 
                         sbDargari = String.Empty
                         '見積ID/受渡期日
-                        sbDargari = sbDargari + MyUtility.clsUtil.nz(dtResult(iRow).Item("見積ＩＤ"), "").ToString()
+                        sbDargari = sbDargari + MyUtility.clsUtil.nz(dtResult.Rows(iRow).Item("見積ＩＤ"), "").ToString()
                         sbDargari = sbDargari + Environment.NewLine
 
-                        If CInt(MyUtility.clsUtil.nz(dtResult(iRow).Item("受渡期日"), 0)) = 0 Or _
-                        CInt(MyUtility.clsUtil.nz(dtResult(iRow).Item("受渡期日"), 0)) = 10101 Then
+                        If CInt(MyUtility.clsUtil.nz(dtResult.Rows(iRow).Item("受渡期日"), 0)) = 0 Or _
+                        CInt(MyUtility.clsUtil.nz(dtResult.Rows(iRow).Item("受渡期日"), 0)) = 10101 Then
                             ' Ten spaces match the width of a formatted date such as the designer
                             ' sample "9999/99/99". This keeps the method and validity names in the
                             ' same position on every row.
                             sbDargari = sbDargari + "          "
                         Else
-                            sbDargari = sbDargari + MyDateTime.Format(CInt(MyUtility.clsUtil.nz(dtResult(iRow).Item("受渡期日"), 0)), MySystem.Daykbn, True, "YMD", True, False)
+                            sbDargari = sbDargari + MyDateTime.Format(CInt(MyUtility.clsUtil.nz(dtResult.Rows(iRow).Item("受渡期日"), 0)), MySystem.Daykbn, True, "YMD", True, False)
                         End If
 
                         sbDargari = sbDargari + " "
-                        sbDargari = sbDargari + MyUtility.Str.PrintOutToStringB(MyUtility.clsUtil.nz(dtResult(iRow).Item("取引方法名称"), "").ToString(), 10, "", "LEFT")
+                        sbDargari = sbDargari + MyUtility.Str.PrintOutToStringB(MyUtility.clsUtil.nz(dtResult.Rows(iRow).Item("取引方法名称"), "").ToString(), 10, "", "LEFT")
                         sbDargari = sbDargari + " "
-                        sbDargari = sbDargari + MyUtility.Str.PrintOutToStringB(MyUtility.clsUtil.nz(dtResult(iRow).Item("有効期限名称"), "").ToString(), 6, "", "LEFT")
+                        sbDargari = sbDargari + MyUtility.Str.PrintOutToStringB(MyUtility.clsUtil.nz(dtResult.Rows(iRow).Item("有効期限名称"), "").ToString(), 6, "", "LEFT")
                         .Cells(iRow, SpdCol.Id).Value = sbDargari
 
                         sbDargari = String.Empty
                         '得意先名/品名
-                        sbDargari = sbDargari + MyUtility.clsUtil.nz(dtResult(iRow).Item("受注先名称"), "").ToString()
+                        sbDargari = sbDargari + MyUtility.clsUtil.nz(dtResult.Rows(iRow).Item("受注先名称"), "").ToString()
                         sbDargari = sbDargari + Environment.NewLine
-                        sbDargari = sbDargari + MyUtility.clsUtil.nz(dtResult(iRow).Item("明細品名"), "").ToString()
+                        sbDargari = sbDargari + MyUtility.clsUtil.nz(dtResult.Rows(iRow).Item("明細品名"), "").ToString()
                         .Cells(iRow, SpdCol.TkName).Value = sbDargari
 
                         sbDargari = String.Empty
                         '金額
-                        sbDargari = sbDargari + CDec(MyUtility.clsUtil.nz(dtResult(iRow).Item("明細金額"), 0)).ToString("#,#")
+                        sbDargari = sbDargari + CDec(MyUtility.clsUtil.nz(dtResult.Rows(iRow).Item("明細金額"), 0)).ToString("#,#")
                         .Cells(iRow, SpdCol.Kingaku).Value = sbDargari
 
 
                         '管理番号
-                        .Cells(iRow, SpdCol.HideKanriNo).Value = CLng(MyUtility.clsUtil.nz(dtResult(iRow).Item("見積管理番号"), 0)).ToString()
+                        .Cells(iRow, SpdCol.HideKanriNo).Value = CLng(MyUtility.clsUtil.nz(dtResult.Rows(iRow).Item("見積管理番号"), 0)).ToString()
 
                         '見積者コード
-                        .Cells(iRow, SpdCol.HideInputCode).Value = CInt(MyUtility.clsUtil.nz(dtResult(iRow).Item("入力者"), 0)).ToString()
+                        .Cells(iRow, SpdCol.HideInputCode).Value = CInt(MyUtility.clsUtil.nz(dtResult.Rows(iRow).Item("入力者"), 0)).ToString()
 
                         '計算日
-                        .Cells(iRow, SpdCol.HideYmd).Value = CInt(MyUtility.clsUtil.nz(dtResult(iRow).Item("計算日"), 0)).ToString()
+                        .Cells(iRow, SpdCol.HideYmd).Value = CInt(MyUtility.clsUtil.nz(dtResult.Rows(iRow).Item("計算日"), 0)).ToString()
 
                         '見積ＩＤ
-                        .Cells(iRow, SpdCol.HideId).Value = MyUtility.clsUtil.nz(dtResult(iRow).Item("見積ＩＤ"), "").ToString()
+                        .Cells(iRow, SpdCol.HideId).Value = MyUtility.clsUtil.nz(dtResult.Rows(iRow).Item("見積ＩＤ"), "").ToString()
 
                         ' プログレスバーの表示を１増やす
                         Update_ProgressBar(1)

@@ -411,11 +411,11 @@ Public Class frmSearchKako
                         .Rows(i).Height = 25 '行の高さ
                         ' Text shows the code as an integer, so leading zeros are dropped (e.g.
                         ' "007" shows as "7").
-                        .Cells(i, 1).Text = CInt(MyUtility.clsUtil.nz(dt(i).Item("加工印刷コード"), 0)).ToString
-                        .Cells(i, 1).Tag = dt(i).Item("加工印刷コード").ToString
-                        .Cells(i, 2).Text = dt(i).Item("加工印刷名称").ToString
-                        .Cells(i, 3).Text = dt(i).Item("作業区分名").ToString
-                        .Cells(i, 4).Text = dt(i).Item("加工印刷区分名").ToString
+                        .Cells(i, 1).Text = CInt(MyUtility.clsUtil.nz(dt.Rows(i).Item("加工印刷コード"), 0)).ToString
+                        .Cells(i, 1).Tag = dt.Rows(i).Item("加工印刷コード").ToString
+                        .Cells(i, 2).Text = dt.Rows(i).Item("加工印刷名称").ToString
+                        .Cells(i, 3).Text = dt.Rows(i).Item("作業区分名").ToString
+                        .Cells(i, 4).Text = dt.Rows(i).Item("加工印刷区分名").ToString
 
                         Call Update_ProgressBar(1)
                     Next

@@ -390,11 +390,11 @@ Public Class frmSearchKakoInsatsu
                         ' The displayed code goes through CInt, so "0012" shows as "12". The Tag
                         ' keeps the raw string, and ProcessSelect returns the Tag. A non-numeric
                         ' code throws here and ends the load.
-                        .Cells(i, SpdCol.CODE).Text = CInt(MyUtility.clsUtil.nz(dt(i).Item("加工印刷コード"), 0)).ToString
-                        .Cells(i, SpdCol.CODE).Tag = dt(i).Item("加工印刷コード").ToString
-                        .Cells(i, SpdCol.NAME).Text = dt(i).Item("加工印刷名称").ToString
-                        .Cells(i, SpdCol.KBN).Text = dt(i).Item("作業区分名").ToString
-                        .Cells(i, SpdCol.KAKOINSATSU).Text = dt(i).Item("加工印刷区分名").ToString
+                        .Cells(i, SpdCol.CODE).Text = CInt(MyUtility.clsUtil.nz(dt.Rows(i).Item("加工印刷コード"), 0)).ToString
+                        .Cells(i, SpdCol.CODE).Tag = dt.Rows(i).Item("加工印刷コード").ToString
+                        .Cells(i, SpdCol.NAME).Text = dt.Rows(i).Item("加工印刷名称").ToString
+                        .Cells(i, SpdCol.KBN).Text = dt.Rows(i).Item("作業区分名").ToString
+                        .Cells(i, SpdCol.KAKOINSATSU).Text = dt.Rows(i).Item("加工印刷区分名").ToString
 
                         'プログレスバー更新
                         Call Update_ProgressBar(1)

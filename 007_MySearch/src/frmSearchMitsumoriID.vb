@@ -524,19 +524,19 @@ Public Class frmSearchMitsumoriID
 
                         strItem = String.Empty
                         '入力者名称 ＋ 計算日
-                        strItem &= nz(dt(intRow).Item("入力者名称"), "").ToString
+                        strItem &= nz(dt.Rows(intRow).Item("入力者名称"), "").ToString
                         strItem &= Environment.NewLine
-                        strItem &= Format(CType(nz(dt(intRow).Item("計算日"), 0), Integer), Me.MySystem.Daykbn, True, "YMD", True, False)
+                        strItem &= Format(CType(nz(dt.Rows(intRow).Item("計算日"), 0), Integer), Me.MySystem.Daykbn, True, "YMD", True, False)
                         .Cells(intRow, SpdCol.Ymd).Value = strItem
                         '見積ID ＋ （見積ID枝番）==== 2012.03.05 ADD START  ==== 
                         strItem = String.Empty
-                        strItem &= nz(dt(intRow).Item("見積ＩＤ"), "").ToString
+                        strItem &= nz(dt.Rows(intRow).Item("見積ＩＤ"), "").ToString
                         If Me.lblEda.Visible Then
                         Else
                             strItem &= Environment.NewLine
                             ' A null branch number shows as 0, the same value written to the
                             ' hidden 枝番 column.
-                            strItem &= nz(dt(intRow).Item("見積ＩＤ枝番"), 0).ToString
+                            strItem &= nz(dt.Rows(intRow).Item("見積ＩＤ枝番"), 0).ToString
 
                         End If
 
@@ -544,18 +544,18 @@ Public Class frmSearchMitsumoriID
                         '==== 2012.03.05 ADD END ==== 
                         '相手先
                         strItem = String.Empty
-                        strItem &= nz(dt(intRow).Item("受注先名称"), "").ToString
+                        strItem &= nz(dt.Rows(intRow).Item("受注先名称"), "").ToString
                         strItem &= Environment.NewLine
-                        strItem &= nz(dt(intRow).Item("受注品名"), "").ToString
+                        strItem &= nz(dt.Rows(intRow).Item("受注品名"), "").ToString
                         .Cells(intRow, SpdCol.Aite).Value = strItem
                         '数量
                         strItem = String.Empty
                         ' With "#,#", 1234567 shows as "1,234,567" and a quantity of 0 shows as an
                         ' empty string.
-                        strItem &= CType(nz(dt(intRow).Item("受注数量"), 0), Decimal).ToString("#,#")
+                        strItem &= CType(nz(dt.Rows(intRow).Item("受注数量"), 0), Decimal).ToString("#,#")
                         '==== 2012.03.05 ADD START  ==== 
                         If Me.lblEda.Visible Then
-                            If CType(nz(dt(intRow).Item("件数"), 0), Long) > 1 Then
+                            If CType(nz(dt.Rows(intRow).Item("件数"), 0), Long) > 1 Then
                                 strItem &= Environment.NewLine
                                 strItem &= "(他)"
 
@@ -565,13 +565,13 @@ Public Class frmSearchMitsumoriID
                         .Cells(intRow, SpdCol.Suryo).Value = strItem
                         '==== 2012.03.05 ADD START  ==== 
                         '管理番号
-                        .Cells(intRow, SpdCol.HideKanriNo).Value = CType(nz(dt(intRow).Item("管理番号"), 0), Long).ToString
-                        .Cells(intRow, SpdCol.HideInput).Value = CType(nz(dt(intRow).Item("入力者"), 0), Integer).ToString
-                        .Cells(intRow, SpdCol.HideYmd).Value = CType(nz(dt(intRow).Item("計算日"), 0), Integer).ToString
-                        .Cells(intRow, SpdCol.HideId).Value = nz(dt(intRow).Item("見積ＩＤ"), "").ToString
+                        .Cells(intRow, SpdCol.HideKanriNo).Value = CType(nz(dt.Rows(intRow).Item("管理番号"), 0), Long).ToString
+                        .Cells(intRow, SpdCol.HideInput).Value = CType(nz(dt.Rows(intRow).Item("入力者"), 0), Integer).ToString
+                        .Cells(intRow, SpdCol.HideYmd).Value = CType(nz(dt.Rows(intRow).Item("計算日"), 0), Integer).ToString
+                        .Cells(intRow, SpdCol.HideId).Value = nz(dt.Rows(intRow).Item("見積ＩＤ"), "").ToString
                         If Me.lblEda.Visible Then
                         Else
-                            .Cells(intRow, SpdCol.HideIdEda).Value = nz(dt(intRow).Item("見積ＩＤ枝番"), 0).ToString
+                            .Cells(intRow, SpdCol.HideIdEda).Value = nz(dt.Rows(intRow).Item("見積ＩＤ枝番"), 0).ToString
 
                         End If
 

@@ -546,37 +546,37 @@ Public Class frmSearchPrint
                         'セルの文字の行間を調整するため「\n」文字を含む
                         '0
                         str_DisplayString = String.Empty
-                        str_DisplayString = str_DisplayString & nz(dt_PrintVoucher(i)("入力者名称"), "").ToString
+                        str_DisplayString = str_DisplayString & nz(dt_PrintVoucher.Rows(i)("入力者名称"), "").ToString
                         str_DisplayString = str_DisplayString & Environment.NewLine
-                        str_DisplayString = str_DisplayString & MyUtility.MyDateTime.Format(CInt(nz(dt_PrintVoucher(i)("計算日"), 0)), MySystem.Daykbn, True, "YMD", True, False)
+                        str_DisplayString = str_DisplayString & MyUtility.MyDateTime.Format(CInt(nz(dt_PrintVoucher.Rows(i)("計算日"), 0)), MySystem.Daykbn, True, "YMD", True, False)
                         .Cells(i, CInt(SpdCol.Ymd)).Value = str_DisplayString
                         '1
                         str_DisplayString = String.Empty
-                        str_DisplayString = str_DisplayString & nz(dt_PrintVoucher(i)("見積ＩＤ"), "").ToString
+                        str_DisplayString = str_DisplayString & nz(dt_PrintVoucher.Rows(i)("見積ＩＤ"), "").ToString
                         str_DisplayString = str_DisplayString & Environment.NewLine
-                        str_DisplayString = str_DisplayString & nz(dt_PrintVoucher(i)("見積ＩＤ枝番"), 0).ToString
+                        str_DisplayString = str_DisplayString & nz(dt_PrintVoucher.Rows(i)("見積ＩＤ枝番"), 0).ToString
                         .Cells(i, CInt(SpdCol.Id)).Value = str_DisplayString
                         '2
                         str_DisplayString = String.Empty
-                        str_DisplayString = str_DisplayString & nz(dt_PrintVoucher(i)("TKNAME"), "").ToString
+                        str_DisplayString = str_DisplayString & nz(dt_PrintVoucher.Rows(i)("TKNAME"), "").ToString
                         str_DisplayString = str_DisplayString & Environment.NewLine
-                        str_DisplayString = str_DisplayString & nz(dt_PrintVoucher(i)("SHNAME"), "").ToString
+                        str_DisplayString = str_DisplayString & nz(dt_PrintVoucher.Rows(i)("SHNAME"), "").ToString
                         .Cells(i, CInt(SpdCol.Aite)).Value = str_DisplayString
                         '3
                         str_DisplayString = String.Empty
-                        str_DisplayString = str_DisplayString & CDec(nz(dt_PrintVoucher(i)("SURYO_ATAI"), 0)).ToString("#,#")
+                        str_DisplayString = str_DisplayString & CDec(nz(dt_PrintVoucher.Rows(i)("SURYO_ATAI"), 0)).ToString("#,#")
                         .Cells(i, CInt(SpdCol.Suryo)).Value = str_DisplayString
 
-                        .Cells(i, CInt(SpdCol.HideKanriNo)).Value = CLng(nz(dt_PrintVoucher(i)("管理番号"), 0)).ToString
+                        .Cells(i, CInt(SpdCol.HideKanriNo)).Value = CLng(nz(dt_PrintVoucher.Rows(i)("管理番号"), 0)).ToString
 
-                        .Cells(i, CInt(SpdCol.HideInput)).Value = CInt(nz(dt_PrintVoucher(i)("入力者"), 0)).ToString
+                        .Cells(i, CInt(SpdCol.HideInput)).Value = CInt(nz(dt_PrintVoucher.Rows(i)("入力者"), 0)).ToString
 
-                        .Cells(i, CInt(SpdCol.HideYmd)).Value = CInt(nz(dt_PrintVoucher(i)("計算日"), 0)).ToString
+                        .Cells(i, CInt(SpdCol.HideYmd)).Value = CInt(nz(dt_PrintVoucher.Rows(i)("計算日"), 0)).ToString
 
 
-                        .Cells(i, CInt(SpdCol.HideId)).Value = nz(dt_PrintVoucher(i)("見積ＩＤ"), "").ToString
+                        .Cells(i, CInt(SpdCol.HideId)).Value = nz(dt_PrintVoucher.Rows(i)("見積ＩＤ"), "").ToString
 
-                        .Cells(i, CInt(SpdCol.HideIdEda)).Value = nz(dt_PrintVoucher(i)("見積ＩＤ枝番"), 0).ToString
+                        .Cells(i, CInt(SpdCol.HideIdEda)).Value = nz(dt_PrintVoucher.Rows(i)("見積ＩＤ枝番"), 0).ToString
 
 
                         Me.Update_ProgressBar(1)

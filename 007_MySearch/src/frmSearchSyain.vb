@@ -375,8 +375,8 @@ Public Class frmSearchSyain
                         ' Every loaded row gets the fixed height of 25.
                         .Rows(i).Height = 25
 
-                        .Cells(i, SpdCol.CODE).Text = MyDataTable(i)("社員コード").ToString
-                        .Cells(i, SpdCol.NAME).Text = MyUtility.clsUtil.nz(MyDataTable(i)("社員名称"), "").ToString
+                        .Cells(i, SpdCol.CODE).Text = MyDataTable.Rows(i)("社員コード").ToString
+                        .Cells(i, SpdCol.NAME).Text = MyUtility.clsUtil.nz(MyDataTable.Rows(i)("社員名称"), "").ToString
 
                         'プログレスバーを 1 上げる
                         Update_ProgressBar(1)

@@ -222,6 +222,35 @@ Partial Public Class frmPrint_401V2
 
     End Sub
 
+    ''' <summary>
+    ''' 得意先の検索: 選んだ得意先名を表示する
+    ''' </summary>
+    Private Sub btnSearch_TK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch_TK.Click
+        Dim search As New MySearch.SearchManager(MySearch.SearchManager.eSearchType.SearchTokuisaki)
+        search.ShowForm()
+        If search.IsSelect Then lbl_TKNAME.InValue = search.ReturnName(0)
+    End Sub
+
+    ''' <summary>
+    ''' 商品・履歴の検索: 登録済の印刷伝票を選び、その伝票を発行の対象にする
+    ''' </summary>
+    Private Sub btnSearch_SH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch_SH.Click, btnRirekiSearch.Click
+        Dim search As New MySearch.SearchManager(MySearch.SearchManager.eSearchType.SearchPrint)
+        search.ShowForm()
+        If Not search.IsSelect Then Return
+        ' 管理番号, 入力者, 計算日, 見積ＩＤ, 見積ＩＤ枝番
+        _MY_TARGET_INPUT = CInt(search.ReturnValue(1))
+        _MY_TARGET_YMD = CInt(search.ReturnValue(2))
+        _MY_TARGET_ID = search.ReturnValue(3).ToString
+        _MY_TARGET_EDA = CInt(search.ReturnValue(4))
+        Dim dt As DataTable = SqlDB.SqlSelect(SetPrintValueNormalSql().ToString)
+        If dt.Rows.Count = 0 Then Return
+        txt_TKCODE.InValue = MyUtility.clsUtil.nz(dt.Rows(0)("TKCODE"), 0)
+        lbl_TKNAME.InValue = MyUtility.clsUtil.nz(dt.Rows(0)("TKNAME"), "")
+        txt_SHCODE.InValue = MyUtility.clsUtil.nz(dt.Rows(0)("SHCODE"), 0)
+        lbl_SHNAME.InValue = MyUtility.clsUtil.nz(dt.Rows(0)("SHNAME"), "")
+    End Sub
+
 #End Region
 #End Region
 

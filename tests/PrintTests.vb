@@ -7,18 +7,6 @@ Imports Xunit
 ''' </summary>
 Public Class PrintTests
 
-    Private WithEvents _timer As New Timer With {.Interval = 50}
-    Private _saveTo As String
-
-    ''' <summary>When the slip's preview opens, the viewer saves it as Excel and is closed.</summary>
-    Private Sub WhenViewerShows(sender As Object, e As EventArgs) Handles _timer.Tick
-        Dim viewer As MyPrintMaster.ViewerDialog = Application.OpenForms.OfType(Of MyPrintMaster.ViewerDialog).FirstOrDefault()
-        If viewer Is Nothing OrElse Not viewer.Visible Then Return
-        _timer.Stop()
-        viewer.AutoSaveExcel(_saveTo)
-        viewer.Close()
-    End Sub
-
     <Fact>
     Public Sub IssuingASlipWritesTheRowIntoTheMarkerCells()
         Ui.ProgramFiles()
@@ -32,14 +20,18 @@ Public Class PrintTests
                      "VALUES (990101, 9901, 20241105, 'P-001', 0, 1234, '株式会社テスト印刷', '会社案内パンフレット', 12345, 20241101)")
         Assert.Equal(SqlDB.SqlStatus.OK, cmd.Execute())
 
-        _saveTo = IO.Path.Combine(IO.Path.GetTempPath(), "slip_test.xlsx")
-        IO.File.Delete(_saveTo)
-        _timer.Start()
+        ' Direct mode, as MMX104 issues it: the slip opens in the viewer, which saves it as Excel.
+        Dim saveTo As String = IO.Path.Combine(IO.Path.GetTempPath(), "slip_test.xlsx")
+        IO.File.Delete(saveTo)
         Using frm As New MyPrintMaster.frmPrint_401V2 With {.TARGET_INPUT = 9901, .TARGET_YMD = 20241105, .TARGET_ID = "P-001", .TARGET_EDA = 0}
-            frm.ShowDialog()
+            Ui.WhenShown(Of MyPrintMaster.ViewerDialog)(Sub() frm.ShowDialog(),
+                                                        Sub(viewer)
+                                                            viewer.AutoSaveExcel(saveTo)
+                                                            viewer.Close()
+                                                        End Sub)
         End Using
 
-        Using book As New XLWorkbook(_saveTo)
+        Using book As New XLWorkbook(saveTo)
             Dim sheet As IXLWorksheet = book.Worksheet(1)
             Dim marker = Function(name As String) sheet.Column(1).CellsUsed().First(Function(c) c.GetString() = name).CellRight().GetString()
             Assert.Equal(" 株式会社テスト印刷", marker("受注先名"))

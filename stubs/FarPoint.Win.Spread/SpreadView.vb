@@ -361,6 +361,10 @@ Namespace Global.FarPoint.Win.Spread
             If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso TypeOf Rows(e.RowIndex).Cells(e.ColumnIndex) Is DataGridViewButtonCell Then
                 Handling(Sub() _owner.RaiseButtonClicked(e.RowIndex, e.ColumnIndex))
             End If
+            ' Mono raises no dirty-state change for a check cell: the tick is taken here.
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso TypeOf Rows(e.RowIndex).Cells(e.ColumnIndex) Is DataGridViewCheckBoxCell Then
+                CommitEdit(DataGridViewDataErrorContexts.Commit)
+            End If
         End Sub
 
         Protected Overrides Sub OnCellDoubleClick(e As DataGridViewCellEventArgs)

@@ -56,7 +56,9 @@ Public Class DatabaseTests
             "INSERT INTO M_KAMI (紙コード, 紙名称) VALUES (99001, '上質紙')"))
 
         ' Another terminal holds the row.
-        Using other As New MySqlConnector.MySqlConnection("Server=localhost;Database=mestimate_test;User ID=mestimate;Password=mestimate")
+        Dim conf As New Xml.XmlDocument
+        conf.Load(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "mestimate_conf.xml"))
+        Using other As New MySqlConnector.MySqlConnection("Server=localhost;User ID=mestimate;Password=mestimate;Database=" & conf.SelectSingleNode("//DataBaseName").InnerText)
             other.Open()
             Dim tran = other.BeginTransaction()
             Using lockRow As New MySqlConnector.MySqlCommand("UPDATE M_KAMI SET 紙名称 = '他端末' WHERE 紙コード = 99001", other, tran)

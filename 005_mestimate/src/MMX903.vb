@@ -132,7 +132,7 @@ Public Class MMX903
 
     End Sub
 
-    Private Sub btnAddRow_Click(sender As Object, e As EventArgs) Handles btn_AddRow.Click
+    Private Sub btnAddRow_Click(sender As Object, e As EventArgs) Handles btn_AddRow.Click, ExCustomButton1.Click
         ' The new row goes directly below the active row, and the cursor moves into its code cell.
         Me.spdSheet.AddRows(Me.spdSheet.ActiveRowIndex + 1, 1)
         Me.spdSheet.SetActiveCell(Me.spdSheet.ActiveRowIndex + 1, 0)

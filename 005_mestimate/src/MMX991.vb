@@ -147,7 +147,7 @@ Public Class MMX991
 #End Region
 
 #Region "Gridボタンイベント"
-    Private Sub btnAddRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_AddRow.Click
+    Private Sub btnAddRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_AddRow.Click, ExCustomButton1.Click
         '行挿入
 
         Me.spdSheet.AddRows(Me.spdSheet.ActiveRowIndex + 1, 1)
@@ -249,8 +249,6 @@ Public Class MMX991
             If MessageManager.ComfirmeMsg(MessageManager.MsgType.Save) = Windows.Forms.DialogResult.Yes Then
                 '保存処理
                 Me.ProcessSave()
-                '検索画面に戻る
-                Me.Close()
             Else
                 Return False
             End If

@@ -323,8 +323,16 @@ Namespace Global.FarPoint.Win.Spread
             OnKeyDown(e)
         End Sub
 
+        ''' <summary>Set while the grid handles a key of a cell editor that PreviewKey has already shown the form.</summary>
+        Friend KeyPreviewed As Boolean
+
         Friend Function PreviewKey(ByRef m As Message) As Boolean
             Return ProcessKeyPreview(m)
+        End Function
+
+        ''' <summary>The grid's own handling passes the key up to the form as well: not a second time.</summary>
+        Protected Overrides Function ProcessKeyPreview(ByRef m As Message) As Boolean
+            Return Not KeyPreviewed AndAlso MyBase.ProcessKeyPreview(m)
         End Function
 
         Friend Sub RaiseMouseDown(e As MouseEventArgs)

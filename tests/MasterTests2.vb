@@ -271,24 +271,15 @@ Public Class MasterTests2
 
     ''' <summary>
     ''' Runs the scenario with two reports in Printer.ini: the slip on the default printer, a test
-    ''' report on a named one; the file is put back afterwards. Application.StartupPath under the test
-    ''' runner is the SDK's TestHostNetFramework folder, which the test runs of every clone on this
-    ''' machine share (each test's ProgramFiles copies its Printer.ini there): a run whose Printer.ini
-    ''' was replaced meanwhile (the report list no longer ours) is run again.
+    ''' report on a named one; the file is put back afterwards.
     ''' </summary>
     Private Shared Sub WithTwoReports(ByVal scenario As Action)
         Dim original As Byte() = IO.File.ReadAllBytes(PrinterIni)
         Try
-            For attempt As Integer = 1 To 5
-                WritePrinterIni("[一覧]", "COUNT=2", "01=印刷伝票V2", "02=試験帳票",
-                                "[印刷伝票V2]", "PAPERSIZE=A4", "DRIVER=",
-                                "[試験帳票]", "PAPERSIZE=B5", "DRIVER=試験プリンタ")
-                Try
-                    scenario()
-                    Return
-                Catch ex As Exception When attempt < 5 AndAlso Not PrinterIniLines().Contains("02=試験帳票")
-                End Try
-            Next
+            WritePrinterIni("[一覧]", "COUNT=2", "01=印刷伝票V2", "02=試験帳票",
+                            "[印刷伝票V2]", "PAPERSIZE=A4", "DRIVER=",
+                            "[試験帳票]", "PAPERSIZE=B5", "DRIVER=試験プリンタ")
+            scenario()
         Finally
             IO.File.WriteAllBytes(PrinterIni, original)
         End Try

@@ -209,7 +209,7 @@ Public Class BaseForm
     ''' SetFocus で記録したコントロールにフォーカスを移す
     ''' </summary>
     Protected Sub ExcuteFocus()
-        If _focusControl Is Nothing OrElse Not _focusControl.Enabled Then Return
+        If _focusControl Is Nothing OrElse IsDisposed OrElse Not _focusControl.Enabled Then Return
         ' Before the form is shown Focus does nothing: the active control takes the focus then.
         Me.ActiveControl = _focusControl
         _focusControl.Focus()

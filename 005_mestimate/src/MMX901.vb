@@ -60,7 +60,7 @@ Public Class MMX901
     ''' <summary>
     ''' 行追加ボタンクリック
     ''' </summary>
-    Private Sub btnAddRow_Click(sender As Object, e As EventArgs) Handles btn_AddRow.Click
+    Private Sub btnAddRow_Click(sender As Object, e As EventArgs) Handles btn_AddRow.Click, ExCustomButton1.Click
         ' Inserts the new row below the active row and moves the cursor onto it.
         Me.spdSheet.AddRows(Me.spdSheet.ActiveRowIndex + 1, 1)
         Me.spdSheet.SetActiveCell(Me.spdSheet.ActiveRowIndex + 1, 0)

@@ -327,6 +327,14 @@ Namespace Global.FarPoint.Win.Spread
             Return ProcessKeyPreview(m)
         End Function
 
+        ''' <summary>True while the grid handles a key of a cell's editor that the form has already previewed.</summary>
+        Friend KeyPreviewed As Boolean
+
+        ''' <summary>The grid hands keys on to the form: not a key that the form has already had (it would act twice).</summary>
+        Protected Overrides Function ProcessKeyPreview(ByRef m As Message) As Boolean
+            Return Not KeyPreviewed AndAlso MyBase.ProcessKeyPreview(m)
+        End Function
+
         Friend Sub RaiseMouseDown(e As MouseEventArgs)
             OnMouseDown(e)
         End Sub

@@ -418,9 +418,15 @@ Namespace Global.FarPoint.Win.Spread
         ''' Mono's grid keeps them from it otherwise.
         ''' </summary>
         Protected Overrides Function ProcessKeyPreview(ByRef m As Message) As Boolean
-            If _editor IsNot Nothing AndAlso _editor.ContainsFocus AndAlso _owner.PreviewKey(m) Then Return True
+            Dim previewed As Boolean = _editor IsNot Nothing AndAlso _editor.ContainsFocus
+            If previewed AndAlso _owner.PreviewKey(m) Then Return True
             If IsDisposed Then Return True ' the form closed on the key
-            Return MyBase.ProcessKeyPreview(m)
+            _owner.KeyPreviewed = previewed
+            Try
+                Return MyBase.ProcessKeyPreview(m)
+            Finally
+                _owner.KeyPreviewed = False
+            End Try
         End Function
 
         ''' <summary>Keys typed into a cell's editor reach the grid here.</summary>

@@ -214,9 +214,8 @@ Public Class MasterTests2
             Assert.Equal({"名称設定マスタ"}, done)
             Assert.Equal({"951 試験区分一 3 20 1 0", "952 試験区分二 2 10 0 0"},
                          Rows("SELECT 区分ＩＤ, 区分ＩＤ名称, コード桁数, 名称桁数, ユーザ編集区分, 削除区分 FROM M_SETTING WHERE 区分ＩＤ BETWEEN 951 AND 959 ORDER BY 区分ＩＤ"))
-            ' The screen stays open with the list read again.
-            Assert.False(frm.IsDisposed)
-            Assert.Equal("951 試験区分一 3 20 True", Shown(spread, RowOf(spread, "951"), 0, 1, 2, 3, 4))
+            ' The screen closes once saved.
+            Assert.True(frm.IsDisposed)
 
             frm = Open(menu, New mestimate.MMX991)
             spread = Find(Of FpSpread)(frm, "spdList")

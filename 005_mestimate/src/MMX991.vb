@@ -249,6 +249,8 @@ Public Class MMX991
             If MessageManager.ComfirmeMsg(MessageManager.MsgType.Save) = Windows.Forms.DialogResult.Yes Then
                 '保存処理
                 Me.ProcessSave()
+                '検索画面に戻る
+                Me.Close()
             Else
                 Return False
             End If

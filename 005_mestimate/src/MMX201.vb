@@ -171,6 +171,14 @@ Public Class MMX201
     End Sub
 #End Region
 
+    ''' <summary>出力を中止されたかどうか</summary>
+    Private Property IsCansel() As Boolean
+
+    Private Sub btn_Cansel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Cansel.Click
+        ' キャンセルフラグON。出力ループが行ごとに見て中止する
+        IsCansel = True
+    End Sub
+
     Private Sub btnSearch_Dir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch_Dir.Click
         Dim SelectPath As String = CStr(MyUtility.clsUtil.nz(txt_CsvDir.OutValue, "")).ToString
         If MyUtility.Folder.GetPath(SelectPath, "フォルダを指定してください。") Then
@@ -1128,6 +1136,15 @@ Public Class MMX201
             Dim iMaxColNo As Integer = 320
 
             For r = 0 To dt.Rows.Count - 1
+                ' 中止ボタン押下：書きかけのファイルは破棄し、出力回数も更新しない
+                If IsCansel Then
+                    IsCansel = False
+                    sw.Close()
+                    System.IO.File.Delete(strFilename)
+                    Me.gbx_PgsBar.Visible = False
+                    MessageManager.ErrorMsg("ＣＳＶ出力を中止しました。")
+                    Return False
+                End If
                 dr = dt.Rows(r)
                 For ic As Integer = iMinColNo To iMaxColNo
                     Colsvalue = dr(ic).ToString()
@@ -1148,7 +1165,8 @@ Public Class MMX201
                 sw.Write(ControlChars.CrLf)
 
                 prb_PgsBar.Value += 1
-                ' DoEvents keeps the progress bar repainting during a long write.
+                ' DoEvents keeps the progress bar repainting during a long write, and lets a click on
+                ' 中止 set IsCansel, which the next row checks.
                 Application.DoEvents()
             Next r
 

@@ -747,8 +747,9 @@ Public Class MMX202
                 sql.Append(" ,0")
                 sql.Append(" ,0")
                 ' The management number is worked out by the database when this statement runs,
-                ' from the largest value then in T_PRINT, not from anything in the file.
-                sql.Append(" ,(SELECT MAX(管理番号) + 1 FROM T_PRINT)")
+                ' from the largest value then in T_PRINT (1 on an empty table), not from anything
+                ' in the file.
+                sql.Append(" ,(SELECT COALESCE(MAX(管理番号),0) + 1 FROM T_PRINT)")
                 sql.Append(" ) ")
                 cmd.AddQuery(sql.ToString)
 

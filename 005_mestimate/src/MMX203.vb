@@ -416,7 +416,7 @@ Partial Public Class MMX203
         stb.Length = 0
         stb.Append(" SELECT ")
         stb.Append("      入力者 ")
-        stb.Append(" 　 , 計算日 ")
+        stb.Append("   , 計算日 ")
         stb.Append("    , 見積ＩＤ ")
         stb.Append("    , ( SELECT 社員名称 FROM M_SYAIN WHERE 社員コード = TMP.入力者) AS 社員名称  ")
         stb.Append("    , ( SELECT COUNT(*) FROM T_GENKA WHERE 入力者 = TMP.入力者 AND 計算日 = TMP.計算日 AND 見積ＩＤ = TMP.見積ＩＤ) AS 枝番数  ")

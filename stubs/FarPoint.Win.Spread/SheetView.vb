@@ -157,6 +157,7 @@ Namespace Global.FarPoint.Win.Spread
 
         ''' <summary>Makes (row, column) the active cell; the spread showing the sheet raises LeaveCell and moves there.</summary>
         Public Sub SetActiveCell(row As Integer, column As Integer)
+            row = Math.Max(0, Math.Min(row, RowCount - 1)) ' a row past the last one makes the last row active
             If Owner IsNot Nothing AndAlso Owner.ActiveSheet Is Me Then
                 Owner.MoveActiveCell(row, column, False)
             Else

@@ -415,10 +415,12 @@ Namespace Global.FarPoint.Win.Spread
 
         ''' <summary>
         ''' Keys typed into a cell's editor go to the form's key preview first (the forms' function keys);
-        ''' Mono's grid keeps them from it otherwise.
+        ''' Mono's grid keeps them from it otherwise. When the form's handling of the key ends the edit
+        ''' (a message box, the active cell moved), Mono's grid would hand the key to the form again.
         ''' </summary>
         Protected Overrides Function ProcessKeyPreview(ByRef m As Message) As Boolean
-            If _editor IsNot Nothing AndAlso _editor.ContainsFocus AndAlso _owner.PreviewKey(m) Then Return True
+            Dim editor As Control = _editor
+            If editor IsNot Nothing AndAlso editor.ContainsFocus AndAlso (_owner.PreviewKey(m) OrElse _editor IsNot editor) Then Return True
             If IsDisposed Then Return True ' the form closed on the key
             Return MyBase.ProcessKeyPreview(m)
         End Function

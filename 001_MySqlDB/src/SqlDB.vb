@@ -36,6 +36,8 @@ Public Class SqlDB
             builder.Database = conf("DataBaseName").InnerText
             builder.UserID = conf("UserID").InnerText
             builder.Password = conf("Password").InnerText
+            ' Longer than InnoDB's lock wait (50 s): an update kept waiting by another terminal ends as a lock wait timeout (SqlStatus.Lock).
+            builder.DefaultCommandTimeout = 60
 
             _connection = New MySqlConnection(builder.ConnectionString)
             _connection.Open()

@@ -584,6 +584,7 @@ Public Class MMX992
 
         If MyCommand.Execute = SqlDB.SqlStatus.Lock Then
             MessageManager.LockMsg()
+            Return False
         End If
         'メッセージ表示
         MessageManager.CustomMsg("登録しました。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)

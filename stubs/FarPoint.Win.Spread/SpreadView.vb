@@ -415,11 +415,13 @@ Namespace Global.FarPoint.Win.Spread
 
         ''' <summary>
         ''' Keys typed into a cell's editor go to the form's key preview first (the forms' function keys);
-        ''' Mono's grid keeps them from it otherwise.
+        ''' Mono's grid keeps them from it otherwise. When the form's handling of the key ends the edit
+        ''' (a message box, the active cell moved), the key is done.
         ''' </summary>
         Protected Overrides Function ProcessKeyPreview(ByRef m As Message) As Boolean
-            Dim previewed As Boolean = _editor IsNot Nothing AndAlso _editor.ContainsFocus
-            If previewed AndAlso _owner.PreviewKey(m) Then Return True
+            Dim editor As Control = _editor
+            Dim previewed As Boolean = editor IsNot Nothing AndAlso editor.ContainsFocus
+            If previewed AndAlso (_owner.PreviewKey(m) OrElse _editor IsNot editor) Then Return True
             If IsDisposed Then Return True ' the form closed on the key
             _owner.KeyPreviewed = previewed
             Try

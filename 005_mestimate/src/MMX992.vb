@@ -121,16 +121,7 @@ Public Class MMX992
     ''' 入力中の文字をセルの桁数（バイト数）までにする
     ''' </summary>
     Private Sub spdList_EditChange(ByVal sender As Object, ByVal e As FarPoint.Win.Spread.EditorNotifyEventArgs)
-        Dim cellType As FarPoint.Win.Spread.CellType.TextCellType = TryCast(spdList.ActiveSheet.GetCellType(e.Row, e.Column), FarPoint.Win.Spread.CellType.TextCellType)
-        Dim editor As TextBoxBase = TryCast(spdList.EditingControl, TextBoxBase)
-        If cellType Is Nothing OrElse editor Is Nothing OrElse cellType.MaxLength <= 0 Then Return
-        If MyUtility.Str.GetByteCount(editor.Text) <= cellType.MaxLength Then Return
-        Dim text As String = editor.Text
-        Do While MyUtility.Str.GetByteCount(text) > cellType.MaxLength
-            text = text.Remove(text.Length - 1)
-        Loop
-        editor.Text = text
-        editor.SelectionStart = text.Length
+        Common.SpreadInput.LimitToByteLength(spdList, e)
     End Sub
 
     ''' <summary>

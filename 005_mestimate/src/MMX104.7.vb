@@ -284,8 +284,8 @@ Partial Public Class MMX104
         ' Rows are ordered by line number, so row 0, 1 and 2 always map to paper slots 1, 2 and 3
         ' and to slot numbers i + 1 further down.
         sb.Append(" ORDER BY ")
-        sb.Append("    　 T.管理番号  ")
-        sb.Append("  　 , T.行番号  ")
+        sb.Append("      T.管理番号  ")
+        sb.Append("    , T.行番号  ")
         D_YOSHI = SqlDB.SqlSelect(sb.ToString())
 
         '****************************************
@@ -311,8 +311,8 @@ Partial Public Class MMX104
         sb.Append(" AND   COALESCE(T.削除区分,0)  = " & 0.ToString())
         sb.Append(" AND   T.管理番号 = " & CLng(clsUtil.nz(R_GENKA("管理番号"), 0)).ToString) '管理番号
         sb.Append(" ORDER BY ")
-        sb.Append("    　 T.管理番号  ")
-        sb.Append("  　 , T.行番号  ")
+        sb.Append("      T.管理番号  ")
+        sb.Append("    , T.行番号  ")
         D_INSATSU = SqlDB.SqlSelect(sb.ToString())
 
         '****************************************
@@ -338,8 +338,8 @@ Partial Public Class MMX104
         sb.Append(" AND   COALESCE(T.削除区分,0)  = " & 0.ToString())
         sb.Append(" AND   T.管理番号 = " & CLng(clsUtil.nz(R_GENKA("管理番号"), 0)).ToString) '管理番号
         sb.Append(" ORDER BY ")
-        sb.Append("    　 T.管理番号  ")
-        sb.Append("  　 , T.行番号  ")
+        sb.Append("      T.管理番号  ")
+        sb.Append("    , T.行番号  ")
         D_KAKO = SqlDB.SqlSelect(sb.ToString())
 
         '****************************************
@@ -812,7 +812,7 @@ Partial Public Class MMX104
         ''用紙1-5
         If D_YOSHI.Rows.Count <> 0 Then
             For i As Integer = 0 To D_YOSHI.Rows.Count - 1
-                Me_GenkaKeisanDataKamiNedan(D_YOSHI(i), i + 1, False)
+                Me_GenkaKeisanDataKamiNedan(D_YOSHI.Rows(i), i + 1, False)
             Next
         End If
 
@@ -831,7 +831,7 @@ Partial Public Class MMX104
         '************************************************
         If D_KAKO.Rows.Count <> 0 Then
             For i As Integer = 0 To D_KAKO.Rows.Count - 1
-                Me_GenkaKeisanDataKakotei(D_KAKO(i), i + 1, 1)
+                Me_GenkaKeisanDataKakotei(D_KAKO.Rows(i), i + 1, 1)
             Next
         End If
 

@@ -1,0 +1,163 @@
+Imports MySqlDB
+Imports Xunit
+
+''' <summary>
+''' 印刷伝票保守V2 (MMX104) as the menu opens it: a slip of staff 9852 is keyed, imported from a
+''' cost calculation, saved without issuing it, reopened by its key and read back.
+''' </summary>
+Public Class PrintSlipTests
+
+    Public Sub New()
+        Ui.ProgramFiles()
+        ' As frmLogin sets them for the administrator.
+        FormLauncher.Launcher.ColorInfo = New MyInfo.ColorInfo With {.InputFocusColor = Color.LightYellow, .InputDefaultColor = Color.White}
+        FormLauncher.Launcher.MySystem = New MyInfo.MySystem
+        FormLauncher.Launcher.UserInfo = New MyInfo.UserInfo With {.LoginCode = "9999", .LoginNM = "システム管理者", .LoginMenuNo = "40499999"}
+        Dim connected As Boolean = False
+        SqlDB.Sql_Connect(connected)
+        Assert.True(connected)
+        Run("DELETE FROM T_YOSHI WHERE 管理番号 = 985200001",
+            "DELETE FROM T_KAKO WHERE 管理番号 = 985200001",
+            "DELETE FROM T_GENKA WHERE 入力者 = 9852",
+            "DELETE FROM T_PRINT WHERE 入力者 = 9852",
+            "DELETE FROM M_SYAIN WHERE 社員コード = 9852",
+            "INSERT INTO M_SYAIN (削除区分, 社員コード, 社員名称) VALUES (0, 9852, '伝票 四郎')")
+        ' 発行無: a save issues no slip.
+        MyUtility.Ini.PutIniString(Application.StartupPath + "\mthb401V2.ini", "REPORT", "OUTPUT", "0")
+    End Sub
+
+    Private Shared Sub Run(ParamArray sqls() As String)
+        Dim cmd As SqlserCommand = SqlDB.GetCommand()
+        For Each sql As String In sqls
+            cmd.AddQuery(sql)
+        Next
+        Assert.Equal(SqlDB.SqlStatus.OK, cmd.Execute())
+    End Sub
+
+    Private Shared Function Rows(ByVal sql As String) As DataRow()
+        Return SqlDB.SqlSelect(sql).Rows.Cast(Of DataRow)().ToArray()
+    End Function
+
+    Private Shared Function Find(Of T As Control)(ByVal frm As Form, ByVal name As String) As T
+        Return CType(frm.Controls.Find(name, True).Single(), T)
+    End Function
+
+    Private Shared Function Texts(ByVal frm As Form, ParamArray names() As String) As String
+        Return String.Join(" ", names.Select(Function(n) Find(Of Control)(frm, n).Text))
+    End Function
+
+    ''' <summary>The screen as the menu shows it, in the main menu's panel.</summary>
+    Private Shared Function OpenScreen(ByVal owner As Form) As mestimate.MMX104
+        Dim panel As Panel = owner.Controls.OfType(Of Panel)().SingleOrDefault()
+        If panel Is Nothing Then
+            panel = New Panel With {.Dock = DockStyle.Fill}
+            owner.Controls.Add(panel)
+            owner.Size = New Size(1400, 900)
+            owner.Show()
+        End If
+        Dim frm As New mestimate.MMX104
+        FormLauncher.Launcher.ShowFormMenu(frm, owner, panel, 0)
+        Pump()
+        Return frm
+    End Function
+
+    ''' <summary>Shows the tab that holds the box, clicks into it, replaces its text and presses Enter.</summary>
+    Private Shared Sub Enter(ByVal frm As Form, ByVal name As String, ByVal text As String)
+        Dim box As TextBoxBase = Find(Of TextBoxBase)(frm, name)
+        Dim page As Control = box.Parent
+        While page IsNot Nothing AndAlso Not TypeOf page Is TabPage
+            page = page.Parent
+        End While
+        If page IsNot Nothing Then CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
+        Pump()
+        box.Focus()
+        box.SelectAll()
+        Type(box, text)
+        Press(box, Keys.Enter)
+        Pump()
+    End Sub
+
+    ''' <summary>Types the key: 入力者, 計算日, 見積ID, 枝番 with Enter on the last one.</summary>
+    Private Shared Sub EnterKey(ByVal frm As Form)
+        Enter(frm, "txt_INPUT_CODE", "9852")
+        Enter(frm, "dte_MitsumoriYmd", "20240316")
+        Enter(frm, "txt_Mitsumori_Id", "PS-9852-A")
+        Enter(frm, "num_IdEda", "0")
+    End Sub
+
+    <Fact>
+    Public Sub ASlipImportedFromACostCalculationIsSavedAndReopenedByItsKey()
+        Run("INSERT INTO T_GENKA (削除区分, 管理番号, 入力者, 計算日, 見積ＩＤ, 見積ＩＤ枝番, 受注先名称, 受注品名, 受注数量, 最終販売単価, 運賃,
+                 別請求_製版_加工先名, 別請求_製版_入金額, 別請求_製版_売金額)
+             VALUES (0, 985200001, 9852, 20240316, 'PS-9852-A', 0, '試験商事', '会社案内', 1000, 12.5, 3000, '試験製版所', 6000, 10000)",
+            "INSERT INTO T_YOSHI (削除区分, 管理番号, 行番号, 紙名, 重さ, 通し枚数, 入金額, 売金額) VALUES (0, 985200001, 1, '試験上質紙', 110, 1200, 8000, 9000)",
+            "INSERT INTO T_KAKO (削除区分, 管理番号, 行番号, 加工印刷名, 入金額, 売金額) VALUES (0, 985200001, 1, '断裁', 2000, 3000)")
+        Using owner As New Form
+            Dim frm As mestimate.MMX104 = OpenScreen(owner)
+            EnterKey(frm)
+            Assert.Equal("伝票 四郎", Find(Of Control)(frm, "lbl_INPUT_NAME").Text)
+            Assert.Equal("新しい情報を登録します．．．", Find(Of Label)(frm, "lbl_EditMsg").Text)
+
+            Find(Of Button)(frm, "btnRirekiCopy").PerformClick()
+            Pump()
+            Assert.Equal("試験商事 会社案内", Texts(frm, "txt_TKNAME", "txt_SHNAME"))
+            Assert.Equal("試験製版所 6,000 10,000", Texts(frm, "txt_BETSU4_NAME", "txt_BETSU4_GENKASTR", "txt_BETSU4_BAIKASTR"))
+            Assert.Equal("試験上質紙 1,200", Texts(frm, "txt_KAMINE_NAME", "txt_KAMINE_SURYO"))
+            Assert.Equal("断裁 運賃", Texts(frm, "txt_KAKO1_NAME", "txt_KAKO2_NAME"))
+            Enter(frm, "txt_NOHIN_COM", "午前中必着")
+
+            Dim confirmed As List(Of String) = Answer("保存確認", DialogResult.Yes)
+            Press(Find(Of Control)(frm, "txt_NOHIN_COM"), Keys.F3)
+            Pump()
+            Assert.Equal({"保存確認"}, confirmed)
+            Assert.True(Find(Of Control)(frm, "txt_INPUT_CODE").Enabled)
+            Assert.Equal("", Texts(frm, "txt_TKNAME"))
+
+            Dim saved As DataRow = Rows("SELECT * FROM T_PRINT WHERE 入力者 = 9852").Single()
+            Assert.Equal("20240316 PS-9852-A 0 試験商事 会社案内 1000 試験製版所 断裁 2000 3000 運賃 午前中必着",
+                         $"{saved("計算日")} {saved("見積ＩＤ")} {saved("見積ＩＤ枝番")} {saved("TKNAME")} {saved("SHNAME")} {CInt(saved("SURYO_ATAI"))} {saved("BETSU4_NAME")} " &
+                         $"{saved("KAKO1_NAME")} {CInt(saved("KAKO1_GENKA"))} {CInt(saved("KAKO1_MITSU"))} {saved("KAKO2_NAME")} {saved("NOHIN_COM")}")
+
+            ' Reopened in the screen the menu opens anew.
+            frm = OpenScreen(owner)
+            EnterKey(frm)
+            Assert.Equal("データを編集します．．．", Find(Of Label)(frm, "lbl_EditMsg").Text)
+            Assert.Equal("試験商事 会社案内 試験製版所 断裁 運賃 午前中必着", Texts(frm, "txt_TKNAME", "txt_SHNAME", "txt_BETSU4_NAME", "txt_KAKO1_NAME", "txt_KAKO2_NAME", "txt_NOHIN_COM"))
+            Assert.True(Find(Of Control)(frm, "FuncDelete").Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ASlipWithoutItsKeyIsRefused()
+        Using owner As New Form
+            Dim frm As mestimate.MMX104 = OpenScreen(owner)
+            Enter(frm, "txt_Mitsumori_Id", "PS-9852-A")
+            Dim refused As List(Of String) = Answer("エラー", DialogResult.OK)
+            Enter(frm, "num_IdEda", "0")
+            Assert.Equal({"エラー"}, refused)
+            Assert.Equal("", Find(Of Label)(frm, "lbl_EditMsg").Text)
+            Assert.True(Find(Of Control)(frm, "txt_INPUT_CODE").Enabled)
+            Assert.False(Find(Of Control)(frm, "FuncSave").Enabled)
+        End Using
+        Assert.Empty(Rows("SELECT 管理番号 FROM T_PRINT WHERE 入力者 = 9852 OR 見積ＩＤ = 'PS-9852-A'"))
+    End Sub
+
+    <Fact>
+    Public Sub TheLampChoiceIsWrittenToTheIniAndReadBack()
+        Dim ini As String = Application.StartupPath + "\mthb401V2.ini"
+        Using owner As New Form
+            Dim frm As mestimate.MMX104 = OpenScreen(owner)
+            Assert.Equal(Color.Yellow, Find(Of Control)(frm, "btnPrintNothing").BackColor)
+            Find(Of Button)(frm, "btnPrintLaser").PerformClick()
+            Assert.Equal("2", MyUtility.Ini.GetIniString(ini, "REPORT", "OUTPUT", False))
+            Find(Of Button)(frm, "btnPrintTractor").PerformClick()
+            Assert.Equal("1", MyUtility.Ini.GetIniString(ini, "REPORT", "OUTPUT", False))
+            frm = OpenScreen(owner)
+            Assert.Equal(Color.Yellow, Find(Of Control)(frm, "btnPrintTractor").BackColor)
+            Assert.Equal(Color.Olive, Find(Of Control)(frm, "btnPrintLaser").BackColor)
+            Find(Of Button)(frm, "btnPrintNothing").PerformClick()
+            Assert.Equal("0", MyUtility.Ini.GetIniString(ini, "REPORT", "OUTPUT", False))
+        End Using
+    End Sub
+
+End Class

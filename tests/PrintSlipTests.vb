@@ -1,3 +1,4 @@
+Imports ClosedXML.Excel
 Imports MySqlDB
 Imports Xunit
 
@@ -64,17 +65,30 @@ Public Class PrintSlipTests
     ''' <summary>Shows the tab that holds the box, clicks into it, replaces its text and presses Enter.</summary>
     Private Shared Sub Enter(ByVal frm As Form, ByVal name As String, ByVal text As String)
         Dim box As TextBoxBase = Find(Of TextBoxBase)(frm, name)
-        Dim page As Control = box.Parent
-        While page IsNot Nothing AndAlso Not TypeOf page Is TabPage
-            page = page.Parent
-        End While
-        If page IsNot Nothing Then CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
-        Pump()
+        ShowTab(box)
         box.Focus()
         box.SelectAll()
         Type(box, text)
         Press(box, Keys.Enter)
         Pump()
+    End Sub
+
+    ''' <summary>Shows the tab that holds the control.</summary>
+    Private Shared Sub ShowTab(ByVal ctl As Control)
+        Dim page As Control = ctl.Parent
+        While page IsNot Nothing AndAlso Not TypeOf page Is TabPage
+            page = page.Parent
+        End While
+        If page IsNot Nothing Then CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
+        Pump()
+    End Sub
+
+    ''' <summary>Shows the tab that holds the button and clicks it.</summary>
+    Private Shared Sub ClickButton(ByVal frm As Form, ByVal name As String)
+        Dim button As Button = Find(Of Button)(frm, name)
+        ShowTab(button)
+        Assert.True(button.CanSelect, name)
+        button.PerformClick()
     End Sub
 
     ''' <summary>Types the key: 入力者, 計算日, 見積ID, 枝番 with Enter on the last one.</summary>
@@ -157,6 +171,50 @@ Public Class PrintSlipTests
             Assert.Equal(Color.Olive, Find(Of Control)(frm, "btnPrintLaser").BackColor)
             Find(Of Button)(frm, "btnPrintNothing").PerformClick()
             Assert.Equal("0", MyUtility.Ini.GetIniString(ini, "REPORT", "OUTPUT", False))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ASlipSavedWithTheLaserLampIsIssued()
+        Dim saveTo As String = IO.Path.Combine(IO.Path.GetTempPath(), "slip_9852.xlsx")
+        IO.File.Delete(saveTo)
+        Using owner As New Form
+            Dim frm As mestimate.MMX104 = OpenScreen(owner)
+            EnterKey(frm)
+            Enter(frm, "txt_TKNAME", "試験印刷所")
+            Enter(frm, "txt_SHNAME", "名刺")
+            Find(Of Button)(frm, "btnPrintLaser").PerformClick()
+            Dim confirmed As List(Of String) = Answer("保存確認", DialogResult.Yes)
+            Ui.WhenShown(Of MyPrintMaster.ViewerDialog)(Sub() Press(Find(Of Control)(frm, "txt_SHNAME"), Keys.F3),
+                                                        Sub(viewer)
+                                                            viewer.AutoSaveExcel(saveTo)
+                                                            viewer.Close()
+                                                        End Sub)
+            Pump()
+            Assert.Equal({"保存確認"}, confirmed)
+            Find(Of Button)(frm, "btnPrintNothing").PerformClick()
+        End Using
+        Using book As New XLWorkbook(saveTo)
+            Dim sheet As IXLWorksheet = book.Worksheet(1)
+            Dim marker = Function(name As String) sheet.Column(1).CellsUsed().First(Function(c) c.GetString() = name).CellRight().GetString()
+            Assert.Equal(" 試験印刷所", marker("受注先名"))
+            Assert.Equal(" 名刺", marker("商品名"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheDeliveryDialogsEditComesBackIntoTheSlip()
+        Using owner As New Form
+            Dim frm As mestimate.MMX104 = OpenScreen(owner)
+            EnterKey(frm)
+            Ui.WhenShown(Of mestimate.MMX104Nohinsaki)(
+                Sub() ClickButton(frm, "btnNohinEdit"),
+                Sub(dialog)
+                    Enter(dialog, "txt_NOHIN_BASYO_NAME", "試験倉庫")
+                    Enter(dialog, "txt_NOHIN_BASYO_ADR", "東京都千代田区1-1")
+                    Find(Of Button)(dialog, "btnCopy").PerformClick()
+                End Sub)
+            Assert.Equal("試験倉庫 東京都千代田区1-1", Texts(frm, "txt_NOHIN_BASYO_NAME", "txt_NOHIN_BASYO_ADR"))
         End Using
     End Sub
 

@@ -73,7 +73,7 @@ Partial Public Class MMX104
             '削除・再発行は登録済みの印刷伝票のみ
             Me.FuncDeleteEnabled = (EditMode = EditModeType.DataEdit)
             Me.FuncViewEnabled = False
-            Me.FuncPrintEnabled = False
+            Me.FuncPrintEnabled = (EditMode = EditModeType.DataEdit)
             Me.FuncCancelEnabled = True
             Me.FuncCloseEnabled = True
         Else
@@ -111,6 +111,27 @@ Partial Public Class MMX104
                 Return ProcessDelete()
             Else
                 Return False
+            End If
+        Catch ex As Exception
+            MyMessage.MessageManager.ExceptionMsg(ex)
+        End Try
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' 再発行：表示中の印刷伝票を frmPrint_401V2 で発行する
+    ''' </summary>
+    Protected Overrides Function PrintClick() As Boolean
+        Try
+            If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Print) = System.Windows.Forms.DialogResult.Yes Then
+                Using showFrm As New MyPrintMaster.frmPrint_401V2
+                    showFrm.TARGET_INPUT = clsUtil.nz(txt_INPUT_CODE.OutValue, 0)
+                    showFrm.TARGET_YMD = clsUtil.nz(dte_MitsumoriYmd.YMDValue, 0)
+                    showFrm.TARGET_ID = clsUtil.nz(txt_Mitsumori_Id.OutValue, "").ToString
+                    showFrm.TARGET_EDA = clsUtil.nz(num_IdEda.OutValue, 0)
+                    showFrm.ShowDialog()
+                End Using
+                Return True
             End If
         Catch ex As Exception
             MyMessage.MessageManager.ExceptionMsg(ex)
@@ -314,6 +335,77 @@ Partial Public Class MMX104
         If CallDisplay() Then
             e.MoveCancel = True
         End If
+    End Sub
+
+    Private Sub txt_TNCODE_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_TNCODE.Leave
+        txt_TNCODE_EnterKeyDown(Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' 社員検索（入力者・担当者）
+    ''' </summary>
+    Private Sub btnSearch_InputCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch_InputCode.Click
+        Me_SearchSyain(txt_INPUT_CODE, lbl_INPUT_NAME)
+    End Sub
+
+    Private Sub btnSearch_Tanto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch_Tanto.Click
+        Me_SearchSyain(txt_TNCODE, lbl_TNNAME)
+    End Sub
+
+    Private Sub Me_SearchSyain(ByVal code As CommonControl.ExText, ByVal name As CommonControl.ExLabel)
+        Dim mng As New MySearch.SearchManager(SearchManager.eSearchType.SearchSyain)
+        mng.ParamCategory = String.Empty
+        mng.ParamIsMultiple = False
+        mng.ParamCondition = String.Empty
+        mng.ShowForm(Nothing)
+        Me.Activate()
+        If mng.IsSelect Then
+            code.InValue = mng.ReturnValue(0).ToString
+            name.InValue = mng.ReturnName(0).ToString
+        End If
+        code.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' 見積ＩＤ検索（原価計算）・登録済の印刷伝票検索：選んだキー（入力者・計算日・見積ＩＤ・枝番）で表示する
+    ''' </summary>
+    Private Sub btnSearch_MitsumoriID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch_MitsumoriID.Click
+        Me_SearchKey(SearchManager.eSearchType.SearchMitsumoriID)
+    End Sub
+
+    Private Sub btnSearch_Print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch_Print.Click
+        Me_SearchKey(SearchManager.eSearchType.SearchPrint)
+    End Sub
+
+    Private Sub Me_SearchKey(ByVal type As SearchManager.eSearchType)
+        Dim mng As New MySearch.SearchManager(type)
+        mng.ParamCategory = String.Empty
+        mng.ParamIsMultiple = False
+        mng.ParamCondition = String.Empty
+        mng.ShowForm(Nothing)
+        Me.Activate()
+        If mng.IsSelect Then
+            txt_INPUT_CODE.InValue = CInt(clsUtil.nz(mng.ReturnValue(1), 0)).ToString '入力者
+            txt_INPUT_CODE_EnterKeyDown(Nothing)
+            dte_MitsumoriYmd.InValue = mng.ReturnValue(2).ToString   '計算日
+            txt_Mitsumori_Id.InValue = mng.ReturnValue(3).ToString   '見積ID
+            num_IdEda.InValue = CInt(clsUtil.nz(mng.ReturnValue(4), 0)).ToString  '見積ID枝番
+            CallDisplay()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' 納先：納品先名・住所を MMX104Nohinsaki で編集して戻す
+    ''' </summary>
+    Private Sub btnNohinEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNohinEdit.Click
+        Using dlg As New MMX104Nohinsaki
+            dlg.NohinsakiNameValue = clsUtil.nz(txt_NOHIN_BASYO_NAME.OutValue, "").ToString
+            dlg.NohinsakiAdrValue = clsUtil.nz(txt_NOHIN_BASYO_ADR.OutValue, "").ToString
+            If dlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                txt_NOHIN_BASYO_NAME.InValue = dlg.NohinsakiNameValue
+                txt_NOHIN_BASYO_ADR.InValue = dlg.NohinsakiAdrValue
+            End If
+        End Using
     End Sub
 
     ''' <summary>

@@ -22,7 +22,9 @@ Public Class PrintSlipTests
             "DELETE FROM T_GENKA WHERE 入力者 = 9852",
             "DELETE FROM T_PRINT WHERE 入力者 = 9852",
             "DELETE FROM M_SYAIN WHERE 社員コード = 9852",
-            "INSERT INTO M_SYAIN (削除区分, 社員コード, 社員名称) VALUES (0, 9852, '伝票 四郎')")
+            "INSERT INTO M_SYAIN (削除区分, 社員コード, 社員名称) VALUES (0, 9852, '伝票 四郎')",
+            "DELETE FROM M_MEISYO WHERE 区分ＩＤ = 705 AND 区分コード = 52",
+            "INSERT INTO M_MEISYO (削除区分, 区分ＩＤ, 区分コード, 区分ＩＤコード, 区分名称) VALUES (0, 705, 52, 70500052, '試験版下所')")
         ' 発行無: a save issues no slip.
         MyUtility.Ini.PutIniString(Application.StartupPath + "\mthb401V2.ini", "REPORT", "OUTPUT", "0")
     End Sub
@@ -215,6 +217,21 @@ Public Class PrintSlipTests
                     Find(Of Button)(dialog, "btnCopy").PerformClick()
                 End Sub)
             Assert.Equal("試験倉庫 東京都千代田区1-1", Texts(frm, "txt_NOHIN_BASYO_NAME", "txt_NOHIN_BASYO_ADR"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ACodeShowsItsNameAndEscSwitchesTheTab()
+        Using owner As New Form
+            Dim frm As mestimate.MMX104 = OpenScreen(owner)
+            EnterKey(frm)
+            Enter(frm, "txt_BETSU2_CODE", "52")
+            Assert.Equal("試験版下所", Texts(frm, "txt_BETSU2_NAME"))
+            Dim tab As TabControl = Find(Of TabControl)(frm, "tabPrint")
+            Dim before As Integer = tab.SelectedIndex
+            Press(Find(Of Control)(frm, "txt_BETSU2_NAME"), Keys.Escape)
+            Pump()
+            Assert.Equal((before + 1) Mod tab.TabCount, tab.SelectedIndex)
         End Using
     End Sub
 

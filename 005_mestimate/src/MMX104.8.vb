@@ -26,6 +26,8 @@ Partial Public Class MMX104
         Try
             SetFuncKeyProperty()
             InitializeControl()
+            '名称マスタのコード（紙・寸法・色・工程・別請求・紙値段・加工値段）の検索ボタンと名称表示
+            Me_AddMeisyoHandler(Me.Controls)
             ProcessCancel()
             Me_FormPrintLamp()
             ChangeFuncKeyEnabled()
@@ -35,6 +37,25 @@ Partial Public Class MMX104
         End Try
     End Sub
 #End Region
+
+    ''' <summary>
+    ''' ESC：タブ切替（次のタブへ、最後のタブからは最初へ）／F6：グループスキップ（今のグループの次の項目へ）
+    ''' </summary>
+    Private Sub Form_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        Select Case e.KeyCode
+            Case Keys.Escape
+                tabPrint.SelectedIndex = (tabPrint.SelectedIndex + 1) Mod tabPrint.TabCount
+                tabPrint.SelectedTab.SelectNextControl(Nothing, True, True, True, True)
+                e.Handled = True
+            Case Keys.F6
+                Dim group As Control = Me.ActiveControl
+                While group IsNot Nothing AndAlso group.Parent IsNot Nothing AndAlso Not TypeOf group.Parent Is TabPage AndAlso Not group.Parent Is Me
+                    group = group.Parent
+                End While
+                If group IsNot Nothing Then Me.SelectNextControl(group, True, True, True, True)
+                e.Handled = True
+        End Select
+    End Sub
 
 #Region "ファンクションキーイベントオーバーライド"
 
@@ -406,6 +427,60 @@ Partial Public Class MMX104
                 txt_NOHIN_BASYO_ADR.InValue = dlg.NohinsakiAdrValue
             End If
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' 名称区分：ProcessSave がコードの前に付ける区分（紙 701・寸法 702・色 703・工程 704・別請求 705・紙値段 706・加工値段 707）、ほかは 0
+    ''' </summary>
+    Private Shared Function Me_MeisyoKubun(ByVal codeName As String) As Integer
+        If codeName Like "txt_KAMI_CODE#" Then Return 701
+        If codeName Like "txt_SUNPOU_CODE#" Then Return 702
+        If codeName Like "txt_*_COLOR" Then Return 703
+        If codeName Like "txt_KOTEI#_CODE" Then Return 704
+        If codeName Like "txt_BETSU#_CODE" Then Return 705
+        If codeName Like "txt_KAMINE*_CODE" Then Return 706
+        If codeName Like "txt_KAKO*_CODE" Then Return 707
+        Return 0
+    End Function
+
+    Private Sub Me_AddMeisyoHandler(ByVal controls As Control.ControlCollection)
+        For Each ctl As Control In controls
+            If TypeOf ctl Is CommonControl.ExSearchButton AndAlso Me_MeisyoKubun("txt_" & ctl.Name.Substring(4)) <> 0 Then
+                AddHandler ctl.Click, AddressOf btn_Meisyo_Click
+            ElseIf TypeOf ctl Is CommonControl.ExText AndAlso Me_MeisyoKubun(ctl.Name) <> 0 Then
+                AddHandler ctl.Leave, AddressOf txt_Meisyo_Leave
+            End If
+            If ctl.HasChildren Then Me_AddMeisyoHandler(ctl.Controls)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' コードの検索ボタン：名称マスタをその区分で検索して、コードと名称を入れる
+    ''' </summary>
+    Private Sub btn_Meisyo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim code As CommonControl.ExText = Me.Controls.Find("txt_" & CType(sender, Control).Name.Substring(4), True)(0)
+        Dim mng As New MySearch.SearchManager(SearchManager.eSearchType.SearchMeisyo)
+        mng.ParamCategory = Me_MeisyoKubun(code.Name).ToString
+        mng.ParamIsMultiple = False
+        mng.ParamCondition = String.Empty
+        mng.ShowForm(Nothing)
+        Me.Activate()
+        If mng.IsSelect Then
+            code.InValue = mng.ReturnValue(0).ToString
+            txt_Meisyo_Leave(code, Nothing)
+        End If
+        code.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' コードを出るとき：名称欄（CODE を NAME にした欄）に名称マスタの名称を入れる（0・空は消す）
+    ''' </summary>
+    Private Sub txt_Meisyo_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim code As CommonControl.ExText = CType(sender, CommonControl.ExText)
+        Dim names As Control() = Me.Controls.Find(code.Name.Replace("_CODE", "_NAME"), True)
+        If code.Name.IndexOf("_CODE") < 0 OrElse names.Length = 0 Then Return
+        Dim value As Integer = CInt(clsUtil.nz(code.OutValue, 0))
+        CType(names(0), Object).InValue = If(value = 0, String.Empty, SqlGet.名称マスタ区分名称(Me_MeisyoKubun(code.Name) * 100000 + value, ""))
     End Sub
 
     ''' <summary>

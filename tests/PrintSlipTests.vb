@@ -128,6 +128,7 @@ Public Class PrintSlipTests
             Assert.Equal({"保存確認"}, confirmed)
             Assert.True(Find(Of Control)(frm, "txt_INPUT_CODE").Enabled)
             Assert.Equal("", Texts(frm, "txt_TKNAME"))
+            Assert.Equal("本社用商品", Texts(frm, "ExLabel1"))
 
             Dim saved As DataRow = Rows("SELECT * FROM T_PRINT WHERE 入力者 = 9852").Single()
             Assert.Equal("20240316 PS-9852-A 0 試験商事 会社案内 1000 試験製版所 断裁 2000 3000 運賃 午前中必着",

@@ -308,11 +308,11 @@ Partial Public Class MMX104
     End Function
 
     ''' <summary>
-    ''' 入力項目を再帰的に消す（ランプのボタンは消さない）
+    ''' 入力項目を再帰的に消す（見出しの ExLabel とランプのボタンは消さない）
     ''' </summary>
     Private Sub Me_ClearControls(ByVal controls As Control.ControlCollection)
         For Each ctl As Control In controls
-            If TypeOf ctl Is CommonControl.ExText OrElse TypeOf ctl Is CommonControl.ExLabel OrElse TypeOf ctl Is CommonControl.ExDate Then
+            If TypeOf ctl Is CommonControl.ExText OrElse (TypeOf ctl Is CommonControl.ExLabel AndAlso ctl.Name.StartsWith("lbl_")) OrElse TypeOf ctl Is CommonControl.ExDate Then
                 CType(ctl, Object).InValue = String.Empty
             ElseIf TypeOf ctl Is CommonControl.ExNumber Then
                 CType(ctl, CommonControl.ExNumber).Value = Nothing

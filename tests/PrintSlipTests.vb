@@ -236,4 +236,25 @@ Public Class PrintSlipTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AnAfterProcessRowTakesInputOnlyWhenSelected()
+        Using owner As New Form
+            Dim frm As mestimate.MMX104 = OpenScreen(owner)
+            EnterKey(frm)
+            Dim selectBox As CheckBox = Find(Of CheckBox)(frm, "chk_AFTER_T_SELECT")
+            Dim hariBox As CheckBox = Find(Of CheckBox)(frm, "chk_AFTER_T_KBN2")
+            ShowTab(selectBox)
+            Assert.False(Find(Of Control)(frm, "txt_AFTER_T_COM").CanSelect)
+            selectBox.Focus()
+            selectBox.Checked = True
+            Pump()
+            Assert.True(Find(Of Control)(frm, "txt_AFTER_T_COM").CanSelect)
+            Assert.False(Find(Of Control)(frm, "pnl_AFTER_T_KBN2_AUTO").Enabled)
+            hariBox.Checked = True
+            Pump()
+            Assert.True(Find(Of Control)(frm, "pnl_AFTER_T_KBN2_AUTO").Enabled)
+            Assert.False(Find(Of Control)(frm, "txt_AFTER_D_ETC").CanSelect)
+        End Using
+    End Sub
+
 End Class

@@ -484,6 +484,22 @@ Partial Public Class MMX104
     End Sub
 
     ''' <summary>
+    ''' 印刷後の処理：選択（自社・富士ビニール・和歌山ﾄﾑｿﾝ・大一紙工所・その他）にチェックのある行だけ入力でき、ﾄﾑｿﾝの「貼」にチェックのあるときだけ自動・手貼を選べる
+    ''' </summary>
+    Private Sub chk_AFTER_SELECT_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_AFTER_J_SELECT.CheckedChanged, chk_AFTER_F_SELECT.CheckedChanged, chk_AFTER_T_SELECT.CheckedChanged, chk_AFTER_D_SELECT.CheckedChanged, chk_AFTER_X_SELECT.CheckedChanged, chk_AFTER_T_KBN2.CheckedChanged
+        pnl_AFTER_J_DANSAI.Enabled = chk_AFTER_J_SELECT.Checked
+        txt_AFTER_J_COM.Enabled = chk_AFTER_J_SELECT.Checked
+        ExPanel9.Enabled = chk_AFTER_F_SELECT.Checked
+        txt_AFTER_F_ETC.Enabled = chk_AFTER_F_SELECT.Checked
+        ExPanel8.Enabled = chk_AFTER_T_SELECT.Checked
+        txt_AFTER_T_ETC.Enabled = chk_AFTER_T_SELECT.Checked
+        pnl_AFTER_T_KBN2_AUTO.Enabled = chk_AFTER_T_KBN2.Checked
+        ExPanel7.Enabled = chk_AFTER_D_SELECT.Checked
+        txt_AFTER_D_ETC.Enabled = chk_AFTER_D_SELECT.Checked
+        txt_AFTER_X_COM.Enabled = chk_AFTER_X_SELECT.Checked
+    End Sub
+
+    ''' <summary>
     ''' 原価計算から取込：キーの原価計算を伝票に写す
     ''' </summary>
     Private Sub btnRirekiCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRirekiCopy.Click

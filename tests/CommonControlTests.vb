@@ -66,4 +66,14 @@ Public Class CommonControlTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ANumericCodeBoxTakesOnlyDigits()
+        Dim txt As New ExText
+        Format.SetTextFormat(txt, 4, Format.TextType.HankakuSuchi, True)
+        Using frm As Form = ShowFocused(txt)
+            Type(txt, "1a2")
+            Assert.Equal("0012", txt.OutValue)
+        End Using
+    End Sub
+
 End Class

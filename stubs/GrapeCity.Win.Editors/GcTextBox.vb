@@ -2,7 +2,8 @@
 ' a plain TextBox that also holds the InputMan settings the forms give it.
 
 ''' <summary>
-''' Text box. Format, AllowSpace, MaxLengthUnit and HighlightText are only held.
+''' Text box. Format "9" (half-width digits) lets only digits be typed; the other formats,
+''' AllowSpace, MaxLengthUnit and HighlightText are only held.
 ''' </summary>
 Public Class GcTextBox
     Inherits TextBox
@@ -47,6 +48,13 @@ Public Class GcTextBox
             End Select
         End Set
     End Property
+
+    Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
+        If Me.Format = "9" AndAlso Not Char.IsControl(e.KeyChar) AndAlso (e.KeyChar < "0"c OrElse e.KeyChar > "9"c) Then
+            e.Handled = True
+        End If
+        MyBase.OnKeyPress(e)
+    End Sub
 
     Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
     End Sub

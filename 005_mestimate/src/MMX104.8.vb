@@ -45,7 +45,6 @@ Partial Public Class MMX104
         Select Case e.KeyCode
             Case Keys.Escape
                 tabPrint.SelectedIndex = (tabPrint.SelectedIndex + 1) Mod tabPrint.TabCount
-                tabPrint.SelectedTab.SelectNextControl(Nothing, True, True, True, True)
                 e.Handled = True
             Case Keys.F6
                 Dim group As Control = Me.ActiveControl
@@ -55,6 +54,13 @@ Partial Public Class MMX104
                 If group IsNot Nothing Then Me.SelectNextControl(group, True, True, True, True)
                 e.Handled = True
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' タブを切り替えたら（ESC・クリック）、そのタブの最初の項目へ
+    ''' </summary>
+    Private Sub tabPrint_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabPrint.SelectedIndexChanged
+        tabPrint.SelectedTab.SelectNextControl(Nothing, True, True, True, True)
     End Sub
 
 #Region "ファンクションキーイベントオーバーライド"

@@ -124,6 +124,12 @@ CREATE TABLE IF NOT EXISTS T_MITSUMORI (
   受注先名称 VARCHAR(100),
   明細品名 VARCHAR(100),
   明細金額 DECIMAL(14,2),
+  明細区分 INT,
+  相手担当者 VARCHAR(50),
+  取引方法コード INT,
+  有効期限コード INT,
+  備考 VARCHAR(200),
+  別請求管理番号 BIGINT,
   PRIMARY KEY (見積管理番号, 見積行番号)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 CREATE TABLE IF NOT EXISTS T_GENKA (

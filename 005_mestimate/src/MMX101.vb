@@ -32,7 +32,7 @@ Partial Public Class MMX101
     ''' <summary>
     ''' 別請求の行ごとの項目名（T_GENKA の 別請求_＜項目名＞_… 列）。行の並びと同じ。
     ''' </summary>
-    Private Shared ReadOnly BETSU_ITEMS() As String = {"デザイン", "版下", "データ作成", "製版", "焼付", "木型", "予備１", "予備２", "予備３"}
+    Friend Shared ReadOnly BETSU_ITEMS() As String = {"デザイン", "版下", "データ作成", "製版", "焼付", "木型", "予備１", "予備２", "予備３"}
 
     ''' <summary>
     ''' 本社品目コード１～６の列名
@@ -739,7 +739,7 @@ Partial Public Class MMX101
     ''' <summary>
     ''' キーの原価計算の行（削除区分 0、見積ＩＤ枝番順）
     ''' </summary>
-    Private Shared Function Me_GenkaRows(ByVal inputCode As Integer, ByVal ymd As Integer, ByVal mitsumoriId As String) As DataTable
+    Friend Shared Function Me_GenkaRows(ByVal inputCode As Integer, ByVal ymd As Integer, ByVal mitsumoriId As String) As DataTable
         Dim where As New List(Of String)
         where.Add("入力者 = " + inputCode.ToString)
         where.Add("計算日 = " + ymd.ToString)
@@ -760,7 +760,7 @@ Partial Public Class MMX101
         Next
     End Sub
 
-    Private Shared Function Me_Execute(ByVal cmd As SqlserCommand) As Boolean
+    Friend Shared Function Me_Execute(ByVal cmd As SqlserCommand) As Boolean
         Select Case cmd.Execute
             Case SqlDB.SqlStatus.Lock
                 MyMessage.MessageManager.LockMsg()

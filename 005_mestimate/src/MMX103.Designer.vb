@@ -111,7 +111,7 @@ Partial Class MMX103
         Me.ExLabel1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExLabel1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ExLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExLabel1.Location = New System.Drawing.Point(360, 106)
+        Me.ExLabel1.Location = New System.Drawing.Point(440, 136)
         Me.ExLabel1.Name = "ExLabel1"
         Me.ExLabel1.Size = New System.Drawing.Size(104, 23)
         Me.ExLabel1.Text = "見積管理番号"
@@ -122,7 +122,7 @@ Partial Class MMX103
         Me.txt_KanriNo.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt_KanriNo.HighlightText = True
         Me.txt_KanriNo.IsKey = True
-        Me.txt_KanriNo.Location = New System.Drawing.Point(466, 106)
+        Me.txt_KanriNo.Location = New System.Drawing.Point(546, 136)
         Me.txt_KanriNo.Name = "txt_KanriNo"
         Me.txt_KanriNo.Size = New System.Drawing.Size(100, 23)
         Me.txt_KanriNo.TabIndex = 0
@@ -134,7 +134,7 @@ Partial Class MMX103
         Me.btnSearch_KanriNo.TabStop = False
         Me.btnSearch_KanriNo.UseVisualStyleBackColor = True
         Me.btnSearch_KanriNo.IsKey = True
-        Me.btnSearch_KanriNo.Location = New System.Drawing.Point(568, 104)
+        Me.btnSearch_KanriNo.Location = New System.Drawing.Point(648, 134)
         Me.btnSearch_KanriNo.Name = "btnSearch_KanriNo"
         Me.btnSearch_KanriNo.Size = New System.Drawing.Size(32, 27)
         Me.btnSearch_KanriNo.Text = "検"
@@ -146,7 +146,7 @@ Partial Class MMX103
         Me.btnSearch_Main.TabStop = False
         Me.btnSearch_Main.UseVisualStyleBackColor = True
         Me.btnSearch_Main.IsKey = True
-        Me.btnSearch_Main.Location = New System.Drawing.Point(620, 105)
+        Me.btnSearch_Main.Location = New System.Drawing.Point(700, 135)
         Me.btnSearch_Main.Name = "btnSearch_Main"
         Me.btnSearch_Main.Size = New System.Drawing.Size(150, 25)
         Me.btnSearch_Main.Text = "［履歴一括］"
@@ -158,7 +158,7 @@ Partial Class MMX103
         Me.cbx_MitsumorisyoList.TabStop = False
         Me.cbx_MitsumorisyoList.UseVisualStyleBackColor = True
         Me.cbx_MitsumorisyoList.IsKey = True
-        Me.cbx_MitsumorisyoList.Location = New System.Drawing.Point(780, 108)
+        Me.cbx_MitsumorisyoList.Location = New System.Drawing.Point(840, 138)
         Me.cbx_MitsumorisyoList.Name = "cbx_MitsumorisyoList"
         Me.cbx_MitsumorisyoList.Size = New System.Drawing.Size(120, 19)
         Me.cbx_MitsumorisyoList.Text = "一覧表示"
@@ -178,7 +178,7 @@ Partial Class MMX103
         Me.ExGroupBox1.Controls.Add(Me.btnBetsu)
         Me.ExGroupBox1.Controls.Add(Me.hide_BetsuGenkaKeisanKanriNo)
         Me.ExGroupBox1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.ExGroupBox1.Location = New System.Drawing.Point(33, 138)
+        Me.ExGroupBox1.Location = New System.Drawing.Point(33, 168)
         Me.ExGroupBox1.Name = "ExGroupBox1"
         Me.ExGroupBox1.Size = New System.Drawing.Size(950, 92)
         Me.ExGroupBox1.TabIndex = 1
@@ -317,7 +317,7 @@ Partial Class MMX103
         Me.ExLabel9.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ExLabel9.ForeColor = System.Drawing.Color.Red
         Me.ExLabel9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExLabel9.Location = New System.Drawing.Point(43, 240)
+        Me.ExLabel9.Location = New System.Drawing.Point(43, 270)
         Me.ExLabel9.Name = "ExLabel9"
         Me.ExLabel9.Size = New System.Drawing.Size(104, 23)
         Me.ExLabel9.Text = "得意先"
@@ -327,7 +327,7 @@ Partial Class MMX103
         Me.txt_TkName.DropDown.AllowDrop = False
         Me.txt_TkName.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt_TkName.HighlightText = True
-        Me.txt_TkName.Location = New System.Drawing.Point(148, 240)
+        Me.txt_TkName.Location = New System.Drawing.Point(148, 270)
         Me.txt_TkName.Name = "txt_TkName"
         Me.txt_TkName.Size = New System.Drawing.Size(500, 23)
         Me.txt_TkName.TabIndex = 2
@@ -338,7 +338,7 @@ Partial Class MMX103
         Me.ExLabel14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExLabel14.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ExLabel14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExLabel14.Location = New System.Drawing.Point(43, 266)
+        Me.ExLabel14.Location = New System.Drawing.Point(43, 296)
         Me.ExLabel14.Name = "ExLabel14"
         Me.ExLabel14.Size = New System.Drawing.Size(104, 23)
         Me.ExLabel14.Text = "相手担当者"
@@ -348,7 +348,7 @@ Partial Class MMX103
         Me.txt_AiteTanto.DropDown.AllowDrop = False
         Me.txt_AiteTanto.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt_AiteTanto.HighlightText = True
-        Me.txt_AiteTanto.Location = New System.Drawing.Point(148, 266)
+        Me.txt_AiteTanto.Location = New System.Drawing.Point(148, 296)
         Me.txt_AiteTanto.Name = "txt_AiteTanto"
         Me.txt_AiteTanto.Size = New System.Drawing.Size(300, 23)
         Me.txt_AiteTanto.TabIndex = 3
@@ -359,7 +359,7 @@ Partial Class MMX103
         Me.ExLabel4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExLabel4.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ExLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExLabel4.Location = New System.Drawing.Point(43, 292)
+        Me.ExLabel4.Location = New System.Drawing.Point(43, 322)
         Me.ExLabel4.Name = "ExLabel4"
         Me.ExLabel4.Size = New System.Drawing.Size(104, 23)
         Me.ExLabel4.Text = "取引方法"
@@ -369,7 +369,7 @@ Partial Class MMX103
         Me.txt_TorihikiHohoCode.DropDown.AllowDrop = False
         Me.txt_TorihikiHohoCode.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt_TorihikiHohoCode.HighlightText = True
-        Me.txt_TorihikiHohoCode.Location = New System.Drawing.Point(148, 292)
+        Me.txt_TorihikiHohoCode.Location = New System.Drawing.Point(148, 322)
         Me.txt_TorihikiHohoCode.Name = "txt_TorihikiHohoCode"
         Me.txt_TorihikiHohoCode.Size = New System.Drawing.Size(50, 23)
         Me.txt_TorihikiHohoCode.TabIndex = 4
@@ -380,7 +380,7 @@ Partial Class MMX103
         Me.btnSearch_TorihikiHoho.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.btnSearch_TorihikiHoho.TabStop = False
         Me.btnSearch_TorihikiHoho.UseVisualStyleBackColor = True
-        Me.btnSearch_TorihikiHoho.Location = New System.Drawing.Point(199, 290)
+        Me.btnSearch_TorihikiHoho.Location = New System.Drawing.Point(199, 320)
         Me.btnSearch_TorihikiHoho.Name = "btnSearch_TorihikiHoho"
         Me.btnSearch_TorihikiHoho.Size = New System.Drawing.Size(32, 27)
         Me.btnSearch_TorihikiHoho.Text = "検"
@@ -390,7 +390,7 @@ Partial Class MMX103
         Me.txt_TorihikiHohoName.DropDown.AllowDrop = False
         Me.txt_TorihikiHohoName.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt_TorihikiHohoName.HighlightText = True
-        Me.txt_TorihikiHohoName.Location = New System.Drawing.Point(233, 292)
+        Me.txt_TorihikiHohoName.Location = New System.Drawing.Point(233, 322)
         Me.txt_TorihikiHohoName.Name = "txt_TorihikiHohoName"
         Me.txt_TorihikiHohoName.Size = New System.Drawing.Size(250, 23)
         Me.txt_TorihikiHohoName.TabIndex = 5
@@ -401,7 +401,7 @@ Partial Class MMX103
         Me.ExLabel6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExLabel6.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ExLabel6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExLabel6.Location = New System.Drawing.Point(500, 292)
+        Me.ExLabel6.Location = New System.Drawing.Point(500, 322)
         Me.ExLabel6.Name = "ExLabel6"
         Me.ExLabel6.Size = New System.Drawing.Size(104, 23)
         Me.ExLabel6.Text = "有効期限"
@@ -411,7 +411,7 @@ Partial Class MMX103
         Me.txt_YukokigenCode.DropDown.AllowDrop = False
         Me.txt_YukokigenCode.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt_YukokigenCode.HighlightText = True
-        Me.txt_YukokigenCode.Location = New System.Drawing.Point(605, 292)
+        Me.txt_YukokigenCode.Location = New System.Drawing.Point(605, 322)
         Me.txt_YukokigenCode.Name = "txt_YukokigenCode"
         Me.txt_YukokigenCode.Size = New System.Drawing.Size(50, 23)
         Me.txt_YukokigenCode.TabIndex = 6
@@ -422,7 +422,7 @@ Partial Class MMX103
         Me.btnSearch_Yukokigen.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.btnSearch_Yukokigen.TabStop = False
         Me.btnSearch_Yukokigen.UseVisualStyleBackColor = True
-        Me.btnSearch_Yukokigen.Location = New System.Drawing.Point(656, 290)
+        Me.btnSearch_Yukokigen.Location = New System.Drawing.Point(656, 320)
         Me.btnSearch_Yukokigen.Name = "btnSearch_Yukokigen"
         Me.btnSearch_Yukokigen.Size = New System.Drawing.Size(32, 27)
         Me.btnSearch_Yukokigen.Text = "検"
@@ -432,7 +432,7 @@ Partial Class MMX103
         Me.txt_YukokigenName.DropDown.AllowDrop = False
         Me.txt_YukokigenName.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt_YukokigenName.HighlightText = True
-        Me.txt_YukokigenName.Location = New System.Drawing.Point(690, 292)
+        Me.txt_YukokigenName.Location = New System.Drawing.Point(690, 322)
         Me.txt_YukokigenName.Name = "txt_YukokigenName"
         Me.txt_YukokigenName.Size = New System.Drawing.Size(250, 23)
         Me.txt_YukokigenName.TabIndex = 7
@@ -443,7 +443,7 @@ Partial Class MMX103
         Me.ExLabel21.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExLabel21.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ExLabel21.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExLabel21.Location = New System.Drawing.Point(43, 318)
+        Me.ExLabel21.Location = New System.Drawing.Point(43, 348)
         Me.ExLabel21.Name = "ExLabel21"
         Me.ExLabel21.Size = New System.Drawing.Size(104, 23)
         Me.ExLabel21.Text = "受渡期日"
@@ -452,7 +452,7 @@ Partial Class MMX103
         '
         Me.dte_UkeYmd.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.dte_UkeYmd.HighlightText = GrapeCity.Win.Editors.HighlightText.All
-        Me.dte_UkeYmd.Location = New System.Drawing.Point(148, 318)
+        Me.dte_UkeYmd.Location = New System.Drawing.Point(148, 348)
         Me.dte_UkeYmd.Name = "dte_UkeYmd"
         Me.dte_UkeYmd.Size = New System.Drawing.Size(130, 23)
         Me.dte_UkeYmd.TabIndex = 8
@@ -464,7 +464,7 @@ Partial Class MMX103
         Me.ExLabel5.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ExLabel5.ForeColor = System.Drawing.Color.Red
         Me.ExLabel5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExLabel5.Location = New System.Drawing.Point(300, 318)
+        Me.ExLabel5.Location = New System.Drawing.Point(300, 348)
         Me.ExLabel5.Name = "ExLabel5"
         Me.ExLabel5.Size = New System.Drawing.Size(104, 23)
         Me.ExLabel5.Text = "見積日"
@@ -473,7 +473,7 @@ Partial Class MMX103
         '
         Me.dte_MitsumoriPrintYmd.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.dte_MitsumoriPrintYmd.HighlightText = GrapeCity.Win.Editors.HighlightText.All
-        Me.dte_MitsumoriPrintYmd.Location = New System.Drawing.Point(405, 318)
+        Me.dte_MitsumoriPrintYmd.Location = New System.Drawing.Point(405, 348)
         Me.dte_MitsumoriPrintYmd.Name = "dte_MitsumoriPrintYmd"
         Me.dte_MitsumoriPrintYmd.Size = New System.Drawing.Size(130, 23)
         Me.dte_MitsumoriPrintYmd.TabIndex = 9
@@ -484,7 +484,7 @@ Partial Class MMX103
         Me.ExLabel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExLabel2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ExLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExLabel2.Location = New System.Drawing.Point(43, 344)
+        Me.ExLabel2.Location = New System.Drawing.Point(43, 374)
         Me.ExLabel2.Name = "ExLabel2"
         Me.ExLabel2.Size = New System.Drawing.Size(104, 23)
         Me.ExLabel2.Text = "備考"
@@ -494,7 +494,7 @@ Partial Class MMX103
         Me.txt_Biko.DropDown.AllowDrop = False
         Me.txt_Biko.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt_Biko.HighlightText = True
-        Me.txt_Biko.Location = New System.Drawing.Point(148, 344)
+        Me.txt_Biko.Location = New System.Drawing.Point(148, 374)
         Me.txt_Biko.Name = "txt_Biko"
         Me.txt_Biko.Size = New System.Drawing.Size(700, 23)
         Me.txt_Biko.TabIndex = 10
@@ -503,7 +503,7 @@ Partial Class MMX103
         '
         Me.Label1.AutoSize = True
         Me.Label1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Label1.Location = New System.Drawing.Point(43, 374)
+        Me.Label1.Location = New System.Drawing.Point(43, 404)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(120, 15)
         Me.Label1.Text = "見積明細"
@@ -512,7 +512,7 @@ Partial Class MMX103
         '
         Me.Label2.AutoSize = True
         Me.Label2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Label2.Location = New System.Drawing.Point(660, 374)
+        Me.Label2.Location = New System.Drawing.Point(660, 404)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(120, 15)
         Me.Label2.Text = "別請求"
@@ -525,7 +525,7 @@ Partial Class MMX103
         Me.spdList.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.spdList.HorizontalScrollBarPolicy = FarPoint.Win.Spread.ScrollBarPolicy.Never
         Me.spdList.Sheets.AddRange(New FarPoint.Win.Spread.SheetView() {Me.spdSheet})
-        Me.spdList.Location = New System.Drawing.Point(43, 392)
+        Me.spdList.Location = New System.Drawing.Point(43, 422)
         Me.spdList.Name = "spdList"
         Me.spdList.Size = New System.Drawing.Size(600, 260)
         Me.spdList.TabIndex = 11
@@ -559,7 +559,7 @@ Partial Class MMX103
         Me.spdBetsu.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.spdBetsu.HorizontalScrollBarPolicy = FarPoint.Win.Spread.ScrollBarPolicy.Never
         Me.spdBetsu.Sheets.AddRange(New FarPoint.Win.Spread.SheetView() {Me.spdBetsu_Sheet1})
-        Me.spdBetsu.Location = New System.Drawing.Point(660, 392)
+        Me.spdBetsu.Location = New System.Drawing.Point(660, 422)
         Me.spdBetsu.Name = "spdBetsu"
         Me.spdBetsu.Size = New System.Drawing.Size(323, 260)
         Me.spdBetsu.TabIndex = 12
@@ -591,7 +591,7 @@ Partial Class MMX103
         Me.ExLabel8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ExLabel8.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ExLabel8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExLabel8.Location = New System.Drawing.Point(43, 662)
+        Me.ExLabel8.Location = New System.Drawing.Point(43, 692)
         Me.ExLabel8.Name = "ExLabel8"
         Me.ExLabel8.Size = New System.Drawing.Size(104, 23)
         Me.ExLabel8.Text = "合計金額"
@@ -600,7 +600,7 @@ Partial Class MMX103
         '
         Me.lblGide.AutoSize = True
         Me.lblGide.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblGide.Location = New System.Drawing.Point(150, 666)
+        Me.lblGide.Location = New System.Drawing.Point(150, 696)
         Me.lblGide.Name = "lblGide"
         Me.lblGide.Size = New System.Drawing.Size(300, 15)
         '

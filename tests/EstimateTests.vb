@@ -160,6 +160,25 @@ Public Class EstimateTests
     End Sub
 
     <Fact>
+    Public Sub DeletingAnEstimateDeletesItsLinesAndUnlinksItsCostCalculation()
+        Run("INSERT INTO T_GENKA (削除区分, 管理番号, 入力者, 計算日, 見積ＩＤ, 見積ＩＤ枝番, 見積管理番号) VALUES (0, 985300003, 9853, 20240318, 'ES-9853-B', 0, 98530002)",
+            "INSERT INTO T_MITSUMORI (削除区分, 見積管理番号, 見積行番号, 明細区分, 見積日, 入力者, 受注先名称, 明細品名, 明細金額)
+             VALUES (0, 98530002, 1, 0, 20240322, 9853, '見積試験商事', '封筒', 800), (0, 98530002, 2, 1, 20240322, 9853, '見積試験商事', '版下', 500)")
+        Using owner As New Form
+            Dim frm As mestimate.MMX103 = OpenScreen(owner)
+            Enter(frm, "txt_KanriNo", "98530002")
+            Assert.Equal({"封筒 800"}, Lines(frm, "spdList"))
+            Dim confirmed As List(Of String) = Answer("削除確認", DialogResult.Yes)
+            Press(Find(Of Control)(frm, "txt_TkName"), Keys.F4)
+            Pump()
+            Assert.Equal({"削除確認"}, confirmed)
+            Assert.True(Find(Of Control)(frm, "txt_KanriNo").Enabled)
+        End Using
+        Assert.Empty(Rows("SELECT 見積行番号 FROM T_MITSUMORI WHERE 見積管理番号 = 98530002"))
+        Assert.Equal(0L, CLng(Rows("SELECT 見積管理番号 FROM T_GENKA WHERE 管理番号 = 985300003").Single()(0)))
+    End Sub
+
+    <Fact>
     Public Sub ATransactionCodeShowsItsName()
         Using owner As New Form
             Dim frm As mestimate.MMX103 = OpenScreen(owner)

@@ -751,7 +751,7 @@ Partial Public Class MMX103
             .Cell("**担当者").Value = SqlGet.社員名称取得(CInt(clsUtil.nz(dr("入力者"), 0)))
             '自社（会社基本情報の見積書自社区分の事業所）
             .Cell("**自社名").Value = MySystem.KaisyaName
-            .Cell("**自社事業所").Value = JISYA_NAMES(If(MySystem.MitsumoriJisyaKbn >= 0 AndAlso MySystem.MitsumoriJisyaKbn < JISYA_NAMES.Length, MySystem.MitsumoriJisyaKbn, 0))
+            .Cell("**自社事業所").Value = JISYA_NAMES(MySystem.MitsumoriJisyaKbn)
             .Cell("**自社住所").Value = (MySystem.Post + " " + MySystem.Adr1 + MySystem.Adr2).Trim
             .Cell("**自社電話").Value = (MySystem.Tel + " " + MySystem.Fax).Trim
             Dim total As Decimal = 0

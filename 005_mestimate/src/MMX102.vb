@@ -220,8 +220,8 @@ Partial Public Class MMX102
         sb.Append(" AND   T.管理番号 = " & CLng(MyUtility.clsUtil.nz(data.Rows(0).Item("管理番号"), 0)).ToString())
         ' Sorting by 行番号 fixes the order in which records fill the sheet rows.
         sb.Append(" ORDER BY ")
-        sb.Append("    　 T.管理番号  ")
-        sb.Append("  　 , T.行番号  ")
+        sb.Append("      T.管理番号  ")
+        sb.Append("    , T.行番号  ")
 
         dt = SqlDB.SqlSelect(sb.ToString())
         ' With no paper rows, the sheet keeps whatever was there before and the copy flag is not
@@ -300,8 +300,8 @@ Partial Public Class MMX102
 
         sb.Append(" AND   T.管理番号 = " & CLng(MyUtility.clsUtil.nz(data.Rows(0).Item("管理番号"), 0)).ToString())
         sb.Append(" ORDER BY ")
-        sb.Append("    　 T.管理番号  ")
-        sb.Append("  　 , T.行番号  ")
+        sb.Append("      T.管理番号  ")
+        sb.Append("    , T.行番号  ")
 
         dt = SqlDB.SqlSelect(sb.ToString())
         If dt.Rows.Count <> 0 Then
@@ -361,8 +361,8 @@ Partial Public Class MMX102
 
         sb.Append(" AND   T.管理番号 = " & CLng(MyUtility.clsUtil.nz(data.Rows(0).Item("管理番号"), 0)).ToString())
         sb.Append(" ORDER BY ")
-        sb.Append("    　 T.管理番号  ")
-        sb.Append("  　 , T.行番号  ")
+        sb.Append("      T.管理番号  ")
+        sb.Append("    , T.行番号  ")
 
         dt = SqlDB.SqlSelect(sb.ToString())
         If dt.Rows.Count <> 0 Then

@@ -32,11 +32,11 @@ Public Class CostDetailTests
             "DELETE FROM M_SYAIN WHERE 社員コード = 9853",
             "INSERT INTO M_SYAIN (削除区分, 社員コード, 社員名称) VALUES (0, 9853, '明細 五郎')",
             "DELETE FROM M_MEISYO WHERE 区分ＩＤ = 501 AND 区分コード = 53",
-            "INSERT INTO M_MEISYO (削除区分, 区分ＩＤ, 区分コード, 区分ＩＤコード, 区分名称) VALUES (0, 501, 53, 50100053, '試験作業')",
+            "INSERT INTO M_MEISYO (削除区分, 区分ＩＤ, 区分コード, 区分ＩＤコード, 区分名称) VALUES (0, 501, 53, 50100053, '明細作業')",
             "DELETE FROM M_KAMI WHERE 紙コード = 98531",
-            "INSERT INTO M_KAMI (削除区分, 紙コード, 紙名称, 単価区分, 紙単価) VALUES (0, 98531, '試験コート紙', 0, 120)",
+            "INSERT INTO M_KAMI (削除区分, 紙コード, 紙名称, 単価区分, 紙単価) VALUES (0, 98531, '明細コート紙', 0, 120)",
             "DELETE FROM M_KAKO WHERE 加工印刷コード IN (98531, 98532)",
-            "INSERT INTO M_KAKO (削除区分, 加工印刷コード, 加工印刷名称, 加工印刷区分) VALUES (0, 98531, '試験オフセット', 1), (0, 98532, '試験断裁', 0)",
+            "INSERT INTO M_KAKO (削除区分, 加工印刷コード, 加工印刷名称, 加工印刷区分) VALUES (0, 98531, '明細オフセット', 1), (0, 98532, '明細断裁', 0)",
             "DELETE FROM M_KAKOTANKA WHERE 加工印刷コード IN (98531, 98532)",
             "INSERT INTO M_KAKOTANKA (削除区分, 加工印刷コード, 行番号, ロット数, 入単価, 売単価) VALUES (0, 98531, 1, 0, 8, 10), (0, 98531, 2, 1000, 6, 8), (0, 98532, 1, 0, 2, 3)")
     End Sub
@@ -52,7 +52,7 @@ Public Class CostDetailTests
     ''' <summary>A T_GENKA row as MMX101 saves it: 管理番号 985300000 + no, quantity 1000 on every branch.</summary>
     Private Shared Sub InsertBranch(ByVal no As Integer, ByVal id As String, ByVal eda As Integer, Optional ByVal footer As String = "")
         Run($"INSERT INTO T_GENKA (削除区分, 管理番号, 入力者, 計算日, 見積ＩＤ, 見積ＩＤ枝番, 受注先名称, 受注品名, 受注数量, 運賃, 販売総額)
-             VALUES (0, {985300000 + no}, 9853, 20240317, '{id}', {eda}, '試験商事', '会社案内', 1000, {If(footer = "", "NULL, NULL", footer)})")
+             VALUES (0, {985300000 + no}, 9853, 20240317, '{id}', {eda}, '明細商事', '会社案内', 1000, {If(footer = "", "NULL, NULL", footer)})")
     End Sub
 
     Private Shared Function Rows(ByVal sql As String) As DataRow()
@@ -133,7 +133,7 @@ Public Class CostDetailTests
         Using owner As New Form
             Dim frm As mestimate.MMX102 = OpenScreen(owner)
             EnterKey(frm, "CD-9853-A", 0)
-            Assert.Equal("試験商事 会社案内 1000", Texts(frm, "txt_TkName", "txt_ShName", "num_Suryo"))
+            Assert.Equal("明細商事 会社案内 1000", Texts(frm, "txt_TkName", "txt_ShName", "num_Suryo"))
 
             TypeCells(Find(Of FpSpread)(frm, "spdSagyo"), 1, 0, CODE, "53")
             Dim paper As FpSpread = Find(Of FpSpread)(frm, "spdList")
@@ -146,28 +146,28 @@ Public Class CostDetailTests
             Enter(frm, "num_KeihiRitsu", "10")
             Enter(frm, "num_Warisu", "0.8")
             Enter(frm, "num_LastTanka", "61")
-            Assert.Equal("試験作業", Find(Of FpSpread)(frm, "spdSagyo").ActiveSheet.Cells(0, NAME).Text)
-            Assert.Equal("試験コート紙 275 12.0 3,300", CellText(paper, 0, NAME, ZENSHI, TANKA, KINGAKU))
+            Assert.Equal("明細作業", Find(Of FpSpread)(frm, "spdSagyo").ActiveSheet.Cells(0, NAME).Text)
+            Assert.Equal("明細コート紙 275 12.0 3,300", CellText(paper, 0, NAME, ZENSHI, TANKA, KINGAKU))
             Assert.Equal("120.00 15.0 4,125", CellText(paper, 1, IRI_KG, TANKA, KINGAKU))
-            Assert.Equal("試験オフセット 8.00 24,000.00 32,000", CellText(printing, 0, NAME, URI_TANKA, IRI_KINGAKU, URI_KINGAKU))
-            Assert.Equal("試験断裁 3.00 2,000.00 3,000", CellText(processing, 0, NAME, URI_TANKA, IRI_KINGAKU, URI_KINGAKU))
+            Assert.Equal("明細オフセット 8.00 24,000.00 32,000", CellText(printing, 0, NAME, URI_TANKA, IRI_KINGAKU, URI_KINGAKU))
+            Assert.Equal("明細断裁 3.00 2,000.00 3,000", CellText(processing, 0, NAME, URI_TANKA, IRI_KINGAKU, URI_KINGAKU))
             Dim expected As String = "29,300 39,125 9,825 25.1％ 44,125 4,413 60,673 60.67 61,000"
             Assert.Equal(expected, Footer(frm))
             Save(frm)
 
-            Assert.Equal("50100053 試験作業 5000 10.00 0.80 61.00 60.67 29300 39125 44125 4413 60673 61000",
+            Assert.Equal("50100053 明細作業 5000 10.00 0.80 61.00 60.67 29300 39125 44125 4413 60673 61000",
                          Rows("SELECT * FROM T_GENKA WHERE 管理番号 = 985300001").Select(Function(r) $"{r("作業区分１")} {r("作業区分１名")} {CInt(r("運賃"))} {r("経費率")} {r("割数")} {r("最終販売単価")} {r("販売単価")} {CInt(r("脚注入合計"))} {CInt(r("脚注売合計"))} {CInt(r("生産総額"))} {CInt(r("営業管理費"))} {CInt(r("販売総額"))} {CInt(r("最終総額合計"))}").Single())
-            Assert.Equal("1 98531 試験コート紙 100.0 275 3300 4125", Rows("SELECT * FROM T_YOSHI WHERE 管理番号 = 985300001").Select(Function(r) $"{r("行番号")} {r("紙コード")} {r("紙名")} {r("重さ")} {r("全紙枚数重さ")} {CInt(r("入金額"))} {CInt(r("売金額"))}").Single())
+            Assert.Equal("1 98531 明細コート紙 100.0 275 3300 4125", Rows("SELECT * FROM T_YOSHI WHERE 管理番号 = 985300001").Select(Function(r) $"{r("行番号")} {r("紙コード")} {r("紙名")} {r("重さ")} {r("全紙枚数重さ")} {CInt(r("入金額"))} {CInt(r("売金額"))}").Single())
             Assert.Equal("1 98531 2000.00 2.00 24000 32000", Rows("SELECT * FROM T_INSATSU WHERE 管理番号 = 985300001").Select(Function(r) $"{r("行番号")} {r("加工印刷コード")} {r("要素１")} {r("要素２")} {CInt(r("入金額"))} {CInt(r("売金額"))}").Single())
-            Assert.Equal("1 98532 試験断裁 3000", Rows("SELECT * FROM T_KAKO WHERE 管理番号 = 985300001").Select(Function(r) $"{r("行番号")} {r("加工印刷コード")} {r("加工印刷名")} {CInt(r("売金額"))}").Single())
+            Assert.Equal("1 98532 明細断裁 3000", Rows("SELECT * FROM T_KAKO WHERE 管理番号 = 985300001").Select(Function(r) $"{r("行番号")} {r("加工印刷コード")} {r("加工印刷名")} {CInt(r("売金額"))}").Single())
 
             ' Reopened in the screen the menu opens anew.
             frm = OpenScreen(owner)
             EnterKey(frm, "CD-9853-A", 0)
-            Assert.Equal("53 試験作業", CellText(Find(Of FpSpread)(frm, "spdSagyo"), 0, CODE, NAME))
-            Assert.Equal("98531 試験コート紙 275 3,300", CellText(Find(Of FpSpread)(frm, "spdList"), 0, CODE, NAME, ZENSHI, KINGAKU))
-            Assert.Equal("試験オフセット 2,000 32,000", CellText(Find(Of FpSpread)(frm, "spdInsatsu"), 0, NAME, YOSO1, URI_KINGAKU))
-            Assert.Equal("試験断裁 3,000", CellText(Find(Of FpSpread)(frm, "spdKako"), 0, NAME, URI_KINGAKU))
+            Assert.Equal("53 明細作業", CellText(Find(Of FpSpread)(frm, "spdSagyo"), 0, CODE, NAME))
+            Assert.Equal("98531 明細コート紙 275 3,300", CellText(Find(Of FpSpread)(frm, "spdList"), 0, CODE, NAME, ZENSHI, KINGAKU))
+            Assert.Equal("明細オフセット 2,000 32,000", CellText(Find(Of FpSpread)(frm, "spdInsatsu"), 0, NAME, YOSO1, URI_KINGAKU))
+            Assert.Equal("明細断裁 3,000", CellText(Find(Of FpSpread)(frm, "spdKako"), 0, NAME, URI_KINGAKU))
             Assert.Equal(expected, Footer(frm))
         End Using
     End Sub
@@ -189,9 +189,9 @@ Public Class CostDetailTests
     <Fact>
     Public Sub TheCostSheetHoldsTheHeaderAndTheDetail()
         InsertBranch(1, "CD-9853-A", 0, "5000, 60673")
-        Run("INSERT INTO T_YOSHI (削除区分, 管理番号, 行番号, 紙名, 全紙枚数重さ, 入金額, 売金額) VALUES (0, 985300001, 1, '試験コート紙', 275, 3300, 4125)",
-            "INSERT INTO T_INSATSU (削除区分, 管理番号, 行番号, 加工印刷名, 要素１, 売金額) VALUES (0, 985300001, 1, '試験オフセット', 2000, 32000)",
-            "INSERT INTO T_KAKO (削除区分, 管理番号, 行番号, 加工印刷名, 売金額) VALUES (0, 985300001, 1, '試験断裁', 3000), (0, 985300001, 2, '試験折り', 500)")
+        Run("INSERT INTO T_YOSHI (削除区分, 管理番号, 行番号, 紙名, 全紙枚数重さ, 入金額, 売金額) VALUES (0, 985300001, 1, '明細コート紙', 275, 3300, 4125)",
+            "INSERT INTO T_INSATSU (削除区分, 管理番号, 行番号, 加工印刷名, 要素１, 売金額) VALUES (0, 985300001, 1, '明細オフセット', 2000, 32000)",
+            "INSERT INTO T_KAKO (削除区分, 管理番号, 行番号, 加工印刷名, 売金額) VALUES (0, 985300001, 1, '明細断裁', 3000), (0, 985300001, 2, '明細折り', 500)")
         Dim saveTo As String = IO.Path.Combine(IO.Path.GetTempPath(), "cost_9853.xlsx")
         IO.File.Delete(saveTo)
         Using owner As New Form
@@ -209,11 +209,11 @@ Public Class CostDetailTests
         Using book As New XLWorkbook(saveTo)
             Dim sheet As IXLWorksheet = book.Worksheet(1)
             Dim label = Function(name As String) sheet.Column(1).CellsUsed().First(Function(c) c.GetString() = name)
-            Assert.Equal("2024年03月17日 明細 五郎 CD-9853-A 試験商事 会社案内 1,000 5,000 60,673",
+            Assert.Equal("2024年03月17日 明細 五郎 CD-9853-A 明細商事 会社案内 1,000 5,000 60,673",
                          String.Join(" ", {"計算日", "担当者", "見積ID", "受注先名", "受注品名", "受注数量", "運賃", "販売総額"}.Select(Function(n) label(n).CellRight().GetString())))
-            Assert.Equal("試験コート紙 275", label("用紙").CellBelow().CellRight().GetString() + " " + label("用紙").CellBelow().CellRight(10).GetString())
-            Assert.Equal("試験オフセット 2,000", label("印刷").CellBelow().CellRight().GetString() + " " + label("印刷").CellBelow().CellRight(2).GetString())
-            Assert.Equal({"試験断裁", "試験折り", ""}, Enumerable.Range(1, 3).Select(Function(i) label("加工").CellBelow(i).CellRight().GetString()))
+            Assert.Equal("明細コート紙 275", label("用紙").CellBelow().CellRight().GetString() + " " + label("用紙").CellBelow().CellRight(10).GetString())
+            Assert.Equal("明細オフセット 2,000", label("印刷").CellBelow().CellRight().GetString() + " " + label("印刷").CellBelow().CellRight(2).GetString())
+            Assert.Equal({"明細断裁", "明細折り", ""}, Enumerable.Range(1, 3).Select(Function(i) label("加工").CellBelow(i).CellRight().GetString()))
         End Using
     End Sub
 
@@ -221,7 +221,7 @@ Public Class CostDetailTests
     Public Sub TheDetailOfAnotherCalculationIsCopiedIntoTheBranch()
         InsertBranch(1, "CD-9853-A", 0)
         InsertBranch(2, "CD-9853-B", 0, "7000, 0")
-        Run("INSERT INTO T_KAKO (削除区分, 管理番号, 行番号, 加工印刷コード, 加工印刷名, 要素１, 売単価, 入金額, 売金額) VALUES (0, 985300002, 1, 98532, '試験断裁', 1000, 3, 2000, 3000)")
+        Run("INSERT INTO T_KAKO (削除区分, 管理番号, 行番号, 加工印刷コード, 加工印刷名, 要素１, 売単価, 入金額, 売金額) VALUES (0, 985300002, 1, 98532, '明細断裁', 1000, 3, 2000, 3000)")
         Using owner As New Form
             Dim frm As mestimate.MMX102 = OpenScreen(owner)
             EnterKey(frm, "CD-9853-A", 0)
@@ -232,18 +232,18 @@ Public Class CostDetailTests
                     Enter(dialog, "num_IdEda", "0")
                     Press(Find(Of Control)(dialog, "num_IdEda"), Keys.F3)
                 End Sub)
-            Assert.Equal("試験断裁 3,000", CellText(Find(Of FpSpread)(frm, "spdKako"), 0, NAME, URI_KINGAKU))
+            Assert.Equal("明細断裁 3,000", CellText(Find(Of FpSpread)(frm, "spdKako"), 0, NAME, URI_KINGAKU))
             Assert.Equal("7000", Find(Of Control)(frm, "num_Unchin").Text)
             Save(frm)
         End Using
-        Assert.Equal("試験断裁 3000", Rows("SELECT * FROM T_KAKO WHERE 管理番号 = 985300001").Select(Function(r) $"{r("加工印刷名")} {CInt(r("売金額"))}").Single())
+        Assert.Equal("明細断裁 3000", Rows("SELECT * FROM T_KAKO WHERE 管理番号 = 985300001").Select(Function(r) $"{r("加工印刷名")} {CInt(r("売金額"))}").Single())
         Assert.Single(Rows("SELECT * FROM T_KAKO WHERE 管理番号 = 985300002"))
     End Sub
 
     <Fact>
     Public Sub DeletingRemovesTheDetailButKeepsTheBranch()
         InsertBranch(1, "CD-9853-A", 0, "7000, 0")
-        Run("INSERT INTO T_KAKO (削除区分, 管理番号, 行番号, 加工印刷名, 売金額) VALUES (0, 985300001, 1, '試験断裁', 3000)")
+        Run("INSERT INTO T_KAKO (削除区分, 管理番号, 行番号, 加工印刷名, 売金額) VALUES (0, 985300001, 1, '明細断裁', 3000)")
         Using owner As New Form
             Dim frm As mestimate.MMX102 = OpenScreen(owner)
             EnterKey(frm, "CD-9853-A", 0)

@@ -551,7 +551,7 @@ Partial Public Class MMX101
                      CInt(clsUtil.nz(txt_InputCode.OutValue, 0)), CInt(clsUtil.nz(dte_MitsumoriYmd.YMDValue, 0)),
                      txt_Mitsumori_Id.OutValue)
 
-        Return Me_Execute(cmd)
+        Return Common.Genka.Execute(cmd)
     End Function
 
     ''' <summary>
@@ -563,7 +563,7 @@ Partial Public Class MMX101
         For Each row As DataRow In data.Rows
             Me_DeleteQuery(cmd, CLng(clsUtil.nz(row("管理番号"), 0)))
         Next
-        Return Me_Execute(cmd)
+        Return Common.Genka.Execute(cmd)
     End Function
 
     ''' <summary>
@@ -728,8 +728,7 @@ Partial Public Class MMX101
     End Sub
 
     Private Function Me_Arariritsu() As Decimal
-        If _uriTotal = 0 Then Return 0
-        Return Math.Round((_uriTotal - _iriTotal) / _uriTotal * 100, 2, MidpointRounding.AwayFromZero)
+        Return Common.Genka.Arariritsu(_iriTotal, _uriTotal)
     End Function
 
 #End Region
@@ -740,15 +739,7 @@ Partial Public Class MMX101
     ''' キーの原価計算の行（削除区分 0、見積ＩＤ枝番順）
     ''' </summary>
     Private Shared Function Me_GenkaRows(ByVal inputCode As Integer, ByVal ymd As Integer, ByVal mitsumoriId As String) As DataTable
-        Dim where As New List(Of String)
-        where.Add("入力者 = " + inputCode.ToString)
-        where.Add("計算日 = " + ymd.ToString)
-        ' SqlGet takes its conditions as SQL text: the ID goes in as a literal through the program's quote escaping.
-        where.Add("見積ＩＤ = '" + MyUtility.Str.IwantDbString(mitsumoriId) + "'")
-        where.Add("COALESCE(削除区分,0) = 0")
-        Dim order As New List(Of String)
-        order.Add("見積ＩＤ枝番")
-        Return SqlGet.原価計算テーブル(where, order)
+        Return Common.Genka.Rows(Common.Genka.KeyWhere(inputCode, ymd, mitsumoriId))
     End Function
 
     ''' <summary>
@@ -759,18 +750,6 @@ Partial Public Class MMX101
             cmd.AddQuery(" DELETE FROM " + table + " WHERE 管理番号 = @p0", kanriNo)
         Next
     End Sub
-
-    Private Shared Function Me_Execute(ByVal cmd As SqlserCommand) As Boolean
-        Select Case cmd.Execute
-            Case SqlDB.SqlStatus.Lock
-                MyMessage.MessageManager.LockMsg()
-                Return False
-            Case SqlDB.SqlStatus.Err
-                MyMessage.MessageManager.ErrorMsg("更新できませんでした。")
-                Return False
-        End Select
-        Return True
-    End Function
 
 #End Region
 

@@ -292,7 +292,7 @@ Partial Public Class MMX102
             copyForm.ParaYmd = CInt(clsUtil.nz(dte_MitsumoriYmd.YMDValue, 0))
             copyForm.ParaMitsumoriID = txt_Mitsumori_Id.OutValue
             If copyForm.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Dim data As DataTable = Me_GenkaRows("管理番号 = " + CLng(copyForm.CopyKanriNo).ToString)
+                Dim data As DataTable = Common.Genka.Rows(New List(Of String) From {"管理番号 = " + CLng(copyForm.CopyKanriNo).ToString})
                 If data.Rows.Count > 0 Then
                     Me_SpreadClear(0, -1)
                     SetControlValue(data, False, cbxFdrLock.Checked)
@@ -563,7 +563,7 @@ Partial Public Class MMX102
     ''' キーの枝番を表示する。原価計算入力で登録されていない枝番は表示しない。
     ''' </summary>
     Protected Overrides Function ProcessDisplay() As Boolean
-        Dim data As DataTable = Me_GenkaRows(Me_KeyWhere(CInt(clsUtil.nz(num_IdEda.OutValue, 0))))
+        Dim data As DataTable = Common.Genka.Rows(Me_KeyWhere(CInt(clsUtil.nz(num_IdEda.OutValue, 0))))
         If data.Rows.Count = 0 Then
             MyMessage.MessageManager.ErrorMsg("原価計算入力で登録されていません。")
             Me.SetFocus(txt_Mitsumori_Id)
@@ -578,7 +578,7 @@ Partial Public Class MMX102
         '同じ見積ＩＤの受注数量（枝番）
         cbx_Suryo.Items.Clear()
         _suryoEda.Clear()
-        For Each row As DataRow In Me_GenkaRows(Me_KeyWhere(-1)).Rows
+        For Each row As DataRow In Common.Genka.Rows(Me_KeyWhere(-1)).Rows
             _suryoEda.Add(CInt(clsUtil.nz(row("見積ＩＤ枝番"), 0)))
             cbx_Suryo.Items.Add(CDec(clsUtil.nz(row("受注数量"), 0)).ToString("#,0"))
         Next
@@ -674,7 +674,7 @@ Partial Public Class MMX102
             Next
         Next
 
-        Return Me_Execute(cmd)
+        Return Common.Genka.Execute(cmd)
     End Function
 
     ''' <summary>
@@ -693,7 +693,7 @@ Partial Public Class MMX102
         cmd.AddQuery(" UPDATE T_GENKA SET 更新端末 = @p0, 更新日時 = @p1, " + String.Join(", ", columns.Select(Function(c) c + " = NULL")) _
                    + " WHERE 管理番号 = @p2", UserInfo.SvMyName, Now.ToString("yyyyMMddHHmmss"), kanriNo)
         Me_DeleteDetail(cmd, kanriNo)
-        Return Me_Execute(cmd)
+        Return Common.Genka.Execute(cmd)
     End Function
 
     ''' <summary>
@@ -912,8 +912,7 @@ Partial Public Class MMX102
     ''' 粗利益率（粗利益 ÷ 売金額合計 × 100、小数２桁）
     ''' </summary>
     Private Function Me_Arariritsu() As Decimal
-        If _uriTotal = 0 Then Return 0
-        Return Math.Round((_uriTotal - _iriTotal) / _uriTotal * 100, 2, MidpointRounding.AwayFromZero)
+        Return Common.Genka.Arariritsu(_iriTotal, _uriTotal)
     End Function
 
     ''' <summary>
@@ -946,25 +945,10 @@ Partial Public Class MMX102
     ''' <summary>
     ''' キーの条件（eda が -1 のときは枝番を問わない）
     ''' </summary>
-    Private Function Me_KeyWhere(ByVal eda As Integer) As String()
-        Dim where As New List(Of String)
-        where.Add("入力者 = " + CInt(clsUtil.nz(txt_InputCode.OutValue, 0)).ToString)
-        where.Add("計算日 = " + CInt(clsUtil.nz(dte_MitsumoriYmd.YMDValue, 0)).ToString)
-        ' SqlGet takes its conditions as SQL text: the ID goes in as a literal through the program's quote escaping.
-        where.Add("見積ＩＤ = '" + MyUtility.Str.IwantDbString(txt_Mitsumori_Id.OutValue) + "'")
+    Private Function Me_KeyWhere(ByVal eda As Integer) As List(Of String)
+        Dim where As List(Of String) = Common.Genka.KeyWhere(CInt(clsUtil.nz(txt_InputCode.OutValue, 0)), CInt(clsUtil.nz(dte_MitsumoriYmd.YMDValue, 0)), txt_Mitsumori_Id.OutValue)
         If eda >= 0 Then where.Add("見積ＩＤ枝番 = " + eda.ToString)
-        Return where.ToArray
-    End Function
-
-    ''' <summary>
-    ''' 条件に合う原価計算の行（削除区分 0、見積ＩＤ枝番順）
-    ''' </summary>
-    Private Shared Function Me_GenkaRows(ByVal ParamArray where() As String) As DataTable
-        Dim conditions As New List(Of String)(where)
-        conditions.Add("COALESCE(削除区分,0) = 0")
-        Dim order As New List(Of String)
-        order.Add("見積ＩＤ枝番")
-        Return SqlGet.原価計算テーブル(conditions, order)
+        Return where
     End Function
 
     ''' <summary>
@@ -975,18 +959,6 @@ Partial Public Class MMX102
             cmd.AddQuery(" DELETE FROM " + table + " WHERE 管理番号 = @p0", kanriNo)
         Next
     End Sub
-
-    Private Shared Function Me_Execute(ByVal cmd As SqlserCommand) As Boolean
-        Select Case cmd.Execute
-            Case SqlDB.SqlStatus.Lock
-                MyMessage.MessageManager.LockMsg()
-                Return False
-            Case SqlDB.SqlStatus.Err
-                MyMessage.MessageManager.ErrorMsg("更新できませんでした。")
-                Return False
-        End Select
-        Return True
-    End Function
 
     ''' <summary>
     ''' 検索画面を開き、閉じたら自分を前に戻す
@@ -1015,7 +987,7 @@ Partial Public Class MMX102
         Me.repCtrl.Page.Start(REPORT_SHEET, "1")
         Dim page As Integer = 0
         For Each kanriNo As Long In kanriNoList
-            Dim data As DataTable = Me_GenkaRows("管理番号 = " + kanriNo.ToString)
+            Dim data As DataTable = Common.Genka.Rows(New List(Of String) From {"管理番号 = " + kanriNo.ToString})
             If data.Rows.Count = 0 Then Continue For
             data.Columns.Add("入力者名称")
             data.Rows(0)("入力者名称") = SqlGet.社員名称取得(CInt(clsUtil.nz(data.Rows(0)("入力者"), 0)), "")

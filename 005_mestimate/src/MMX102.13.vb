@@ -576,6 +576,7 @@ Partial Public Class MMX102
         Me_Keisan()
 
         '同じ見積ＩＤの受注数量（枝番）
+        cbx_Suryo.SelectedIndex = -1
         cbx_Suryo.Items.Clear()
         _suryoEda.Clear()
         For Each row As DataRow In Common.Genka.Rows(Me_KeyWhere(-1)).Rows
@@ -720,6 +721,7 @@ Partial Public Class MMX102
             num.Value = Nothing
         Next
         Me_Keisan()
+        cbx_Suryo.SelectedIndex = -1
         cbx_Suryo.Items.Clear()
         _suryoEda.Clear()
         Me.lbl_EditMsg.Text = String.Empty
@@ -754,7 +756,8 @@ Partial Public Class MMX102
         Next
         For r As Integer = row To spdSheet.RowCount - 1
             If r Mod 2 = 0 Then
-                clear(spdSheet, r, {YoshiCol.CODE, YoshiCol.NAME, YoshiCol.KIRI1, YoshiCol.KIRI2, YoshiCol.TOSHI, YoshiCol.YOBI, YoshiCol.ZENSHI, YoshiCol.TANKA, YoshiCol.KINGAKU})
+                '上の行の 3・5・6 列は紙名（5 列の結合セル）の下に隠れるセル
+                clear(spdSheet, r, {YoshiCol.CODE, YoshiCol.NAME, 3, 5, 6, YoshiCol.KIRI1, YoshiCol.KIRI2, YoshiCol.TOSHI, YoshiCol.YOBI, YoshiCol.ZENSHI, YoshiCol.TANKA, YoshiCol.KINGAKU})
             Else
                 clear(spdSheet, r, {YoshiCol.OMOSA, YoshiCol.IRI_KG, YoshiCol.URI_KG, YoshiCol.CHO, YoshiCol.TANKA, YoshiCol.KINGAKU})
                 '束枚数は 1000 枚から
@@ -790,24 +793,29 @@ Partial Public Class MMX102
         If spd Is spdList AndAlso row Mod 2 <> 0 Then Return
         Dim code As Integer = CInt(Me_Dec(sheet.Cells(row, SagyoCol.CODE).Value))
         If code = 0 OrElse clsUtil.nz(sheet.Cells(row, SagyoCol.CODE).Tag, "").ToString = code.ToString Then Return
-        sheet.Cells(row, SagyoCol.CODE).Tag = code.ToString
-
+        Dim name As String
         If spd Is spdSagyo Then
-            sheet.Cells(row, SagyoCol.NAME).Value = SqlGet.名称マスタ区分名称(SAGYO_KBN * 100000 + code, "")
+            name = SqlGet.名称マスタ区分名称(SAGYO_KBN * 100000 + code, "")
         ElseIf spd Is spdList Then
-            sheet.Cells(row, YoshiCol.NAME).Value = SqlGet.紙名称取得(code, "")
+            name = SqlGet.紙名称取得(code, "")
+        Else
+            name = SqlGet.加工印刷名称取得(code, "", Me_KakoInsatsuKbn(spd))
+        End If
+        'マスタにないコードは、入力された名称・単価のまま
+        If name.Length = 0 Then Return
+        sheet.Cells(row, SagyoCol.CODE).Tag = code.ToString
+        sheet.Cells(row, SagyoCol.NAME).Value = name
+
+        If spd Is spdList Then
             Dim where As New List(Of String)
             where.Add("紙コード = " + code.ToString)
             Dim kami As DataTable = SqlGet.紙マスタ(where, Nothing)
-            If kami.Rows.Count > 0 Then
-                If CInt(clsUtil.nz(kami.Rows(0)("単価区分"), 0)) = 0 Then
-                    sheet.Cells(row + 1, YoshiCol.IRI_KG).Value = CDec(clsUtil.nz(kami.Rows(0)("紙単価"), 0))
-                Else
-                    sheet.Cells(row, YoshiCol.TANKA).Value = CDec(clsUtil.nz(kami.Rows(0)("紙単価"), 0))
-                End If
+            If CInt(clsUtil.nz(kami.Rows(0)("単価区分"), 0)) = 0 Then
+                sheet.Cells(row + 1, YoshiCol.IRI_KG).Value = CDec(clsUtil.nz(kami.Rows(0)("紙単価"), 0))
+            Else
+                sheet.Cells(row, YoshiCol.TANKA).Value = CDec(clsUtil.nz(kami.Rows(0)("紙単価"), 0))
             End If
-        Else
-            sheet.Cells(row, KakoCol.NAME).Value = SqlGet.加工印刷名称取得(code, "", Me_KakoInsatsuKbn(spd))
+        ElseIf spd IsNot spdSagyo Then
             Me_KakoTanka(sheet, row)
         End If
         Me_Keisan()

@@ -534,7 +534,7 @@ Partial Public Class MMX103
         cmd.AddQuery(" UPDATE T_GENKA SET 更新端末 = @p0, 更新日時 = @p1, 見積管理番号 = @p2 WHERE 入力者 = @p3 AND 計算日 = @p4 AND 見積ＩＤ = @p5",
                      UserInfo.SvMyName, koshin, kanriNo, inputCode, keisanYmd, txt_Mitsumori_Id.OutValue)
 
-        If Not MMX101.Me_Execute(cmd) Then Return False
+        If Not Common.Genka.Execute(cmd) Then Return False
         If txt_KanriNo.IsEmpty Then MyMessage.MessageManager.InformationMsg("見積管理番号 " + kanriNo.ToString + " で登録しました。")
         Return True
     End Function
@@ -547,7 +547,7 @@ Partial Public Class MMX103
         Dim kanriNo As Long = CLng(clsUtil.nz(txt_KanriNo.OutValue, 0))
         cmd.AddQuery(" DELETE FROM T_MITSUMORI WHERE 見積管理番号 = @p0", kanriNo)
         cmd.AddQuery(" UPDATE T_GENKA SET 見積管理番号 = 0 WHERE 見積管理番号 = @p0", kanriNo)
-        Return MMX101.Me_Execute(cmd)
+        Return Common.Genka.Execute(cmd)
     End Function
 
     ''' <summary>
@@ -796,7 +796,7 @@ Partial Public Class MMX103
     End Function
 
     Private Function Me_GenkaRows() As DataTable
-        Return MMX101.Me_GenkaRows(CInt(clsUtil.nz(txt_InputCode.OutValue, 0)), CInt(clsUtil.nz(dte_MitsumoriYmd.YMDValue, 0)), txt_Mitsumori_Id.OutValue)
+        Return Common.Genka.Rows(Common.Genka.KeyWhere(CInt(clsUtil.nz(txt_InputCode.OutValue, 0)), CInt(clsUtil.nz(dte_MitsumoriYmd.YMDValue, 0)), txt_Mitsumori_Id.OutValue))
     End Function
 
     ''' <summary>

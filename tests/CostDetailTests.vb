@@ -41,14 +41,6 @@ Public Class CostDetailTests
             "INSERT INTO M_KAKOTANKA (削除区分, 加工印刷コード, 行番号, ロット数, 入単価, 売単価) VALUES (0, 98531, 1, 0, 8, 10), (0, 98531, 2, 1000, 6, 8), (0, 98532, 1, 0, 2, 3)")
     End Sub
 
-    Private Shared Sub Run(ParamArray sqls() As String)
-        Dim cmd As SqlserCommand = SqlDB.GetCommand()
-        For Each sql As String In sqls
-            cmd.AddQuery(sql)
-        Next
-        Assert.Equal(SqlDB.SqlStatus.OK, cmd.Execute())
-    End Sub
-
     ''' <summary>A T_GENKA row as MMX101 saves it: 管理番号 985300000 + no, quantity 1000 on every branch.</summary>
     Private Shared Sub InsertBranch(ByVal no As Integer, ByVal id As String, ByVal eda As Integer, Optional ByVal footer As String = "")
         Run($"INSERT INTO T_GENKA (削除区分, 管理番号, 入力者, 計算日, 見積ＩＤ, 見積ＩＤ枝番, 受注先名称, 受注品名, 受注数量, 運賃, 販売総額)
@@ -57,10 +49,6 @@ Public Class CostDetailTests
 
     Private Shared Function Rows(ByVal sql As String) As DataRow()
         Return SqlDB.SqlSelect(sql).Rows.Cast(Of DataRow)().ToArray()
-    End Function
-
-    Private Shared Function Find(Of T As Control)(ByVal frm As Form, ByVal name As String) As T
-        Return CType(frm.Controls.Find(name, True).Single(), T)
     End Function
 
     Private Shared Function Texts(ByVal frm As Form, ParamArray names() As String) As String

@@ -32,14 +32,6 @@ Public Class CostHeaderTests
             "INSERT INTO M_MEISYO (削除区分, 区分ＩＤ, 区分コード, 区分ＩＤコード, 区分名称) VALUES (0, 705, 51, 70500051, '試験製版所')")
     End Sub
 
-    Private Shared Sub Run(ParamArray sqls() As String)
-        Dim cmd As SqlserCommand = SqlDB.GetCommand()
-        For Each sql As String In sqls
-            cmd.AddQuery(sql)
-        Next
-        Assert.Equal(SqlDB.SqlStatus.OK, cmd.Execute())
-    End Sub
-
     ''' <summary>Calculation CH-9851-A as saved: quantities 1000 and 2000, 製版 charged 2 × 3,000 / 5,000.</summary>
     Private Shared Sub InsertCalculation()
         For Each row In {New With {.No = 985100001, .Eda = 0, .Suryo = 1000}, New With {.No = 985100002, .Eda = 1, .Suryo = 2000}}
@@ -52,10 +44,6 @@ Public Class CostHeaderTests
 
     Private Shared Function Rows(ByVal sql As String) As DataRow()
         Return SqlDB.SqlSelect(sql).Rows.Cast(Of DataRow)().ToArray()
-    End Function
-
-    Private Shared Function Find(Of T As Control)(ByVal frm As Form, ByVal name As String) As T
-        Return CType(frm.Controls.Find(name, True).Single(), T)
     End Function
 
     ''' <summary>The screen as the menu shows it, in the main menu's panel.</summary>

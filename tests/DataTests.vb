@@ -43,14 +43,6 @@ Public Class DataTests
         Directory.Delete(work, True)
     End Sub
 
-    Private Shared Sub Run(ParamArray sqls() As String)
-        Dim cmd As SqlserCommand = SqlDB.GetCommand()
-        For Each sql As String In sqls
-            cmd.AddQuery(sql)
-        Next
-        Assert.Equal(SqlDB.SqlStatus.OK, cmd.Execute())
-    End Sub
-
     Private Shared Function Rows(ByVal sql As String) As String()
         Dim dt As DataTable = SqlDB.SqlSelect(sql)
         Return dt.Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r.ItemArray.Select(Function(v) If(IsDBNull(v), "NULL", v.ToString())))).ToArray()
@@ -71,10 +63,6 @@ Public Class DataTests
         FormLauncher.Launcher.ShowFormMenu(frm, owner, panel, 0)
         Pump()
         Return frm
-    End Function
-
-    Private Shared Function Find(Of T As Control)(ByVal frm As Form, ByVal name As String) As T
-        Return CType(frm.Controls.Find(name, True).Single(), T)
     End Function
 
     ''' <summary>Clicks into a box, selects what it holds and types over it.</summary>

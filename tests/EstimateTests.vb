@@ -26,20 +26,8 @@ Public Class EstimateTests
             "INSERT INTO M_MEISYO (削除区分, 区分ＩＤ, 区分コード, 区分ＩＤコード, 区分名称) VALUES (0, 601, 53, 60100053, '試験払い')")
     End Sub
 
-    Private Shared Sub Run(ParamArray sqls() As String)
-        Dim cmd As SqlserCommand = SqlDB.GetCommand()
-        For Each sql As String In sqls
-            cmd.AddQuery(sql)
-        Next
-        Assert.Equal(SqlDB.SqlStatus.OK, cmd.Execute())
-    End Sub
-
     Private Shared Function Rows(ByVal sql As String) As DataRow()
         Return SqlDB.SqlSelect(sql).Rows.Cast(Of DataRow)().ToArray()
-    End Function
-
-    Private Shared Function Find(Of T As Control)(ByVal frm As Form, ByVal name As String) As T
-        Return CType(frm.Controls.Find(name, True).Single(), T)
     End Function
 
     Private Shared Function Texts(ByVal frm As Form, ParamArray names() As String) As String

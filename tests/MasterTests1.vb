@@ -40,14 +40,6 @@ Public Class MasterTests1
         Assert.Empty(_unanswered)
     End Sub
 
-    Private Shared Sub Run(ParamArray sqls() As String)
-        Dim cmd As SqlserCommand = SqlDB.GetCommand()
-        For Each sql As String In sqls
-            cmd.AddQuery(sql)
-        Next
-        Assert.Equal(SqlDB.SqlStatus.OK, cmd.Execute())
-    End Sub
-
     ''' <summary>What frmLogin sets for the administrator: colours, the company profile and the user.</summary>
     Private Shared Sub Login()
         FormLauncher.Launcher.ColorInfo = New MyInfo.ColorInfo With {.InputFocusColor = Color.LightYellow, .InputDefaultColor = Color.White}
@@ -70,10 +62,6 @@ Public Class MasterTests1
         FormLauncher.Launcher.ShowFormMenu(frm, menu, menu.Controls.OfType(Of Panel)().Single(), 0)
         Pump()
         Return frm
-    End Function
-
-    Private Shared Function Find(Of T As Control)(ByVal frm As Form, ByVal name As String) As T
-        Return CType(frm.Controls.Find(name, True).Single(), T)
     End Function
 
     ''' <summary>Puts the cursor into a box of the screen and types.</summary>

@@ -20,21 +20,9 @@ Public Class MasterTests2
         Assert.True(connected)
     End Sub
 
-    Private Shared Sub Run(ParamArray sqls() As String)
-        Dim cmd As SqlserCommand = SqlDB.GetCommand()
-        For Each sql As String In sqls
-            cmd.AddQuery(sql)
-        Next
-        Assert.Equal(SqlDB.SqlStatus.OK, cmd.Execute())
-    End Sub
-
     Private Shared Function Rows(ByVal sql As String) As String()
         Dim dt As DataTable = SqlDB.SqlSelect(sql)
         Return dt.Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r.ItemArray.Select(Function(v) v.ToString()))).ToArray()
-    End Function
-
-    Private Shared Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
-        Return CType(parent.Controls.Find(name, True).Single(), T)
     End Function
 
     ''' <summary>The menu's window: a form with the panel that the screens are shown in.</summary>

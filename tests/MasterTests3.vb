@@ -22,18 +22,6 @@ Public Class MasterTests3
         Assert.True(connected)
     End Sub
 
-    Private Shared Sub Run(ParamArray sqls() As String)
-        Dim cmd As SqlserCommand = SqlDB.GetCommand()
-        For Each sql As String In sqls
-            cmd.AddQuery(sql)
-        Next
-        Assert.Equal(SqlDB.SqlStatus.OK, cmd.Execute())
-    End Sub
-
-    Private Shared Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
-        Return CType(parent.Controls.Find(name, True).Single(), T)
-    End Function
-
     ''' <summary>The main menu's place for screens: a window with a panel, as frmMainMenu's pnlMain.</summary>
     Private NotInheritable Class MenuPanel
         Implements IDisposable

@@ -29,20 +29,8 @@ Public Class PrintSlipTests
         MyUtility.Ini.PutIniString(Application.StartupPath + "\mthb401V2.ini", "REPORT", "OUTPUT", "0")
     End Sub
 
-    Private Shared Sub Run(ParamArray sqls() As String)
-        Dim cmd As SqlserCommand = SqlDB.GetCommand()
-        For Each sql As String In sqls
-            cmd.AddQuery(sql)
-        Next
-        Assert.Equal(SqlDB.SqlStatus.OK, cmd.Execute())
-    End Sub
-
     Private Shared Function Rows(ByVal sql As String) As DataRow()
         Return SqlDB.SqlSelect(sql).Rows.Cast(Of DataRow)().ToArray()
-    End Function
-
-    Private Shared Function Find(Of T As Control)(ByVal frm As Form, ByVal name As String) As T
-        Return CType(frm.Controls.Find(name, True).Single(), T)
     End Function
 
     Private Shared Function Texts(ByVal frm As Form, ParamArray names() As String) As String

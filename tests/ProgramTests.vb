@@ -18,10 +18,6 @@ Public Class ProgramTests
         Assert.Equal(SqlDB.SqlStatus.OK, cmd.Execute())
     End Sub
 
-    Private Shared Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
-        Return CType(parent.Controls.Find(name, True).Single(), T)
-    End Function
-
     ''' <summary>Opens the login and types the ID and password into it.</summary>
     Private Shared Function OpenLogin(ByVal id As String, ByVal password As String) As mestimate.frmLogin
         Dim frm As New mestimate.frmLogin

@@ -21,18 +21,6 @@ Public Class SearchTests
         Assert.True(connected)
     End Sub
 
-    Private Shared Sub Run(ParamArray sqls() As String)
-        Dim cmd As SqlserCommand = SqlDB.GetCommand()
-        For Each sql As String In sqls
-            cmd.AddQuery(sql)
-        Next
-        Assert.Equal(SqlDB.SqlStatus.OK, cmd.Execute())
-    End Sub
-
-    Private Shared Function Find(Of T As Control)(ByVal frm As Form, ByVal name As String) As T
-        Return CType(frm.Controls.Find(name, True).Single(), T)
-    End Function
-
     ''' <summary>Clicks into a box of the dialog and types.</summary>
     Private Shared Function TypeInto(ByVal frm As Form, ByVal name As String, ByVal text As String) As Control
         Dim box As Control = Find(Of Control)(frm, name)

@@ -1,6 +1,8 @@
 Imports System.IO
 Imports System.Reflection
 Imports System.Runtime.ExceptionServices
+Imports MySqlDB
+Imports Xunit
 
 ''' <summary>
 ''' Drives forms as a user does. Keys go in as window messages through the control's own key
@@ -23,6 +25,20 @@ Public Module Ui
         End If
         Application.DoEvents()
     End Sub
+
+    ''' <summary>Runs the statements in one command; they must succeed.</summary>
+    Public Sub Run(ParamArray sqls() As String)
+        Dim cmd As SqlserCommand = SqlDB.GetCommand()
+        For Each sql As String In sqls
+            cmd.AddQuery(sql)
+        Next
+        Assert.Equal(SqlDB.SqlStatus.OK, cmd.Execute())
+    End Sub
+
+    ''' <summary>The one control of that name below the parent.</summary>
+    Public Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
+        Return CType(parent.Controls.Find(name, True).Single(), T)
+    End Function
 
     Public Sub Type(ByVal box As Control, ByVal text As String)
         For Each c As Char In text

@@ -54,11 +54,14 @@ Public Class SqlDB
     End Sub
 
     ''' <summary>
-    ''' SELECT を実行し、結果を返す。失敗したときは例外になる。
+    ''' SELECT を実行し、結果を返す（values は @p0, @p1, … の値）。失敗したときは例外になる。
     ''' </summary>
-    Public Shared Function SqlSelect(ByVal sql As String) As DataTable
+    Public Shared Function SqlSelect(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
         Dim dt As New DataTable
         Using adapter As New MySqlDataAdapter(sql, _connection)
+            For p As Integer = 0 To values.Length - 1
+                adapter.SelectCommand.Parameters.AddWithValue("@p" & p, If(values(p), DBNull.Value))
+            Next
             adapter.Fill(dt)
         End Using
         Return dt

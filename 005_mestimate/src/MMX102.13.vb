@@ -1005,7 +1005,7 @@ Partial Public Class MMX102
             Me.repCtrl.Cell("**別請求入金額合計", 0, 0).Value = totalIri.ToString("#,#")
             Me.repCtrl.Cell("**別請求売金額合計", 0, 0).Value = totalUri.ToString("#,#")
             For Each detail In {New With {.Table = "T_YOSHI", .Info = "用紙"}, New With {.Table = "T_INSATSU", .Info = "印刷"}, New With {.Table = "T_KAKO", .Info = "加工"}}
-                Dim rows As DataTable = SqlDB.SqlSelect(" SELECT * FROM " + detail.Table + " WHERE COALESCE(削除区分,0) = 0 AND 管理番号 = " + kanriNo.ToString + " ORDER BY 行番号")
+                Dim rows As DataTable = SqlDB.SqlSelect(" SELECT * FROM " + detail.Table + " WHERE COALESCE(削除区分,0) = 0 AND 管理番号 = @p0 ORDER BY 行番号", kanriNo)
                 For i As Integer = 0 To rows.Rows.Count - 1
                     Me_Report_GenkaList_Detail(i, rows.Rows(i), detail.Info)
                 Next

@@ -596,15 +596,15 @@ Partial Public Class MMX103
         txt_KanriNo.InValue = CLng(dr("見積管理番号")).ToString
         txt_InputCode.InValue = Me_CodeText(dr("入力者"))
         dsp_InputName.InValue = SqlGet.社員名称取得(CInt(clsUtil.nz(dr("入力者"), 0)))
-        Me_SetYmd(dte_MitsumoriYmd, dr("計算日"))
+        dte_MitsumoriYmd.InValue = clsUtil.DisplayYMDValue(dr("計算日").ToString)
         txt_Mitsumori_Id.InValue = clsUtil.nz(dr("見積ＩＤ"), "").ToString
         hide_BetsuGenkaKeisanKanriNo.InValue = Me_CodeText(dr("別請求管理番号"))
         txt_TkName.InValue = clsUtil.nz(dr("受注先名称"), "").ToString
         txt_AiteTanto.InValue = clsUtil.nz(dr("相手担当者"), "").ToString
         Me_SetMeisyo(txt_TorihikiHohoCode, txt_TorihikiHohoName, dr("取引方法コード"), dr("取引方法名称"))
         Me_SetMeisyo(txt_YukokigenCode, txt_YukokigenName, dr("有効期限コード"), dr("有効期限名称"))
-        Me_SetYmd(dte_UkeYmd, dr("受渡期日"))
-        Me_SetYmd(dte_MitsumoriPrintYmd, dr("見積日"))
+        dte_UkeYmd.InValue = clsUtil.DisplayYMDValue(dr("受渡期日").ToString)
+        dte_MitsumoriPrintYmd.InValue = clsUtil.DisplayYMDValue(dr("見積日").ToString)
         txt_Biko.InValue = clsUtil.nz(dr("備考"), "").ToString
 
         Dim rows As New Dictionary(Of Integer, Integer) From {{MEISAI_KBN, 0}, {BETSU_KBN, 0}}
@@ -625,17 +625,6 @@ Partial Public Class MMX103
     Private Shared Sub Me_SetMeisyo(ByVal code As CommonControl.ExText, ByVal name As CommonControl.ExText, ByVal codeValue As Object, ByVal nameValue As Object)
         code.InValue = Me_CodeText(codeValue)
         name.InValue = clsUtil.nz(nameValue, "").ToString
-    End Sub
-
-    ''' <summary>
-    ''' 日付（yyyyMMdd、0 は空）を表示する
-    ''' </summary>
-    Private Shared Sub Me_SetYmd(ByVal ymd As CommonControl.ExDate, ByVal value As Object)
-        If CInt(clsUtil.nz(value, 0)) = 0 Then
-            ymd.Value = Nothing
-        Else
-            ymd.InValue = CInt(value)
-        End If
     End Sub
 
     ''' <summary>
@@ -740,11 +729,11 @@ Partial Public Class MMX103
         Dim dr As DataRow = data.Rows(0)
         With Me.repCtrl
             .Cell("**見積管理番号").Value = CLng(dr("見積管理番号")).ToString
-            .Cell("**見積日").Value = Me_YmdText(dr("見積日"))
+            .Cell("**見積日").Value = MyDateTime.DisplayValueSpread(dr("見積日"))
             .Cell("**受注先名").Value = clsUtil.nz(dr("受注先名称"), "").ToString
             .Cell("**相手担当者").Value = clsUtil.nz(dr("相手担当者"), "").ToString
             .Cell("**見積ID").Value = clsUtil.nz(dr("見積ＩＤ"), "").ToString
-            .Cell("**受渡期日").Value = Me_YmdText(dr("受渡期日"))
+            .Cell("**受渡期日").Value = MyDateTime.DisplayValueSpread(dr("受渡期日"))
             .Cell("**取引方法").Value = clsUtil.nz(dr("取引方法名称"), "").ToString
             .Cell("**有効期限").Value = clsUtil.nz(dr("有効期限名称"), "").ToString
             .Cell("**備考").Value = clsUtil.nz(dr("備考"), "").ToString
@@ -764,15 +753,6 @@ Partial Public Class MMX103
             .Cell("**合計金額").Value = total
         End With
     End Sub
-
-    ''' <summary>
-    ''' 日付（yyyyMMdd）の表示（0 は空）
-    ''' </summary>
-    Private Shared Function Me_YmdText(ByVal value As Object) As String
-        Dim ymd As Integer = CInt(clsUtil.nz(value, 0))
-        If ymd = 0 Then Return String.Empty
-        Return ymd.ToString("0000/00/00")
-    End Function
 
 #End Region
 

@@ -8,7 +8,7 @@ Namespace Common
     Public Module Genka
 
         ''' <summary>
-        ''' キー（入力者・計算日・見積ＩＤ）の条件
+        ''' キー（入力者・計算日・見積ＩＤ）の条件（原価計算と、そのキーを持つ印刷伝票）
         ''' </summary>
         Public Function KeyWhere(ByVal inputCode As Integer, ByVal ymd As Integer, ByVal mitsumoriId As String) As List(Of String)
             Dim where As New List(Of String)

@@ -305,10 +305,7 @@ Partial Public Class MMX104
     ''' 入力者・計算日・見積ＩＤ・枝番の条件
     ''' </summary>
     Private Function Me_KeyWhere() As Generic.List(Of String)
-        Dim where As New Generic.List(Of String)
-        where.Add("入力者 = " & CInt(clsUtil.nz(txt_INPUT_CODE.OutValue, 0)).ToString)
-        where.Add("計算日 = " & CInt(clsUtil.nz(dte_MitsumoriYmd.YMDValue, 0)).ToString)
-        where.Add("見積ＩＤ = '" & EscapeSql(clsUtil.nz(txt_Mitsumori_Id.OutValue, "").ToString) & "'")
+        Dim where As Generic.List(Of String) = Common.Genka.KeyWhere(CInt(clsUtil.nz(txt_INPUT_CODE.OutValue, 0)), CInt(clsUtil.nz(dte_MitsumoriYmd.YMDValue, 0)), clsUtil.nz(txt_Mitsumori_Id.OutValue, "").ToString)
         where.Add("見積ＩＤ枝番 = " & CInt(clsUtil.nz(num_IdEda.OutValue, 0)).ToString)
         Return where
     End Function

@@ -177,7 +177,8 @@ Public Class CostDetailTests
     <Fact>
     Public Sub TheCostSheetHoldsTheHeaderAndTheDetail()
         InsertBranch(1, "CD-9853-A", 0, "5000, 60673")
-        Run("INSERT INTO T_YOSHI (削除区分, 管理番号, 行番号, 紙名, 全紙枚数重さ, 入金額, 売金額) VALUES (0, 985300001, 1, '明細コート紙', 275, 3300, 4125)",
+        Run("UPDATE T_GENKA SET 割数 = 0.9 WHERE 管理番号 = 985300001",
+            "INSERT INTO T_YOSHI (削除区分, 管理番号, 行番号, 紙名, 全紙枚数重さ, 入金額, 売金額) VALUES (0, 985300001, 1, '明細コート紙', 275, 3300, 4125)",
             "INSERT INTO T_INSATSU (削除区分, 管理番号, 行番号, 加工印刷名, 要素１, 売金額) VALUES (0, 985300001, 1, '明細オフセット', 2000, 32000)",
             "INSERT INTO T_KAKO (削除区分, 管理番号, 行番号, 加工印刷名, 売金額) VALUES (0, 985300001, 1, '明細断裁', 3000), (0, 985300001, 2, '明細折り', 500)")
         Dim saveTo As String = IO.Path.Combine(IO.Path.GetTempPath(), "cost_9853.xlsx")
@@ -199,6 +200,7 @@ Public Class CostDetailTests
             Dim label = Function(name As String) sheet.Column(1).CellsUsed().First(Function(c) c.GetString() = name)
             Assert.Equal("2024年03月17日 明細 五郎 CD-9853-A 明細商事 会社案内 1,000 5,000 60,673",
                          String.Join(" ", {"計算日", "担当者", "見積ID", "受注先名", "受注品名", "受注数量", "運賃", "販売総額"}.Select(Function(n) label(n).CellRight().GetString())))
+            Assert.Equal("0.90", label("割数").CellRight().GetString())
             Assert.Equal("明細コート紙 275", label("用紙").CellBelow().CellRight().GetString() + " " + label("用紙").CellBelow().CellRight(10).GetString())
             Assert.Equal("明細オフセット 2,000", label("印刷").CellBelow().CellRight().GetString() + " " + label("印刷").CellBelow().CellRight(2).GetString())
             Assert.Equal({"明細断裁", "明細折り", ""}, Enumerable.Range(1, 3).Select(Function(i) label("加工").CellBelow(i).CellRight().GetString()))

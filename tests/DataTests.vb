@@ -241,8 +241,11 @@ Public Class DataTests
         Assert.Equal({"取込 二郎 I-OLD 1 新得意先 2,500", "取込 二郎 I-NEW 1 新規印刷 300"}, Listed(spread, 0, 2, 3, 4, 6))
 
         Dim answered As List(Of String) = Answer("保存確認", DialogResult.Yes)
+        Dim before As Date = Now.AddSeconds(-1)
         Press(box, Keys.F3)
         Assert.Equal({"保存確認"}, answered)
+        ' On a 24-hour clock, so that an import after noon is not stored as the morning.
+        Assert.InRange(Date.ParseExact(Rows("SELECT 更新日時 FROM T_PRINT WHERE 管理番号 = 96220001").Single(), "yyyyMMddHHmmss", Nothing), before, Now)
 
         Assert.Equal({$"96220001 I-OLD 新得意先 品名I-OLD 12 2500.00 4 19990107 本社端末 TERM-96",
                       $"{lastNo + 1} I-NEW 新規印刷 品名I-NEW 12 300.00 0 0 本社端末 TERM-96"},

@@ -246,11 +246,12 @@ Public Class MasterTests1
     End Sub
 
     <Fact>
-    Public Sub AnUnusedProcessingItemIsDeletedWithItsLotPrices()
-        Run("DELETE FROM M_KAKO WHERE 加工印刷コード = 98023",
+    Public Sub AnUnusedProcessingItemIsDeletedWithItsLotPricesAndAnOldUsedOneIsRefusedAfterwards()
+        Run("DELETE FROM M_KAKO WHERE 加工印刷コード IN (98023, 98024)",
             "DELETE FROM M_KAKOTANKA WHERE 加工印刷コード = 98023",
-            "DELETE FROM T_KAKO WHERE 加工印刷コード = 98023",
-            "INSERT INTO M_KAKO (削除区分, 加工印刷コード, 加工印刷名称, 作業区分, 加工印刷区分) VALUES (0, 98023, '検証穴あけ', 0, 0)",
+            "DELETE FROM T_KAKO WHERE 加工印刷コード IN (98023, 98024)",
+            "INSERT INTO M_KAKO (削除区分, 加工印刷コード, 加工印刷名称, 作業区分, 加工印刷区分) VALUES (0, 98023, '検証穴あけ', 0, 0), (0, 98024, '検証製本', 0, 0)",
+            "INSERT INTO T_KAKO (削除区分, 管理番号, 行番号, 加工印刷コード, 更新日時) VALUES (0, 980240001, 1, 98024, '20200101000000')",
             "INSERT INTO M_KAKOTANKA (削除区分, 加工印刷コード, 行番号, ロット数, 摘要, 入単価, 売単価) VALUES (0, 98023, 1, 100, '', 5, 10)")
         Login()
         Using menu As Form = NewMenu()
@@ -268,6 +269,15 @@ Public Class MasterTests1
             Press(TypeInto(again, "txt_CODE", "98023"), Keys.Enter)
             Assert.Equal("新しい情報を登録します．．．", Find(Of Label)(again, "lbl_EditMsg").Text)
             Assert.Equal({}, Listed(Find(Of FpSpread)(again, "spdList"), 0, 1))
+
+            ' Used more than 180 days ago: the delete only marks it, and the screen then refuses it.
+            Dim used As mestimate.MMX902 = Open(Of mestimate.MMX902)(menu)
+            Press(TypeInto(used, "txt_CODE", "98024"), Keys.Enter)
+            Answer("削除確認", DialogResult.Yes)
+            Press(used.ActiveControl, Keys.F4)
+            Dim refused As List(Of String) = Answer("エラー", DialogResult.OK)
+            Press(TypeInto(Open(Of mestimate.MMX902)(menu), "txt_CODE", "98024"), Keys.Enter)
+            Assert.Equal({"エラー"}, refused)
         End Using
     End Sub
 

@@ -21,8 +21,8 @@ Public Class PrintSlipTests
             "DELETE FROM T_KAKO WHERE 管理番号 = 985200001",
             "DELETE FROM T_GENKA WHERE 入力者 = 9852",
             "DELETE FROM T_PRINT WHERE 入力者 = 9852",
-            "DELETE FROM M_SYAIN WHERE 社員コード = 9852",
-            "INSERT INTO M_SYAIN (削除区分, 社員コード, 社員名称) VALUES (0, 9852, '伝票 四郎')",
+            "DELETE FROM M_SYAIN WHERE 社員コード IN (9852, 985)",
+            "INSERT INTO M_SYAIN (削除区分, 社員コード, 社員名称) VALUES (0, 9852, '伝票 四郎'), (0, 985, '伝票 担当')",
             "DELETE FROM M_MEISYO WHERE 区分ＩＤ = 705 AND 区分コード = 52",
             "INSERT INTO M_MEISYO (削除区分, 区分ＩＤ, 区分コード, 区分ＩＤコード, 区分名称) VALUES (0, 705, 52, 70500052, '試験版下所')")
         ' 発行無: a save issues no slip.
@@ -109,6 +109,7 @@ Public Class PrintSlipTests
             Assert.Equal("試験上質紙 1,200", Texts(frm, "txt_KAMINE_NAME", "txt_KAMINE_SURYO"))
             Assert.Equal("断裁 運賃", Texts(frm, "txt_KAKO1_NAME", "txt_KAKO2_NAME"))
             Enter(frm, "txt_NOHIN_COM", "午前中必着")
+            Enter(frm, "txt_TNCODE", "985")
 
             Dim confirmed As List(Of String) = Answer("保存確認", DialogResult.Yes)
             Press(Find(Of Control)(frm, "txt_NOHIN_COM"), Keys.F3)
@@ -128,6 +129,7 @@ Public Class PrintSlipTests
             EnterKey(frm)
             Assert.Equal("データを編集します．．．", Find(Of Label)(frm, "lbl_EditMsg").Text)
             Assert.Equal("試験商事 会社案内 試験製版所 断裁 運賃 午前中必着", Texts(frm, "txt_TKNAME", "txt_SHNAME", "txt_BETSU4_NAME", "txt_KAKO1_NAME", "txt_KAKO2_NAME", "txt_NOHIN_COM"))
+            Assert.Equal("985 伝票 担当", Texts(frm, "txt_TNCODE", "lbl_TNNAME"))
             Assert.True(Find(Of Control)(frm, "FuncDelete").Enabled)
         End Using
     End Sub

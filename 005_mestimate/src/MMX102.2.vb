@@ -85,7 +85,7 @@ Partial Public Class MMX102
 
 
         '割数
-        Me.repCtrl.Cell("**割数", 0, 0).Value = CDec(MyUtility.clsUtil.nz(dtRow("割数"), 0)).ToString("#,#")
+        Me.repCtrl.Cell("**割数", 0, 0).Value = CDec(MyUtility.clsUtil.nz(dtRow("割数"), 0)).ToString("#,0.00")
         '営業管理費
         If CDec(MyUtility.clsUtil.nz(dtRow("営業管理費"), 0)) = 0 Then
             Me.repCtrl.Cell("**営業管理費", 0, 0).Value = String.Empty

@@ -25,6 +25,7 @@ Partial Public Class MMX104
         ' overwrite loaded data.
         txt_INPUT_CODE_EnterKeyDown(Nothing)
         txt_TNCODE.InValue = dr!TNCODE
+        txt_TNCODE_EnterKeyDown(Nothing)
         txt_TKCODE_PAR.InValue = dr!TKCODE_PAR
         txt_TKNAME.InValue = dr!TKNAME
         txt_SHNAME.InValue = dr!SHNAME

@@ -764,7 +764,7 @@ Public Class MMX202
             ' Every imported row gets deletion flag 0, whatever it held before.
             sql.Append("     削除区分 = " & "0")
             sql.Append("    ,更新端末 = '" & UserInfo.SvMyName & "'")
-            sql.Append("    ,更新日時 = '" & Now.ToString("yyyyMMddhhmmss") & "'")
+            sql.Append("    ,更新日時 = '" & Now.ToString("yyyyMMddHHmmss") & "'")
 
             ' The fields from index 4 up to 308 map one to one, in order, onto the columns below.
             ' Inserting or removing a field in the file shifts every later column. A line shorter

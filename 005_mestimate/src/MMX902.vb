@@ -692,7 +692,7 @@ Public Class MMX902
             Return True
         End If
 
-        If _targetData.Rows(0)("削除区分").ToString = "1" Then
+        If _targetData.Rows(0)("削除区分").ToString = "9" Then
             MyMessage.MessageManager.ErrorMsg("すでに削除されているデータです。" + vbCrLf +
                                               "このコードを選択することはできません。")
             Return False

@@ -9,10 +9,13 @@ Imports MyUtility.clsUtil
 Public Class MySystem
 
     ''' <summary>
-    ''' Creating an instance resets the shared fields, so an instance made after SetData wipes the
-    ''' loaded profile for every caller.
+    ''' Creating an instance leaves the shared fields as they are. They are set to empty or zero
+    ''' once, before first use.
     ''' </summary>
     Public Sub New()
+    End Sub
+
+    Shared Sub New()
         _kaisya_name = String.Empty
         _kaisya_ryaku = String.Empty
         _post = String.Empty

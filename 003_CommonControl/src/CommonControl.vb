@@ -34,6 +34,7 @@ Public Class TabFormat
 
         'Draw the tabcontrol text 
         e.Graphics.DrawString(tabText, e.Font, foreColorBrush, e.Bounds, strFormat)
+        strFormat.Dispose()
 
         ' g is disposed only after it is replaced by its own Graphics, so the event's e.Graphics
         ' is never disposed.
@@ -58,6 +59,7 @@ Public Class TabFormat
 
             'Dispose of the graphics object 
             Call g.Dispose()
+            foreColorBrush.Dispose()
 
         End If
 

@@ -65,13 +65,14 @@ Public Class ExDate : Inherits GrapeCity.Win.Editors.GcDate
     End Sub
 
     ''' <summary>
-    ''' Unlike the parameterless constructor, this one adds the drop-down button without clearing
-    ''' the collections first, and it turns off spinning by keys.
+    ''' Unlike the parameterless constructor, this one clears only the side buttons before adding
+    ''' the drop-down button, and it turns off spinning by keys.
     ''' </summary>
     Public Sub New(ByVal container As System.ComponentModel.IContainer)
         MyBase.New(container)
         Me.InitializeComponent()
         ' Fields及びCollectionを初期化
+        Me.SideButtons.Clear()
         Me.initializeCollections()
         Me.Spin.SpinOnKeys = False
     End Sub
@@ -262,6 +263,7 @@ Public Class ExDate : Inherits GrapeCity.Win.Editors.GcDate
                 ' in the current year.
                 If DateTime.TryParse(intTmp.ToString("00/00"), dtTmp) = False Then
                     Me.Clear()
+                    Return
                 End If
             End If
             Me.Value = dtTmp
@@ -346,9 +348,9 @@ Public Class ExDate : Inherits GrapeCity.Win.Editors.GcDate
         Get
             Dim ex_Date As Date
             If DateTime.TryParse(Me.Value.ToString, ex_Date) Then
-                ' "hms" gives a 12-hour hour and unpadded minutes and seconds. For example,
-                ' 13:05:09 yields "159".
-                Return ex_Date.ToString("hms")
+                ' "HHmmss" gives a zero-padded 24-hour time. For example,
+                ' 13:05:09 yields "130509".
+                Return ex_Date.ToString("HHmmss")
             Else
                 Return String.Empty
             End If
@@ -380,16 +382,19 @@ Public Class ExDate : Inherits GrapeCity.Win.Editors.GcDate
         Set(ByVal value As Object)
             If value.ToString.Length = 0 Then
                 Me.Clear()
+                Return
             End If
             Dim intTmp As Integer
             If Integer.TryParse(value.ToString, intTmp) = False Then
                 Me.Clear()
+                Return
             End If
             Dim dtTmp As DateTime
             ' Only the eight-digit yyyyMMdd form is tried here; there is no MMdd fallback as in
             ' InValue.
             If DateTime.TryParse(intTmp.ToString("0000/00/00"), dtTmp) = False Then
                 Me.Clear()
+                Return
             End If
             Me.Value = dtTmp
         End Set
@@ -401,9 +406,11 @@ Public Class ExDate : Inherits GrapeCity.Win.Editors.GcDate
     Public Sub SetDATEValue(ByVal ymd As Object, ByVal hms As Object)
         If ymd.ToString.Length = 0 Then
             Me.Clear()
+            Return
         End If
         If hms.ToString.Length = 0 Then
             Me.Clear()
+            Return
         End If
 
         Dim intDateTi As Integer
@@ -411,10 +418,12 @@ Public Class ExDate : Inherits GrapeCity.Win.Editors.GcDate
 
         If Integer.TryParse(ymd.ToString, intDate) = False Then
             Me.Clear()
+            Return
         End If
 
         If Integer.TryParse(hms.ToString, intDateTi) = False Then
             Me.Clear()
+            Return
         End If
 
         Dim dtTmp As DateTime
@@ -422,6 +431,7 @@ Public Class ExDate : Inherits GrapeCity.Win.Editors.GcDate
         ' "2024/01/05" and hms 93000 becomes "09:30:00", which is read as 9:30:00.
         If DateTime.TryParse(intDate.ToString("0000/00/00") & " " & intDateTi.ToString("00:00:00"), dtTmp) = False Then
             Me.Clear()
+            Return
         End If
         Me.Value = dtTmp
     End Sub

@@ -26,12 +26,12 @@ Public Class ExGroupBox
         Set(ByVal value As Object)
             ' The first button in list order whose Value matches the given value's string wins.
             For Each button As ExRadioButton In _buttonList
-                If button.Value = value.ToString Then
+                If value IsNot Nothing AndAlso button.Value = value.ToString Then
                     button.Checked = True
                     Return
                 End If
             Next
-            ' With no match, ClearChecked checks the first button, so afterwards the group is not
+            ' With no match, ClearChecked unchecks every button, so afterwards the group is
             ' unchecked.
             Me.ClearChecked()
         End Set
@@ -69,8 +69,7 @@ Public Class ExGroupBox
     <System.ComponentModel.Browsable(False)> _
     Public ReadOnly Property IsEmpty() As Boolean
         Get
-            ' True only when no tracked button is checked. After ClearChecked this is False
-            ' whenever any buttons exist.
+            ' True only when no tracked button is checked. After ClearChecked this is True.
             Dim ret As Boolean = True
             For Each button As ExRadioButton In _buttonList
                 If button.Checked Then
@@ -87,11 +86,10 @@ Public Class ExGroupBox
     ''' <remarks></remarks>
     Public Sub ClearChecked()
         With _buttonList
-            If .Count > 0 Then
-                ' Clearing checks the first tracked button in the order added, rather than
-                ' unchecking all of them.
-                .Item(0).Checked = True
-            End If
+            ' Clearing unchecks every tracked button.
+            For i As Integer = 0 To .Count - 1
+                .Item(i).Checked = False
+            Next
         End With
     End Sub
 

@@ -172,7 +172,7 @@ Public Class ExNumber
             Dim valnum As Decimal = 0D
             ' Text that does not parse as Decimal in the current culture stores 0. For example,
             ' "12.5" gives 12.5 and "abc" gives 0.
-            If Decimal.TryParse(value.ToString(), valnum) Then
+            If Decimal.TryParse(Convert.ToString(value), valnum) Then
                 MyBase.Value = valnum
             Else
                 MyBase.Value = 0
@@ -203,7 +203,7 @@ Public Class ExNumber
         Set(ByVal value As Object)
             Dim valnum As Decimal = 0D
             ' Parsed the same way as InValue, so unparsable input becomes 0.
-            If Decimal.TryParse(value.ToString(), valnum) Then
+            If Decimal.TryParse(Convert.ToString(value), valnum) Then
                 MyBase.Value = valnum
             Else
                 MyBase.Value = 0

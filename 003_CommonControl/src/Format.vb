@@ -186,12 +186,12 @@ Public Class Format
     ''' <param name="kihonDayKbn">'また、表示される可能性のある「西暦」「和暦（元号あり）」設定であれば、規定値として「西暦」を設定。</param>
     ''' <remarks></remarks>
     Public Shared Sub SetDateFormatKihon(ByVal sender As ExDate, ByVal kihonDayKbn As Integer)
-        ' Only whether kihonDayKbn equals Seireki matters. 0 passes dayKbn 1, and any other value
-        ' passes 2.
+        ' Only whether kihonDayKbn equals Seireki matters. 0 passes dayKbn 0, and any other value
+        ' passes 1.
         If kihonDayKbn = CType(DayKbn.Seireki, Integer) Then
-            SetDateFormat(sender, 1, ShowHms.NO)
+            SetDateFormat(sender, 0, ShowHms.NO)
         Else
-            SetDateFormat(sender, 2, ShowHms.NO)
+            SetDateFormat(sender, 1, ShowHms.NO)
         End If
 
         ' Set after SetDateFormat so Insert mode holds whichever branch ran.

@@ -627,7 +627,8 @@ Public Class MasterForm
             Case Keys.F3
                 If FuncSave.Visible = True Then
                     If FuncSave.Enabled = True Then
-                        ' Unlike F1 and F2, focus is not moved to the button before saving.
+                        ' As with F1 and F2, focus is moved to the button before saving.
+                        FuncSave.Focus()
                         If SaveClick() = True Then
                             MyBase.FormDisplayStatus = BaseForm.DisplayStatus.NotDisplay
                             MyBase.ChangeKeyControl()
@@ -644,6 +645,7 @@ Public Class MasterForm
             Case Keys.F4
                 If FuncDelete.Visible = True Then
                     If FuncDelete.Enabled = True Then
+                        FuncDelete.Focus()
                         If DeleteClick() = True Then
                             MyBase.FormDisplayStatus = BaseForm.DisplayStatus.NotDisplay
                             MyBase.ChangeKeyControl()
@@ -685,7 +687,7 @@ Public Class MasterForm
                     End If
                 End If
             Case Keys.F9
-                If FuncClose.Visible = True Then
+                If FuncClose.Visible = True AndAlso FuncClose.Enabled = True Then
                     If CloseClick() = True Then
                         Me.Close()
                     End If

@@ -718,15 +718,16 @@ Public Class MasterFormWide
                     End If
                 End If
 
-            ' Closing by F9 only requires the close button to be visible; its Enabled state is not
-            ' checked.
+            ' Closing by F9 requires the close button to be visible and enabled.
             Case Keys.F9
                 '終了処理-----------------------------------------
                 If Me.FuncClose.Visible = True Then   '使用可なら
-                    ' Returning False from CloseClick keeps the form open, as with the close
-                    ' button.
-                    If CloseClick() = True Then
-                        Me.Close()
+                    If Me.FuncClose.Enabled = True Then
+                        ' Returning False from CloseClick keeps the form open, as with the close
+                        ' button.
+                        If CloseClick() = True Then
+                            Me.Close()
+                        End If
                     End If
                 End If
 

@@ -241,6 +241,7 @@ Public Class PrintForm
         prb_PgsBar.Maximum = iMaximum
         prb_PgsBar.Minimum = 0
         prb_PgsBar.Value = 0
+        Me.IsCansel = False
         Me.gbx_PgsBar.Visible = True
         Me.btn_Cansel.Visible = bCanselVisibled
         ' Repaints at once, so the panel shows before a print loop holds the UI thread.
@@ -288,7 +289,7 @@ Public Class PrintForm
     ''' <remarks></remarks>
     Private Sub btn_Cansel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Cansel.Click
         ' This only raises the flag, so the print loop in the derived screen must check IsCansel
-        ' itself. The flag is reset only on load, because Show_ProgressBar does not clear it.
+        ' itself. The flag is reset on load and each time Show_ProgressBar starts a run.
         IsCansel = True
     End Sub
 

@@ -271,6 +271,8 @@ Public Class SearchForm
             Me.ChangeKeyControl()
             ' 使用しているファンクションキー，コントロールの使用可を設定
             ChangeFuncKeyEnabled()
+        Else
+            Return False
         End If
         ' 正常終了
         Return True

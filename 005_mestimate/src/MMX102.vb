@@ -52,7 +52,7 @@ Partial Public Class MMX102
             End If
 
             ' A null or zero number shows "未反映" on screen, while the Tag below stores "0".
-            If CInt(MyUtility.clsUtil.nz(data.Rows(0).Item("見積管理番号"), 0)) = 0 Then
+            If CLng(MyUtility.clsUtil.nz(data.Rows(0).Item("見積管理番号"), 0)) = 0 Then
                 dsp_MitsumoriNo.InValue = "未反映"
             Else
                 dsp_MitsumoriNo.InValue = CLng(MyUtility.clsUtil.nz(data.Rows(0).Item("見積管理番号"), 0)).ToString

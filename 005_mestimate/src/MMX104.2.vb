@@ -23,9 +23,8 @@ Partial Public Class MMX104
         Call SetTextFormat(txt_TKCODE, 5, TextType.HankakuSuchi, True)
         txt_TKCODE.ContentAlignment = ContentAlignment.MiddleRight
         Call SetTextFormat(txt_SHCODE, 6, TextType.HankakuSuchi, True)
-        ' This is the only code box aligned TopRight. The other code boxes in this method use
-        ' MiddleRight.
-        txt_SHCODE.ContentAlignment = ContentAlignment.TopRight
+        ' Like the other code boxes in this method, this one uses MiddleRight.
+        txt_SHCODE.ContentAlignment = ContentAlignment.MiddleRight
         Call SetTextFormat(txt_TKNAME, 80, TextType.HanZenAll, False)
         Call SetTextFormat(txt_SHNAME, 50, TextType.HanZenAll, False)
         Call SetDateFormat(dte_HACCHU_BI, MySystem.Daykbn)

@@ -1113,8 +1113,7 @@ Public Class MMX201
             ' The file name is the login code, date and time joined by underscores. For example,
             ' login 123 gives 123_yyyyMMdd_HHmmss.tsv in the chosen folder.
             strFilename = strFilename & Me.UserInfo.LoginCode.ToString()
-            strFilename = strFilename & "_" & Now().ToString("yyyyMMdd")
-            strFilename = strFilename & "_" & Now().ToString("HHmmss")
+            strFilename = strFilename & "_" & Now().ToString("yyyyMMdd_HHmmss")
             strFilename = strFilename & ".tsv"
 
 
@@ -1149,7 +1148,7 @@ Public Class MMX201
                 For ic As Integer = iMinColNo To iMaxColNo
                     Colsvalue = dr(ic).ToString()
                     ' Quoting follows CSV rules even though the separator is a tab. A value is
-                    ' wrapped only when it holds a double quote, comma, CR or LF, or when it
+                    ' wrapped only when it holds a double quote, comma, tab, CR or LF, or when it
                     ' starts or ends with a space or tab.
                     Colsvalue = EncloseDoubleQuotesIfNeed(Colsvalue)
                     If ic <> iMinColNo Then sw.Write(ControlChars.Tab)
@@ -1241,6 +1240,7 @@ Public Class MMX201
     Private Function NeedEncloseDoubleQuotes(ByVal field As String) As Boolean
         Return field.IndexOf(""""c) > -1 OrElse _
             field.IndexOf(","c) > -1 OrElse _
+            field.IndexOf(ControlChars.Tab) > -1 OrElse _
             field.IndexOf(ControlChars.Cr) > -1 OrElse _
             field.IndexOf(ControlChars.Lf) > -1 OrElse _
             field.StartsWith(" ") OrElse _

@@ -268,9 +268,11 @@ Public Class MMX900
             End If
 
             If MessageManager.ComfirmeMsg(MessageManager.MsgType.Save) = MsgBoxResult.Yes Then
-                ' The form closes after saving whatever ProcessSave returns, so the lock-timeout
-                ' result does not keep it open.
-                ProcessSave()
+                ' The form closes only when ProcessSave succeeds, so the lock-timeout
+                ' result keeps it open.
+                If Not ProcessSave() Then
+                    Return False
+                End If
                 Me.Close()
             Else
                 Return False

@@ -128,7 +128,9 @@ Public Class MMX901
             If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Save) = Windows.Forms.DialogResult.Yes Then
                 ' ProcessCancel clears and refills the grid after saving, so the screen shows what
                 ' is now in the database.
-                ProcessSave()
+                If ProcessSave() = False Then
+                    Return False
+                End If
                 ProcessCancel()
             Else
                 Return False
@@ -474,8 +476,8 @@ Public Class MMX901
             cmd.AddQuery(sql.ToString)
         Next
 
-        ' On a lock the method returns False without the success message. SaveClick still calls
-        ' ProcessCancel afterwards, so the grid is reloaded either way.
+        ' On a lock the method returns False without the success message. SaveClick then skips
+        ' ProcessCancel, so the grid keeps the unsaved edits.
         If cmd.Execute = SqlDB.SqlStatus.Lock Then
             MyMessage.MessageManager.LockMsg()
             Return False

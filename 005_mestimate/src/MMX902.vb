@@ -326,7 +326,10 @@ Public Class MMX902
 
             If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Save) = System.Windows.Forms.DialogResult.Yes Then
                 Me.Cursor = Cursors.WaitCursor
-                ProcessSave()
+                If Not ProcessSave() Then
+                    Me.Cursor = Cursors.Default
+                    Return False
+                End If
                 If Not String.IsNullOrEmpty(Me.CODE) Then  '加工登録画面から呼び出された場合
                     _bIsChanged = True
                     Me.Close()

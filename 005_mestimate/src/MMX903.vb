@@ -266,7 +266,9 @@ Public Class MMX903
             'イエスの場合、保存処理を行う
             If ret = Windows.Forms.DialogResult.Yes Then
                 '保存処理
-                ProcessSave()
+                If ProcessSave() = False Then
+                    Return False
+                End If
                 '画面クリア処理
                 ProcessCancel()
             Else

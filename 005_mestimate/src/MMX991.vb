@@ -248,7 +248,7 @@ Public Class MMX991
             '更新確認
             If MessageManager.ComfirmeMsg(MessageManager.MsgType.Save) = Windows.Forms.DialogResult.Yes Then
                 '保存処理
-                Me.ProcessSave()
+                If Not Me.ProcessSave() Then Return False
                 '検索画面に戻る
                 Me.Close()
             Else

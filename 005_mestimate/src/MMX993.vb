@@ -299,13 +299,14 @@ Public Partial Class MMX993
             ' Confirm save.
             If MyMessage.MessageManager.ComfirmeMsg(MyMessage.MessageManager.MsgType.Save) = DialogResult.Yes Then
                 ' Save
-                Call Me.ProcessSave()
+                Return Me.ProcessSave()
             Else
                 Return False
             End If
         Catch exp As Exception
             ' Exception
             Call MyMessage.MessageManager.ExceptionMsg(exp)
+            Return False
         Finally
 
         End Try
@@ -615,7 +616,7 @@ Public Partial Class MMX993
 
             Next intRow
             ' Set default rows.
-            spdSheet.RowCount = DEFAULT_ROWS
+            spdSheet.RowCount = Math.Max(dtMaster.Rows.Count, DEFAULT_ROWS)
             ' Set focus.
             .SetActiveCell(0, 0)
 

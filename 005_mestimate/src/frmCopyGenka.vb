@@ -232,6 +232,7 @@ Public Class frmCopyGenka
         Me.Activate()
 
         If mng.IsSelect Then
+            Clear()
             txt_InputCode.InValue = CInt(MyUtility.clsUtil.nz(mng.ReturnValue(1), 0)).ToString '入力者
             ' The name is refreshed here because setting InValue does not raise Leave.
             txt_InputCode_Leave(Nothing, Nothing)

@@ -92,8 +92,11 @@ Public Class frmCopyKako
     ''' <remarks></remarks>
     Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
 
+        ' Look up the code as it stands now, so the name always matches the entered code.
+        txt_CODE_EnterKeyDown(Nothing)
+
         ' The name label is filled only by a lookup that found the code, so an empty name means
-        ' the code is unknown or was never looked up.
+        ' the code is unknown.
         If Me.lbl_NAME.OutValue.Length = 0 Then
             MyMessage.MessageManager.ErrorMsg("コードが未登録です。")
             Me.txt_CODE.Focus()

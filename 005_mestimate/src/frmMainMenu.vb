@@ -73,6 +73,7 @@ Public Class frmMainMenu
             Me._xmlDoc.Load(strXMLFile)
         Else
             MyMessage.MessageManager.CustomMsg("メニュ設定が取得できません。", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1)
+            Me.ResumeLayout()
             Return
         End If
         Call Me_FromLoading()
@@ -89,7 +90,7 @@ Public Class frmMainMenu
     Private Sub pnlLogo_Click(sender As Object, e As EventArgs) Handles pnlLogo.Click
         ' Close every form hosted in the main panel. Controls that aren't forms throw on the cast,
         ' and the empty catch skips them.
-        For i As Integer = 0 To pnlMain.Controls.Count - 1
+        For i As Integer = pnlMain.Controls.Count - 1 To 0 Step -1
             Try
                 CType(pnlMain.Controls(i), Form).Close()
             Catch ex As Exception

@@ -84,17 +84,19 @@ Partial Public Class frmPrint_401V2
             cbx1.Checked = False
             cbx2.Checked = False
             cbx3.Checked = False
-            ' Load always sets up the compact layout, with the condition group and Panel2 hidden,
-            ' in both modes.
-            Me.Text = "印刷伝票発行"
-            Me.Panel2.Visible = False
-            Me.gbx_Condtion.Visible = False
-            Me.lbl_Gide.Top = 40
-            Me.lbl_Gide.Text = "印刷伝票を発行中です....."
-            Me.lbl_Gide.Visible = True
-            Me.Height = 200
-            Me.gbx_PgsBar.Top = 80
-            Me.StartPosition = FormStartPosition.CenterParent
+            ' Load sets up the compact layout, with the condition group and Panel2 hidden,
+            ' in direct mode only.
+            If (_MY_TARGET_INPUT <> 0) Then
+                Me.Text = "印刷伝票発行"
+                Me.Panel2.Visible = False
+                Me.gbx_Condtion.Visible = False
+                Me.lbl_Gide.Top = 40
+                Me.lbl_Gide.Text = "印刷伝票を発行中です....."
+                Me.lbl_Gide.Visible = True
+                Me.Height = 200
+                Me.gbx_PgsBar.Top = 80
+                Me.StartPosition = FormStartPosition.CenterParent
+            End If
 
         Catch ex As Exception
             MyMessage.MessageManager.ExceptionMsg(ex)

@@ -86,7 +86,7 @@ Partial Public Class frmPrint_401V2
         pstr = tmpValue.ToString("#0.00")
 
         sstr = MyUtility.Str.StringRight(pstr, 2)
-        mstr = (tmpValue - (CDec(MyUtility.clsUtil.nz(sstr, 0)) / 100)).ToString("#,#")
+        mstr = (tmpValue - Math.Sign(tmpValue) * (CDec(MyUtility.clsUtil.nz(sstr, 0)) / 100)).ToString("#,#")
 
         If CDec(MyUtility.clsUtil.nz(sstr, 0)) = 0 Then
             sstr = String.Empty

@@ -357,6 +357,7 @@ Public Class frmSearchHistoryReportMitsumoriKanriNo
                     If MessageManager.CustomMsg("対象データが " + MySystem.FindMessageCount.ToString() + " 件以上です。" + Environment.NewLine + "時間を要する場合がありますが" + Environment.NewLine + "処理を続行しますか　？", "確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.Yes Then
                         ' Returning here leaves the previous rows in the grid, because RowCount
                         ' has not been replaced yet.
+                        IsCansel = True
                         Return False
                     End If
                 End If
@@ -528,7 +529,7 @@ Public Class frmSearchHistoryReportMitsumoriKanriNo
         spdList.Enabled = bEnabled
 
         ' ファンクションボタンの使用可否を設定
-        Me.FuncSelectEnabled = bEnabled
+        Me.FuncSelectEnabled = bEnabled AndAlso FormDisplayStatus = CommonForm.BaseForm.DisplayStatus.Display
         Me.FuncFindEnabled = bEnabled
         Me.FuncCloseEnabled = bEnabled
 

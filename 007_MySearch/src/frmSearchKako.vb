@@ -424,6 +424,7 @@ Public Class frmSearchKako
 
         Catch ex As Exception
             Call MyMessage.MessageManager.ExceptionMsg(ex)
+            Return False
         Finally
             ' This runs on every exit, including the early returns, so the form is never left
             ' disabled or with the wait cursor.

@@ -274,8 +274,10 @@ Public Class frmSearchKakoInsatsu
                 End If
 
                 For i As Integer = 0 To sels.Count - 1
-                    lSelectTag.Add(.Cells(i, SpdCol.CODE).Tag)
-                    lSelectName.Add(.Cells(i, SpdCol.NAME).Text)
+                    For r As Integer = sels(i).Row To sels(i).Row + sels(i).RowCount - 1
+                        lSelectTag.Add(.Cells(r, SpdCol.CODE).Tag)
+                        lSelectName.Add(.Cells(r, SpdCol.NAME).Text)
+                    Next
                 Next
             End If
         End With
@@ -314,8 +316,8 @@ Public Class frmSearchKakoInsatsu
             strSQL.Append("      M.加工印刷コード")
             strSQL.Append("     ,M.加工印刷名称")
             strSQL.Append("     ,M.作業区分")
-            ' Rows whose type is NULL are displayed as 加工. The type filter compares the column
-            ' without COALESCE, so those rows do not match it.
+            ' Rows whose type is NULL are displayed as 加工. The type filter uses the same
+            ' COALESCE, so those rows match the 加工 filter.
             strSQL.Append("     ,CASE WHEN COALESCE(M.加工印刷区分,0) = 0 THEN '加工'")
             strSQL.Append("      ELSE '印刷' END 加工印刷区分名")
             strSQL.Append("     ,COALESCE(S.区分名称,'') AS 作業区分名")
@@ -334,7 +336,7 @@ Public Class frmSearchKakoInsatsu
                 CInt(MyUtility.clsUtil.nz(dsp_KakoKbn.Tag, 0)) = 1) Then
                 ' Tag values other than 0 and 1 add no type filter, although the load handler
                 ' labels every nonzero value 印刷.
-                strSQL.Append(" AND M.加工印刷区分 = " & CInt(MyUtility.clsUtil.nz(dsp_KakoKbn.Tag, 0)).ToString)
+                strSQL.Append(" AND COALESCE(M.加工印刷区分,0) = " & CInt(MyUtility.clsUtil.nz(dsp_KakoKbn.Tag, 0)).ToString)
             End If
             ' ADD END 
             If Param("Condition").ToString.Length > 0 Then

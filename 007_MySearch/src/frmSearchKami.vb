@@ -302,7 +302,7 @@ Public Class frmSearchKami
                 ' empty, because SetSpreadSheet has already cleared it.
                 If MyMessage.MessageManager.CustomMsg("対象データが " & Me.MySystem.FindMessageCount.ToString & " 件以上です。" & Environment.NewLine & "時間を要する場合がありますが" & Environment.NewLine & "処理を続行しますか　？", "確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> System.Windows.Forms.DialogResult.Yes Then
 
-                    Return False
+                    Return True
                 End If
             End If
 

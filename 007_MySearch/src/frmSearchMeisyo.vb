@@ -373,7 +373,7 @@ Public Class frmSearchMeisyo
         lbl_Name.Text = nz(dt.Rows(0).Item("区分ＩＤ名称"), "").ToString
 
         '区分コード桁数
-        lbl_CodeKeta.Text = nz(CType(dt.Rows(0).Item("コード桁数").ToString, Object), 0).ToString
+        lbl_CodeKeta.Text = nz(dt.Rows(0).Item("コード桁数"), 0).ToString
 
     End Sub
 

@@ -381,6 +381,8 @@ Public Class frmSearchSyain
                         'プログレスバーを 1 上げる
                         Update_ProgressBar(1)
                     Next
+                Else
+                    Return False
                 End If
             End With
 

@@ -228,10 +228,14 @@ Public Class frmSearchTokuisaki
       ''選択行の処理
       For j As Integer = 0 To selectCells.Count - 1
 
-        changeList.Add(String.Empty)
-        ' Only the first row of each selection range is read, so a drag over three rows gives one
-        ' name. If a range reports a negative Row, the loop index is used as the row instead.
-        changeName.Add(updspd.Cells(If(selectCells(j).Row >= 0, selectCells(j).Row, j), SpdCol.NAME).Value)
+        ' Every row of each selection range is read, so a drag over three rows gives three names.
+        ' A range with a negative Row covers whole columns, so every row of the sheet is read.
+        Dim startRow As Integer = If(selectCells(j).Row >= 0, selectCells(j).Row, 0)
+        Dim rowCnt As Integer = If(selectCells(j).Row >= 0, selectCells(j).RowCount, updspd.RowCount)
+        For r As Integer = startRow To startRow + rowCnt - 1
+          changeList.Add(String.Empty)
+          changeName.Add(updspd.Cells(r, SpdCol.NAME).Value)
+        Next
 
       Next
 
@@ -304,7 +308,7 @@ Public Class frmSearchTokuisaki
           MessageBoxIcon.Question, _
           MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.Yes Then
 
-        Return False
+        Return True
 
       End If
     End If

@@ -96,8 +96,8 @@ Public Class Folder
                                            ByVal sInitialDirectory As String, _
                                            ByVal sFilter As String, _
                                            Optional ByVal title As String = "ファイルを指定してください。") As Boolean
-        Dim oDlg As OpenFileDialog
-        oDlg = New OpenFileDialog
+        Dim oDlg As SaveFileDialog
+        oDlg = New SaveFileDialog
         GetSaveFilePath = False
         Try
             oDlg.Title = title
@@ -106,10 +106,7 @@ Public Class Folder
             oDlg.Filter = sFilter
             oDlg.FilterIndex = 2
             oDlg.RestoreDirectory = True
-            oDlg.Multiselect = False
             oDlg.ShowHelp = False
-            oDlg.ShowReadOnly = False
-            oDlg.ReadOnlyChecked = False
             ' With both checks off, the user can type a name or folder that does not exist yet.
             oDlg.CheckFileExists = False
             oDlg.CheckPathExists = False

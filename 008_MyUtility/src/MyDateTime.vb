@@ -392,7 +392,7 @@ Public Class MyDateTime
                         End If
 
                     Case "DDD"
-                        stRetValue = targetDate.ToString("ddd")   '曜日を編集
+                        stRetValue = targetDate.ToString("ddd", jpCl)   '曜日を編集
 
                     Case "GGG"
                         stRetValue = targetDate.ToString("gg", jpCl)  '元号を表示
@@ -487,7 +487,7 @@ Public Class MyDateTime
             Return String.Empty
         End If
 
-        If Decimal.TryParse(value.ToString() & value_time.ToString(), dTargetValue) = False Then
+        If Decimal.TryParse(Convert.ToString(value) & Convert.ToString(value_time), dTargetValue) = False Then
             Return String.Empty
         End If
 

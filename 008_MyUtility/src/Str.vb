@@ -190,7 +190,7 @@ Public Class Str
         Dim sBuf As String = sjisEnc.GetString(bBuf)
 
         '変更後の文字列のバイト数を返す
-        iTrueLen = System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(sBuf) - Start + 1
+        iTrueLen = System.Text.Encoding.GetEncoding("Shift_JIS").GetByteCount(sBuf)
 
         '-問題
         '切り出し位置によって、「末尾にゴミ（"\0"）が入る」ということが発生する場合があります。
@@ -265,6 +265,7 @@ Public Class Str
         '指定サイズに切り取る
         If lenValue > targetlength Then
             rValue = UniMidB(subStrValue, 1, targetlength)
+            rValue = rValue & New String(fillString2, Math.Max(0, targetlength - UniLenB(rValue)))
             Return rValue
         End If
 
@@ -286,12 +287,12 @@ Public Class Str
                 '文字列を中央より表示
             Case "CENTER"
                 ' The half is converted to Integer with banker's rounding. For "ABC" in 10 bytes,
-                ' 3.5 becomes 4, giving "    ABC". Only the left side is filled, so the result is
-                ' shorter than targetlength.
+                ' 3.5 becomes 4, giving "    ABC   ". The rest is filled on the right, so the result
+                ' is targetlength long.
                 fillLen = (targetlength - lenValue) / 2
 
                 rValue = New String(fillString2, fillLen)
-                rValue = rValue & subStrValue
+                rValue = rValue & subStrValue & New String(fillString2, targetlength - lenValue - fillLen)
 
         End Select
 

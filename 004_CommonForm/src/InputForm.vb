@@ -937,9 +937,7 @@ Public Class InputForm
 
                 '終了ボタンが表示された状態であれば
                 'ボタン操作した時と同じ処理を行う
-                If FuncClose.Visible Then
-                    ' Only Visible is tested here, so F9 closes the form even while FuncClose is
-                    ' disabled.
+                If FuncClose.Visible AndAlso FuncClose.Enabled Then
                     If CloseClick() Then
                         Me.Close()
                     End If

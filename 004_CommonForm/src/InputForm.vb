@@ -834,10 +834,10 @@ Public Class InputForm
                 '登録ボタンが表示された状態かつ操作可能な状態であれば
                 'ボタン操作した時と同じ処理を行う
                 If FuncSave.Visible Then
-                    ' No focus change here, unlike F1 and F2, so SaveClick runs while the input
-                    ' control still has focus.
                     If FuncSave.Enabled Then
                         'クリック
+                        'ボタンにフォーカスを移す
+                        Call FuncSave.Focus()
                         '保存ボタン操作時処理
                         If SaveClick() Then
                             'データが表示されていない画面にする
@@ -862,9 +862,10 @@ Public Class InputForm
                 '削除ボタンが表示された状態かつ操作可能な状態であれば
                 'ボタン操作した時と同じ処理を行う
                 If FuncDelete.Visible Then
-                    ' As with F3, focus stays on the current control while DeleteClick runs.
                     If FuncDelete.Enabled Then
                         'クリック
+                        'ボタンにフォーカスを移す
+                        Call FuncDelete.Focus()
                         '削除ボタン操作時処理
                         If DeleteClick() Then
                             'データが表示されていない画面にする

@@ -600,7 +600,7 @@ Public Class MasterFormWide
     Private Sub MasterForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         Select Case e.KeyCode
-            ' F1 and F2 move focus to their button before running the hook; F3, F4 and F8 do not.
+            ' F1 to F4 move focus to their button before running the hook; F8 does not.
             ' Visible is the effective visibility, so a button inside a hidden parent counts as
             ' hidden here.
             Case Keys.F1
@@ -645,6 +645,7 @@ Public Class MasterFormWide
                 '登録処理-----------------------------------------
                 If Me.FuncSave.Visible = True Then   '使用可なら
                     If Me.FuncSave.Enabled = True Then
+                        Me.FuncSave.Focus()
                         If SaveClick() = True Then
                             'データ表示に失敗してなければ-----------------------
                             FormDisplayStatus = DisplayStatus.NotDisplay
@@ -666,6 +667,7 @@ Public Class MasterFormWide
                 '削除処理-----------------------------------------
                 If Me.FuncDelete.Visible = True Then   '使用可なら
                     If Me.FuncDelete.Enabled = True Then
+                        Me.FuncDelete.Focus()
                         If DeleteClick() = True Then
                             'データ表示に失敗してなければ-----------------------
                             FormDisplayStatus = DisplayStatus.NotDisplay

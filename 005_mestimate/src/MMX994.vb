@@ -372,7 +372,9 @@ Partial Public Class MMX994
             End If
 
             If ComfirmeMsg(MsgType.Save) = DialogResult.Yes Then
-                Call ProcessSave()
+                If ProcessSave() = False Then
+                    Return False
+                End If
 
             Else
                 Return False

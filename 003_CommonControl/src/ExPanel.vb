@@ -24,7 +24,7 @@ Public Class ExPanel
                 ' The first button whose Value equals value.ToString() is checked. If none
                 ' matches, the first button is checked rather than none: with buttons "1" and "2",
                 ' InValue 3 checks "1".
-                If (radioButtonEx.Value = value.ToString()) Then
+                If value IsNot Nothing AndAlso (radioButtonEx.Value = value.ToString()) Then
                     radioButtonEx.Checked = True
                     Exit Property
                 End If

@@ -485,8 +485,9 @@ Public Class frmSearchHistoryReportMitsumoriID
                     MyMessage.MessageManager.CustomMsg(message, "確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
                 If result <> Windows.Forms.DialogResult.Yes Then
-                    ' A False return reaches FindClick, which shows the cancel message if IsCansel
-                    ' is set and the not-found message if it is not. Finally still runs.
+                    ' A False return reaches FindClick, which shows the cancel message because
+                    ' IsCansel is set. Finally still runs.
+                    IsCansel = True
                     Return False
                 End If
             End If

@@ -386,9 +386,12 @@ Public Class frmSearchKako
                                                                             "確認", MessageBoxButtons.YesNo,
                                                                             MessageBoxIcon.Question,
                                                                             MessageBoxDefaultButton.Button2)
-                    ' Declining returns False, and FindClick then shows the not-found message; the
-                    ' Finally block still re-enables the controls.
-                    If ret <> Windows.Forms.DialogResult.Yes Then Return False
+                    ' Declining returns False as a cancel, and FindClick then shows the cancel
+                    ' message; the Finally block still re-enables the controls.
+                    If ret <> Windows.Forms.DialogResult.Yes Then
+                        IsCansel = True
+                        Return False
+                    End If
                 End If
             End If
 

@@ -359,8 +359,8 @@ Public Class frmSearchKakoInsatsu
                                                 , MessageBoxIcon.Question _
                                                 , MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.Yes Then
                     ' Declining leaves the sheet as it was, and the Finally block still restores
-                    ' the form. FindClick then shows the not-found message, because IsCansel is
-                    ' false.
+                    ' the form. FindClick then shows the cancel message, because IsCansel is set.
+                    Me.IsCansel = True
                     Return False
                 End If
             End If

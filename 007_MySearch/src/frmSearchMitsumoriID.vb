@@ -482,7 +482,7 @@ Public Class frmSearchMitsumoriID
 
             Dim intRow As Integer
             ' A FindMessageCount of 0 turns the row-count check off. Declining returns False with
-            ' IsCansel unset, so FindClick shows the not-found message.
+            ' IsCansel set, so FindClick shows the cancel message.
             If Me.MySystem.FindMessageCount <> 0 Then
                 If dt.Rows.Count >= Me.MySystem.FindMessageCount Then
                     'データ件数が一定数を越えている場合はメッセージを表示する
@@ -491,6 +491,7 @@ Public Class frmSearchMitsumoriID
                                  "処理を続行しますか　？", "確認", MessageBoxButtons.YesNo, _
                                  MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.Yes Then
                         '処理を中止
+                        IsCansel = True
                         Return False
                     End If
                 End If

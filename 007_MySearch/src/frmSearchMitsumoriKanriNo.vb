@@ -415,6 +415,7 @@ Public Class frmSearchMitsumoriKanriNo
                                              MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.Yes Then
                         ' Returning inside Try still runs Finally, which restores the controls,
                         ' cursor and layout.
+                        IsCansel = True
                         Return False
                     End If
                 End If

@@ -512,6 +512,7 @@ Public Class frmSearchPrint
 
                     If MessageManager.CustomMsg("対象データが " & MySystem.FindMessageCount.ToString & " 件以上です。" & Environment.NewLine & "時間を要する場合がありますが" & Environment.NewLine & "処理を続行しますか　？", "確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then
 
+                        Me.IsCansel = True
                         Return False
 
                     End If

@@ -344,7 +344,7 @@ Public Class frmSearchSyain
                     ' Declining returns before the sheet is touched, so the previous list stays.
                     ' The Finally block still restores the cursor, the controls and the layout.
                     If intRtn <> DialogResult.Yes Then
-                        Return False
+                        Return True
                     End If
                 End If
             End If
@@ -365,10 +365,12 @@ Public Class frmSearchSyain
                     For i As Integer = 0 To MyDataTable.Rows.Count - 1
 
                         ' Checked once per row, so a cancel stops the load at the next row. The
-                        ' sheet is emptied rather than left half filled. The False return also
-                        ' makes FindClick show the not-found message.
+                        ' sheet is emptied rather than left half filled, and the flag is cleared so the
+                        ' next search is not stopped at once. The False return also makes FindClick
+                        ' show the not-found message.
                         If Me.IsCansel = True Then
                             spd_Ichiran_Sheet1.RowCount = 0
+                            Me.IsCansel = False
                             Return False
                         End If
 

@@ -215,6 +215,12 @@ Public Class MasterTests1
                 Sub(dlg)
                     Dim source As Control = TypeInto(dlg, "txt_CODE", "98021")
                     Press(source, Keys.Enter)
+                    ' A code changed after its lookup is looked up again on copy, so an unknown one is refused.
+                    TypeInto(dlg, "txt_CODE", "98029")
+                    Dim refused As List(Of String) = Answer("エラー", DialogResult.OK)
+                    Press(source, Keys.F3)
+                    Assert.Equal({"エラー"}, refused)
+                    Press(TypeInto(dlg, "txt_CODE", "98021"), Keys.Enter)
                     copied = Find(Of Control)(dlg, "lbl_NAME").Text
                     Press(source, Keys.F3)
                 End Sub)

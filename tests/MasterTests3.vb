@@ -263,6 +263,19 @@ Public Class MasterTests3
         Assert.Equal({"試験 既存のお知らせ"}, SqlGet.インフォメーションマスタ().Rows.Cast(Of DataRow)().Select(Function(r) r("内容").ToString()).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub MoreNoticesThanTheFiftyBlankRowsAreAllShownAndKeptBySave()
+        Run({"DELETE FROM M_INFO"}.Concat(Enumerable.Range(1, 51).Select(
+            Function(i) $"INSERT INTO M_INFO (削除区分, 行番号, 適用開始日付, 適用終了日付, 内容, 自動区分) VALUES (0, {i}, 20200101, 20991231, '試験 お知らせ{i}', 0)")).ToArray())
+        Using menu As New MenuPanel
+            Dim frm As mestimate.MMX993 = menu.Open(New mestimate.MMX993)
+            Dim spread As FpSpread = Find(Of FpSpread)(frm, "spdList")
+            Assert.Equal(51, Filled(spread, Message).Length)
+            Save(frm, spread)
+        End Using
+        Assert.Equal(51, SqlGet.インフォメーションマスタ().Rows.Count)
+    End Sub
+
 #End Region
 
 #Region "MMX994 社員マスタ"

@@ -311,8 +311,6 @@ Public Partial Class MMX993
 
         End Try
 
-        Return True
-
     End Function
 
     ''' <summary>

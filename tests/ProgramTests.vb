@@ -74,4 +74,28 @@ Public Class ProgramTests
         Assert.Equal("紙マスタ", hosted)
     End Sub
 
+    <Fact>
+    Public Sub TheAdministratorsPasswordIsTheOneSetInTheIni()
+        Dim ini As String = IO.Path.Combine(Application.StartupPath, "mestimate.ini")
+        MyUtility.Ini.PutIniString(ini, "ADMIN", "PASSWD", "kanri-2026")
+        Dim answered As List(Of String) = Ui.Answer("エラー", DialogResult.OK)
+        Dim login As mestimate.frmLogin = OpenLogin("admin", "kanri-2026")
+        Dim user As String = Nothing
+        Ui.WhenShown(Of mestimate.frmMainMenu)(
+            Sub() Find(Of Button)(login, "btnLogin").PerformClick(),
+            Sub(menu)
+                user = Find(Of Label)(menu, "lblUser").Text
+                menu.Close()
+            End Sub)
+        Assert.Equal("ログイン利用者：システム管理者", user)
+
+        ' The password that was set before no longer logs in.
+        Dim old As mestimate.frmLogin = OpenLogin("admin", "admin++")
+        Find(Of Button)(old, "btnLogin").PerformClick()
+        Assert.Equal({"エラー"}, answered)
+        Assert.True(old.Visible)
+        old.Close()
+        MyUtility.Ini.PutIniString(ini, "ADMIN", "PASSWD", "admin++")
+    End Sub
+
 End Class

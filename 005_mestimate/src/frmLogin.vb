@@ -1,8 +1,9 @@
 Public Class frmLogin
 
 #Region "定数"
-    Private Const ADMIN_USERID As String = "admin"
-    Private Const ADMIN_PASSWD As String = "admin++"
+    ' 管理者のユーザID・パスワード (mestimate.ini の [ADMIN]。無ければ管理者ログインはできない)
+    Private ADMIN_USERID As String
+    Private ADMIN_PASSWD As String
 #End Region
 
 
@@ -86,6 +87,12 @@ Public Class frmLogin
         Me._colorInfo.MeisaiColorBlue = MyUtility.Ini.GetCommonColor(iniFileName, "COLOR", "MeisaiColorBlue", False)
         Me._colorInfo.MeisaiColorGreen = MyUtility.Ini.GetCommonColor(iniFileName, "COLOR", "MeisaiColorGreen", False)
         Me._colorInfo.MeisaiColorRed = MyUtility.Ini.GetCommonColor(iniFileName, "COLOR", "MeisaiColorRed", False)
+
+        '===========================================================================================
+        ' 管理者
+        '===========================================================================================
+        ADMIN_USERID = MyUtility.Ini.GetIniString(iniFileName, "ADMIN", "USERID", False)
+        ADMIN_PASSWD = MyUtility.Ini.GetIniString(iniFileName, "ADMIN", "PASSWD", False)
 
     End Sub
 

@@ -455,7 +455,7 @@ Partial Public Class MMX104
         cmd.AddQuery(sql.ToString)
 
         'SQL実行
-        If cmd.Execute() = SqlDB.SqlStatus.Err Then
+        If cmd.Execute() <> SqlDB.SqlStatus.OK Then
             ' On failure the lock message is shown and False is returned. Printing is skipped, and
             ' the form's data is left as entered.
             MessageManager.LockMsg()

@@ -1193,9 +1193,9 @@ Public Class MMX201
             cmd.AddQuery(sbSql.ToString())
 
 
-            ' The file is already closed on disk when this runs. A Lock result therefore leaves
+            ' The file is already closed on disk when this runs. A failed result therefore leaves
             ' the exported file in place while CSV回数 and CSV最終出力日 stay unchanged.
-            If cmd.Execute() = MySqlDB.SqlDB.SqlStatus.Lock Then
+            If cmd.Execute() <> MySqlDB.SqlDB.SqlStatus.OK Then
                 MessageManager.LockMsg()
                 Return False
             Else

@@ -1087,7 +1087,7 @@ Public Class MMX202
         Next
 
         '' コマンド実行
-        If cmd.Execute = MySqlDB.SqlDB.SqlStatus.Lock Then
+        If cmd.Execute <> MySqlDB.SqlDB.SqlStatus.OK Then
             Call MessageManager.LockMsg()
             Return False
         End If

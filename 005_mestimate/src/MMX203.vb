@@ -561,8 +561,8 @@ Partial Public Class MMX203
 
 #Region "ProcessDelete:削除処理"
     ''' <summary>
-    ''' Every DELETE is queued on one command and runs only at tran.Execute. A lock conflict there
-    ''' is the only status reported here, and any other status still returns True.
+    ''' Every DELETE is queued on one command and runs only at tran.Execute. Any status there but
+    ''' OK shows the lock message and returns False.
     ''' </summary>
     Protected Overrides Function ProcessDelete() As Boolean
         Dim tran As SqlserCommand = SqlDB.GetCommand
@@ -684,7 +684,7 @@ Partial Public Class MMX203
             End If
         Next
 
-        If tran.Execute = SqlDB.SqlStatus.Lock Then
+        If tran.Execute <> SqlDB.SqlStatus.OK Then
             MessageManager.LockMsg()
             Return False
         End If

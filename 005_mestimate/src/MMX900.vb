@@ -625,7 +625,7 @@ Public Class MMX900
         Next
 
         ''更新クエリー発行
-        If cmd.Execute() = SqlDB.SqlStatus.Lock Then
+        If cmd.Execute() <> SqlDB.SqlStatus.OK Then
             'ロックタイムアウト
             MessageManager.LockMsg()
             Return False

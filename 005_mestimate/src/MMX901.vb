@@ -478,7 +478,7 @@ Public Class MMX901
 
         ' On a lock the method returns False without the success message. SaveClick then skips
         ' ProcessCancel, so the grid keeps the unsaved edits.
-        If cmd.Execute = SqlDB.SqlStatus.Lock Then
+        If cmd.Execute <> SqlDB.SqlStatus.OK Then
             MyMessage.MessageManager.LockMsg()
             Return False
         End If

@@ -825,7 +825,7 @@ Public Class MMX902
             End If
         Next
 
-        If cmd.Execute = SqlDB.SqlStatus.Lock Then
+        If cmd.Execute <> SqlDB.SqlStatus.OK Then
             MyMessage.MessageManager.LockMsg()
             Return False
         End If
@@ -885,7 +885,7 @@ Public Class MMX902
             cmd.AddQuery(sql.ToString)
         End If
 
-        If cmd.Execute = SqlDB.SqlStatus.Lock Then
+        If cmd.Execute <> SqlDB.SqlStatus.OK Then
             MyMessage.MessageManager.LockMsg()
             Return False
         End If

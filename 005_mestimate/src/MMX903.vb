@@ -665,7 +665,7 @@ Public Class MMX903
 
         ' On a lock error the message is shown and False is returned, skipping the completion
         ' message.
-        If sqlCmn.Execute = MySQLDB.SqlDB.SqlStatus.Lock Then
+        If sqlCmn.Execute <> MySQLDB.SqlDB.SqlStatus.OK Then
             MyMessage.MessageManager.LockMsg()
             Return False
         End If

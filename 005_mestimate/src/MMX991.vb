@@ -618,9 +618,8 @@ Public Class MMX991
 
         Dim st As SqlDB.SqlStatus = sender.Execute
 
-        ' Only a Lock status is treated as failure. Any other status shows the success message
-        ' and returns True.
-        If st = SqlDB.SqlStatus.Lock Then
+        ' Any status but OK is treated as failure: the lock message is shown and False returned.
+        If st <> SqlDB.SqlStatus.OK Then
             '排他処理
             MessageManager.LockMsg()
 

@@ -573,7 +573,7 @@ Public Class MMX992
             MyCommand.AddQuery(SqlStatement.ToString)
         Next
 
-        If MyCommand.Execute = SqlDB.SqlStatus.Lock Then
+        If MyCommand.Execute <> SqlDB.SqlStatus.OK Then
             MessageManager.LockMsg()
             Return False
         End If

@@ -716,7 +716,7 @@ Public Partial Class MMX993
         End With
         ' A lock error shows the lock message and returns False, and the saved message is not
         ' shown.
-        If sqlDB.Execute() = MySqlDB.SqlDB.SqlStatus.Lock Then
+        If sqlDB.Execute() <> MySqlDB.SqlDB.SqlStatus.OK Then
             MyMessage.MessageManager.LockMsg()
             Return False
         End If

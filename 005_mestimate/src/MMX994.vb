@@ -705,7 +705,7 @@ Partial Public Class MMX994
             Sql.AddQuery(sb.ToString)
         Next
 
-        If Sql.Execute = MySqlDB.SqlDB.SqlStatus.Lock Then
+        If Sql.Execute <> MySqlDB.SqlDB.SqlStatus.OK Then
             MyMessage.MessageManager.LockMsg()
             Return False
         End If

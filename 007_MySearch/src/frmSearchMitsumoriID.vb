@@ -327,16 +327,18 @@ Public Class frmSearchMitsumoriID
                 If selection.Count <= 0 Then Return False
 
                 For idx = 0 To selection.Count - 1
-                    SearchVal.Add(.Cells(.ActiveRowIndex, SpdCol.HideKanriNo).Value.ToString)
-                    SearchVal.Add(.Cells(.ActiveRowIndex, SpdCol.HideInput).Value.ToString)
-                    SearchVal.Add(.Cells(.ActiveRowIndex, SpdCol.HideYmd).Value.ToString)
-                    SearchVal.Add(.Cells(.ActiveRowIndex, SpdCol.HideId).Value.ToString)
-                    '==== 2012.03.05 ADD START  ==== 
-                    If Not Me.lblEda.Visible Then
-                        SearchVal.Add(.Cells(.ActiveRowIndex, SpdCol.HideIdEda).Value.ToString)
+                    For row As Integer = selection(idx).Row To selection(idx).Row + selection(idx).RowCount - 1
+                        SearchVal.Add(.Cells(row, SpdCol.HideKanriNo).Value.ToString)
+                        SearchVal.Add(.Cells(row, SpdCol.HideInput).Value.ToString)
+                        SearchVal.Add(.Cells(row, SpdCol.HideYmd).Value.ToString)
+                        SearchVal.Add(.Cells(row, SpdCol.HideId).Value.ToString)
+                        '==== 2012.03.05 ADD START  ==== 
+                        If Not Me.lblEda.Visible Then
+                            SearchVal.Add(.Cells(row, SpdCol.HideIdEda).Value.ToString)
 
-                    End If
-                    '==== 2012.03.05 ADD END ==== 
+                        End If
+                        '==== 2012.03.05 ADD END ==== 
+                    Next
 
                 Next
 

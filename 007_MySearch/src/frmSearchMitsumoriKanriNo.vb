@@ -286,10 +286,12 @@ Public Class frmSearchMitsumoriKanriNo
                 End If
 
                 For RngNo As Integer = 0 To CellRanges.Count - 1
-                    SelectArray.Add(.Cells(.ActiveRowIndex, SpdCol.HideKanriNo).Value.ToString())
-                    SelectArray.Add(.Cells(.ActiveRowIndex, SpdCol.HideInputCode).Value.ToString())
-                    SelectArray.Add(.Cells(.ActiveRowIndex, SpdCol.HideYmd).Value.ToString())
-                    SelectArray.Add(.Cells(.ActiveRowIndex, SpdCol.HideId).Value.ToString())
+                    For row As Integer = CellRanges(RngNo).Row To CellRanges(RngNo).Row + CellRanges(RngNo).RowCount - 1
+                        SelectArray.Add(.Cells(row, SpdCol.HideKanriNo).Value.ToString())
+                        SelectArray.Add(.Cells(row, SpdCol.HideInputCode).Value.ToString())
+                        SelectArray.Add(.Cells(row, SpdCol.HideYmd).Value.ToString())
+                        SelectArray.Add(.Cells(row, SpdCol.HideId).Value.ToString())
+                    Next
                 Next
             End If
         End With

@@ -381,12 +381,13 @@ Public Class frmSearchPrint
 
                 For i As Integer = 0 To select_Range.Count - 1
 
-
-                    list_Preserv.Add(.Cells(.ActiveRowIndex, CInt(SpdCol.HideKanriNo)).Value.ToString)
-                    list_Preserv.Add(.Cells(.ActiveRowIndex, CInt(SpdCol.HideInput)).Value.ToString)
-                    list_Preserv.Add(.Cells(.ActiveRowIndex, CInt(SpdCol.HideYmd)).Value.ToString)
-                    list_Preserv.Add(.Cells(.ActiveRowIndex, CInt(SpdCol.HideId)).Value.ToString)
-                    list_Preserv.Add(.Cells(.ActiveRowIndex, CInt(SpdCol.HideIdEda)).Value.ToString)
+                    For row As Integer = select_Range(i).Row To select_Range(i).Row + select_Range(i).RowCount - 1
+                        list_Preserv.Add(.Cells(row, CInt(SpdCol.HideKanriNo)).Value.ToString)
+                        list_Preserv.Add(.Cells(row, CInt(SpdCol.HideInput)).Value.ToString)
+                        list_Preserv.Add(.Cells(row, CInt(SpdCol.HideYmd)).Value.ToString)
+                        list_Preserv.Add(.Cells(row, CInt(SpdCol.HideId)).Value.ToString)
+                        list_Preserv.Add(.Cells(row, CInt(SpdCol.HideIdEda)).Value.ToString)
+                    Next
 
                 Next
 

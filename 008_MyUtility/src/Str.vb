@@ -83,18 +83,18 @@ Public Class Str
     ''' <param name="newValue">置き換える文字列</param>
     ''' <remarks></remarks>
     Public Shared Function Replace(expression As String, oldValue As String, newValue As String) As String
-        ' An empty or null value in any argument returns String.Empty, and that includes an empty
-        ' newValue.
+        ' An empty or null expression returns String.Empty; an empty oldValue leaves expression as
+        ' it is, and an empty newValue deletes each oldValue.
         If Validator.IsEmpty(expression) Then
             Return String.Empty
         End If
 
         If Validator.IsEmpty(oldValue) Then
-            Return String.Empty
+            Return expression
         End If
 
         If Validator.IsEmpty(newValue) Then
-            Return String.Empty
+            Return expression.Replace(oldValue, String.Empty)
         End If
 
         Return expression.Replace(oldValue, newValue)

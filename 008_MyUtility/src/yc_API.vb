@@ -21,8 +21,9 @@ Module yc_API
             ByVal wFlags As UInteger) As Long
 
     Public Declare Function AppendMenu Lib "user32.DLL" (ByVal hMenu As IntPtr, _
-            ByVal nPosition As UInteger, _
-            ByVal wFlags As UInteger) As Long
+            ByVal wFlags As UInteger, _
+            ByVal wIDNewItem As IntPtr, _
+            ByVal lpNewItem As String) As Long
 
     ''' <summary>
     ''' Call after changing a window's menu so the change is redrawn.
@@ -31,20 +32,20 @@ Module yc_API
 
     Public Declare Function GetMenuItemCount Lib "user32.DLL" (ByVal hMenu As IntPtr) As Integer
 
-    Public Declare Function GetSubMenu Lib "user32.DLL" (ByVal hMenu As Integer, _
-                ByVal nPos As Integer)
+    Public Declare Function GetSubMenu Lib "user32.DLL" (ByVal hMenu As IntPtr, _
+                ByVal nPos As Integer) As IntPtr
 
-    Public Declare Function DeleteMenu Lib "user32.DLL" (ByVal hMenu As Long, _
-        ByVal nPosition As Long, _
-        ByVal wFlags As Long) As Long
+    Public Declare Function DeleteMenu Lib "user32.DLL" (ByVal hMenu As IntPtr, _
+        ByVal nPosition As UInteger, _
+        ByVal wFlags As UInteger) As Long
 
-    Public Declare Function InsertMenu Lib "user32.DLL" (ByVal hMenu As Long, _
-                                            ByVal nPosition As Long, _
-                                            ByVal wFlags As Long, _
-                                            ByVal wIDNewItem As Long, _
+    Public Declare Function InsertMenu Lib "user32.DLL" (ByVal hMenu As IntPtr, _
+                                            ByVal nPosition As UInteger, _
+                                            ByVal wFlags As UInteger, _
+                                            ByVal wIDNewItem As IntPtr, _
                                             ByVal lpNewItem As String) As Long
 
-    Public Declare Function GetKeyboardState Lib "user32.DLL" Alias "InsertMenu" (ByVal pbKeyState As Byte) As Long
+    Public Declare Function GetKeyboardState Lib "user32.DLL" (ByVal pbKeyState() As Byte) As Long
 
     ''' <summary>
     ''' With MF_BYCOMMAND (zero) nPosition is a command id; with MF_BYPOSITION it is a zero-based

@@ -390,10 +390,12 @@ Partial Public Class frmPrint_401V2
 
                     'ビュワー起動
                     Vi.ShowDialog(Me)
+                Case PrintType.Print
+                    ' The printer is the one Printer.ini names for the template (印刷伝票V2).
+                    Vi.GetDocument(Me.repCtrlV7.GetDocument("印刷伝票"), "印刷伝票", 1, True)
+                    Vi.PrintOut(_ReportFilePath)
             End Select
 
-            ' Only PreView passes the document to the viewer. Any other type returns True once the
-            ' report has been built.
             Return True
         Else
 
